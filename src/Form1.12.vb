@@ -1,0 +1,449 @@
+Imports System.IO
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This fits the event handler signature, and both arguments are unused. It loads numbers.txt
+    ''' from the application folder once, styles the grid, and shows the line count and the file's
+    ''' date.
+    ''' </summary>
+    Private Sub LoadDataFile(ByVal e As Object, ByVal [as] As System.EventArgs)
+        'Added in order to avoid 'duplicating' numbers
+        If _dataTable.Rows.Count > 0 Then
+        Else
+            ' The path is fixed to the startup folder, so the working directory does not matter.
+            Dim fCSV_fi As New FileInfo(Application.StartupPath & "\numbers.txt")
+            If fCSV_fi.Exists = False Then
+                ' With no file, nothing is loaded and the labels keep their previous text.
+                MessageBox.Show("No 'txt' file found to import. (Please check your 'extra software' folder for a 'numbers.txt' file)", Text & " Load Issue!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Else
+                Dim Otem As Integer = 0
+                ' The Using closes the parser and its file handle before the grid is touched, so
+                ' the file can later be overwritten by the import.
+                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fCSV_fi.ToString)
+                    MyReader.SetDelimiters(New String() {","})
+                    ' Spaces around values are removed, so "1, 2" reads the same as "1,2".
+                    MyReader.TrimWhiteSpace = True
+                    Otem = 0
+                    Dim New_FileCurrentLine As String()
+                    Dim Temp As Integer = 0
+                    Dim Temp31 As Integer = 0
+                    Dim Temp2 As Integer = 0
+                    Dim Temp32 As Integer = 0
+                    Dim Temp3 As Integer = 0
+                    Dim Temp33 As Integer = 0
+                    While Not MyReader.EndOfData
+                        ' The count goes up before the Try, so lines rejected by the Catch are
+                        ' still counted. Label2 shows lines read, not rows loaded.
+                        Otem += 1
+                        'Added in order to avoid 'duplicating' numbers
+                        Try
+                            New_FileCurrentLine = MyReader.ReadFields()
+                            ' GetValue returns Object, and assigning it to an Integer converts the
+                            ' text. A non-numeric field, or a line with fewer than six fields,
+                            ' throws. The row is then skipped, and fields after the sixth are
+                            ' ignored.
+                            Temp = New_FileCurrentLine.GetValue(0)
+                            Temp2 = New_FileCurrentLine.GetValue(1)
+                            Temp3 = New_FileCurrentLine.GetValue(2)
+                            Temp31 = New_FileCurrentLine.GetValue(3)
+                            Temp32 = New_FileCurrentLine.GetValue(4)
+                            Temp33 = New_FileCurrentLine.GetValue(5)
+                            _currentRow = _dataTable.NewRow
+                            ' Field order in the file maps straight to column order: the first
+                            ' field goes to Sort_Number, then 1st_Number to 5th_Number.
+                            _currentRow.Item("Sort_Number") = Temp
+                            _currentRow.Item("1st_Number") = Temp2
+                            _currentRow.Item("2nd_Number") = Temp3
+                            _currentRow.Item("3rd_Number") = Temp31
+                            _currentRow.Item("4th_Number") = Temp32
+                            _currentRow.Item("5th_Number") = Temp33
+                            _dataTable.Rows.Add(_currentRow)
+                        Catch ex As Exception
+                            ' The Catch is inside the loop, so each bad line shows its own dialog
+                            ' and reading goes on with the next line.
+                            MessageBox.Show("IN ORDER TO LOAD  THE NUMBERS, A STATISTICALLY RELEVANT SET OF LOGIC IN ORDER COMPUTE THEM." & vbNewLine & "We need to recalculate the relevancy of the numbers that are being played so that we can continue generating winning combinations!", Text & " Load Issue!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    End While
+                End Using
+
+                ' This marks the loaded rows as unchanged, so right after loading the table
+                ' reports no pending edits.
+                _dataTable.AcceptChanges()
+                ' The styling must follow the DataSource assignment, since the named columns are
+                ' looked up in the grid and come from the bound table.
+                Me.DataGridView1.DataSource = _dataTable
+                With DataGridView1
+                    .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("3rd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("4th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("5th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    ' Only alternate rows get the yellow background; the others keep the default.
+                    .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
+                    ' Columns are not sortable, so row order stays the file order, with any blank
+                    ' row kept on top.
+                    .Columns.Item("Sort_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("1st_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("2nd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("3rd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("4th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("5th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    ' Fill mode shares the grid width among the six columns.
+                    .Columns.Item("Sort_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("1st_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("2nd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("3rd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                End With
+                ' Zero is shown as "000" rather than "0".
+                If Otem = 0 Then
+                    Label2.Text = "000"
+                Else
+                    Label2.Text = Otem.ToString
+                End If
+                ' The format gives the weekday name, the month name, a two-digit day and a
+                ' four-digit year, using the current culture's names.
+                Label14.Text = fCSV_fi.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
+            End If
+        End If 'GOES WITH THE IF STATEMENT FOR LIMITING THE NUMBERS LOADED
+    End Sub
+    ''' <summary>
+    ''' This adds a zero-filled row at the top of the grid for new entry. If the table is empty and
+    ''' numbers.txt exists, the file is loaded first. Label2 and Label14 are not updated here.
+    ''' </summary>
+    Private Sub RefreshData(ByVal e As Object, ByVal [as] As System.EventArgs)
+        Dim fCSV_fi As New FileInfo(Application.StartupPath & "\numbers.txt")
+        ' Every branch below puts a zero-filled row at index 0, so the table always has at least
+        ' one row when DataGridView1.Rows(0) is selected at the end.
+        If _dataTable.Rows.Count < 1 And fCSV_fi.Exists = False Then
+            _currentRow = _dataTable.NewRow
+            _currentRow.Item("Sort_Number") = 0
+            _currentRow.Item("1st_Number") = 0
+            _currentRow.Item("2nd_Number") = 0
+            _currentRow.Item("3rd_Number") = 0
+            _currentRow.Item("4th_Number") = 0
+            _currentRow.Item("5th_Number") = 0
+            ' InsertAt 0 puts the blank row first, which is the row selected at the end.
+            _dataTable.Rows.InsertAt(_currentRow, 0)
+            ' Accepting at once makes the blank row count as unchanged, not as a pending insert.
+            _dataTable.AcceptChanges()
+            Me.DataGridView1.DataSource = _dataTable
+            With DataGridView1
+                .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("3rd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("4th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("5th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
+                .Columns.Item("Sort_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("1st_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("2nd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("3rd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("4th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("5th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("Sort_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("1st_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("2nd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("3rd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+            End With
+        ElseIf _dataTable.Rows.Count < 1 And fCSV_fi.Exists Then
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fCSV_fi.ToString)
+                MyReader.SetDelimiters(New String() {","})
+                MyReader.TrimWhiteSpace = True
+                ' This count is kept but never shown.
+                Dim Otem As Integer = 0
+                Dim New_FileCurrentLine As String()
+                Dim Temp As Integer = 0
+                Dim Temp31 As Integer = 0
+                Dim Temp2 As Integer = 0
+                Dim Temp32 As Integer = 0
+                Dim Temp3 As Integer = 0
+                Dim Temp33 As Integer = 0
+                While Not MyReader.EndOfData
+                    Otem += 1
+                    'Added in order to avoid 'duplicating' numbers
+                    Try
+                        New_FileCurrentLine = MyReader.ReadFields()
+                        Temp = New_FileCurrentLine.GetValue(0)
+                        Temp2 = New_FileCurrentLine.GetValue(1)
+                        Temp3 = New_FileCurrentLine.GetValue(2)
+                        Temp31 = New_FileCurrentLine.GetValue(3)
+                        Temp32 = New_FileCurrentLine.GetValue(4)
+                        Temp33 = New_FileCurrentLine.GetValue(5)
+                        _currentRow = _dataTable.NewRow
+                        _currentRow.Item("Sort_Number") = Temp
+                        _currentRow.Item("1st_Number") = Temp2
+                        _currentRow.Item("2nd_Number") = Temp3
+                        _currentRow.Item("3rd_Number") = Temp31
+                        _currentRow.Item("4th_Number") = Temp32
+                        _currentRow.Item("5th_Number") = Temp33
+                        _dataTable.Rows.Add(_currentRow)
+                    Catch ex As Exception
+                        ' As with the initial load, one dialog per bad line, and the remaining
+                        ' lines still load.
+                        MessageBox.Show("THERE WAS AN ERROR BACKING UP THE TICKET NUMBERS TO FUTURE DRAW NUMBERS AFTER " & vbNewLine & "THE EXISTING ONES WERE EMPTIED!" & vbNewLine & vbNewLine & "MULTIPLE CLICKING ON THIS BUTTON, AS WELL AS CLICKING BOTH 'BACK UP TICKET NUMBERS' AND 'DELETE WINDOW CONTENTS' MIGHT HAVE CAUSED IT!" & vbNewLine & vbNewLine & "THE APPLICATION WILL crash AS A RESULT OF IT!!!" & vbNewLine & vbNewLine & "PLEASE REOPEN THE PROGRAM TO AVOID beding affected CALCULATIONS!", Text & " Has Been Emptied!", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End Try
+                End While
+            End Using
+            'END CODE SECTOR FOR ADDING NUMBERS USING BACKUP AFTER EMPTYING CURRENT ONES
+            _dataTable.AcceptChanges()
+            Me.DataGridView1.DataSource = _dataTable
+            With DataGridView1
+                .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("3rd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("4th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .Columns.Item("5th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
+                .Columns.Item("Sort_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("1st_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("2nd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("3rd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("4th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("5th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                .Columns.Item("Sort_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("1st_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("2nd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("3rd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+            End With
+            'END KEEPING TO ONLY ADD NUMBERS WHEN THE TABLE ROW IS 0
+            _currentRow = _dataTable.NewRow
+            _currentRow.Item("Sort_Number") = 0
+            _currentRow.Item("1st_Number") = 0
+            _currentRow.Item("2nd_Number") = 0
+            _currentRow.Item("3rd_Number") = 0
+            _currentRow.Item("4th_Number") = 0
+            _currentRow.Item("5th_Number") = 0
+            _dataTable.Rows.InsertAt(_currentRow, 0)
+            _dataTable.AcceptChanges()
+            Me.DataGridView1.DataSource = _dataTable
+        ElseIf _dataTable.Rows.Count > 0 Then
+            _currentRow = _dataTable.NewRow
+            _currentRow.Item("Sort_Number") = 0
+            _currentRow.Item("1st_Number") = 0
+            _currentRow.Item("2nd_Number") = 0
+            _currentRow.Item("3rd_Number") = 0
+            _currentRow.Item("4th_Number") = 0
+            _currentRow.Item("5th_Number") = 0
+            _dataTable.Rows.InsertAt(_currentRow, 0)
+            _dataTable.AcceptChanges()
+            Me.DataGridView1.DataSource = _dataTable
+        End If
+        'BEGIN ADDING 'EMPTY SORT NUMBER TO GRID'
+        Me.DataGridView1.Rows(0).Selected = True
+        'END ADDING 'EMPTY SORT NUMBER TO GRID'
+        MessageBox.Show("The table has been successfully emptied. This will save blank numbers as you saving them using the 'Save Recent Numbers' button has been modified to do just that: being updated with the blank number show so that you can start entering your numbers!", Text & " Has Been Emptied!", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' This replaces numbers.txt in the application folder with a file the user picks, then reloads
+    ''' the grid from it. When a file already exists, the user must confirm first.
+    ''' </summary>
+    Private Sub ImportDataFile(ByVal e As Object, ByVal [as] As System.EventArgs)
+        Dim newFile_fi1 As New FileInfo(Application.StartupPath & "\numbers.txt")
+        If newFile_fi1.Exists Then
+            ' Answering No leaves both the file and the table untouched.
+            If MessageBox.Show("Seems that a recent numbers file is already saved. Are you sure you want to start a new one?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
+                Dim OpenFileDialogX As New OpenFileDialog() With {.Title = "Locate the existing ""numbers.txt"" to overwrite the current numbers",
+                         .InitialDirectory = "C:\",
+                         .Filter = "(comma delimited) (*.txt)|*.txt",
+                         .AutoUpgradeEnabled = True,
+                         .FilterIndex = 2,
+                         .RestoreDirectory = True}
+                ' Cancelling the dialog exits before the table is cleared.
+                If OpenFileDialogX.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                    Try
+                        Dim newFileFromUser_fi As New FileInfo(OpenFileDialogX.FileName)
+                        ' The copy overwrites numbers.txt; with True an existing file does not
+                        ' make it fail.
+                        If newFileFromUser_fi.Exists Then
+                            newFileFromUser_fi.CopyTo(Application.StartupPath & "\numbers.txt", True)
+                        End If
+                    Catch ex As Exception
+                        MessageBox.Show("FAILED TO LOCATE THE NUMBERS OR FIGURE OUT THAT THE 'numbers.txt' file wasn't already in your 'extra software' folder. Well make the user browse to it.", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    End Try
+                Else
+                    Exit Sub
+                End If
+                'So here I need to delete the existing items and update the grid in case there used to be more numbers or less numbers
+                _dataTable.Clear()
+                ' The count starts again from zero for the file being reloaded.
+                Dim Otem As Integer = 0
+                ' This reads the copy in the startup folder, not the picked file. If the copy
+                ' failed or was skipped, the previous numbers.txt is reloaded into the cleared
+                ' table.
+                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(newFile_fi1.ToString)
+                    MyReader.SetDelimiters(New String() {","})
+                    MyReader.TrimWhiteSpace = True
+                    Otem = 0
+                    Dim New_FileCurrentLine As String()
+                    Dim Temp As Integer = 0
+                    Dim Temp31 As Integer = 0
+                    Dim Temp2 As Integer = 0
+                    Dim Temp32 As Integer = 0
+                    Dim Temp3 As Integer = 0
+                    Dim Temp33 As Integer = 0
+                    While Not MyReader.EndOfData
+                        Try
+                            New_FileCurrentLine = MyReader.ReadFields()
+                            Temp = New_FileCurrentLine.GetValue(0)
+                            Temp2 = New_FileCurrentLine.GetValue(1)
+                            Temp3 = New_FileCurrentLine.GetValue(2)
+                            Temp31 = New_FileCurrentLine.GetValue(3)
+                            Temp32 = New_FileCurrentLine.GetValue(4)
+                            Temp33 = New_FileCurrentLine.GetValue(5)
+                            _currentRow = _dataTable.NewRow
+                            _currentRow.Item("Sort_Number") = Temp
+                            _currentRow.Item("1st_Number") = Temp2
+                            _currentRow.Item("2nd_Number") = Temp3
+                            _currentRow.Item("3rd_Number") = Temp31
+                            _currentRow.Item("4th_Number") = Temp32
+                            _currentRow.Item("5th_Number") = Temp33
+                            _dataTable.Rows.Add(_currentRow)
+                            ' Here the count goes up only after the row is added, so Label2 shows
+                            ' rows actually loaded.
+                            Otem += 1
+                        Catch ex As Exception
+                            MessageBox.Show("IN ORDER TO LOAD  THE NUMBERS, A STATISTICALLY RELEVANT SET OF LOGIC IN ORDER COMPUTE THEM." & vbNewLine & "We need to recalculate the relevancy of the numbers that are being played so that we can continue generating winning combinations!", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                        End Try
+                    End While
+                End Using
+                _dataTable.AcceptChanges()
+                Me.DataGridView1.DataSource = _dataTable
+                With DataGridView1
+                    .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("3rd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("4th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .Columns.Item("5th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                    .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
+                    .Columns.Item("Sort_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("1st_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("2nd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("3rd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("4th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("5th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                    .Columns.Item("Sort_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("1st_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("2nd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("3rd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                End With
+                If Otem = 0 Then
+                    Me.Label2.Text = "000"
+                Else
+                    Label2.Text = Otem.ToString
+                End If
+                ' The label shows the write date of numbers.txt, with the time of day dropped.
+                Label14.Text = newFile_fi1.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
+            Else
+                Exit Sub
+            End If
+        ElseIf Not newFile_fi1.Exists Then
+            ' With no numbers.txt present, there is nothing to overwrite, so no confirmation is
+            ' asked.
+            Dim OpenFileDialogX As New OpenFileDialog() With {.Title = "Locate the existing ""numbers.txt"" to overwrite the current numbers",
+                         .InitialDirectory = "C:\",
+                         .Filter = "(comma delimited) (*.txt)|*.txt",
+                         .AutoUpgradeEnabled = True,
+                         .FilterIndex = 2,
+                         .RestoreDirectory = True}
+            ' Cancelling here leaves the empty table and the grid as they were.
+            If OpenFileDialogX.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                Try
+                    Dim newFileFromUser_fi As New FileInfo(OpenFileDialogX.FileName)
+                    If newFileFromUser_fi.Exists Then
+                        newFileFromUser_fi.CopyTo(Application.StartupPath & "\numbers.txt", True)
+                    End If
+                    'So here I need to delete the existing items and update the grid in case there used to be more numbers or less numbers
+                    _dataTable.Clear()
+                    Dim Otem As Integer = 0
+                    ' This reads numbers.txt in the startup folder, not the picked file. If no
+                    ' copy was made, opening it throws, and the outer Catch shows its message
+                    ' after the table has already been cleared.
+                    Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(newFile_fi1.ToString)
+                        MyReader.SetDelimiters(New String() {","})
+                        MyReader.TrimWhiteSpace = True
+                        Otem = 0
+                        Dim New_FileCurrentLine As String()
+                        Dim Temp As Integer = 0
+                        Dim Temp31 As Integer = 0
+                        Dim Temp2 As Integer = 0
+                        Dim Temp32 As Integer = 0
+                        Dim Temp3 As Integer = 0
+                        Dim Temp33 As Integer = 0
+                        While Not MyReader.EndOfData
+                            Try
+                                New_FileCurrentLine = MyReader.ReadFields()
+                                Temp = New_FileCurrentLine.GetValue(0)
+                                Temp2 = New_FileCurrentLine.GetValue(1)
+                                Temp3 = New_FileCurrentLine.GetValue(2)
+                                Temp31 = New_FileCurrentLine.GetValue(3)
+                                Temp32 = New_FileCurrentLine.GetValue(4)
+                                Temp33 = New_FileCurrentLine.GetValue(5)
+                                _currentRow = _dataTable.NewRow
+                                _currentRow.Item("Sort_Number") = Temp
+                                _currentRow.Item("1st_Number") = Temp2
+                                _currentRow.Item("2nd_Number") = Temp3
+                                _currentRow.Item("3rd_Number") = Temp31
+                                _currentRow.Item("4th_Number") = Temp32
+                                _currentRow.Item("5th_Number") = Temp33
+                                _dataTable.Rows.Add(_currentRow)
+                                Otem += 1
+                            Catch ex As Exception
+                                MessageBox.Show("IN ORDER TO LOAD  THE NUMBERS, A STATISTICALLY RELEVANT SET OF LOGIC IN ORDER COMPUTE THEM." & vbNewLine & "We need to recalculate the relevancy of the numbers that are being played so that we can continue generating winning combinations!", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                            End Try
+                        End While
+                    End Using
+                    _dataTable.AcceptChanges()
+                    Me.DataGridView1.DataSource = _dataTable
+                    With DataGridView1
+                        .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
+                        .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
+                        .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                        .Columns.Item("3rd_Number").DefaultCellStyle.ForeColor = Color.Blue
+                        .Columns.Item("4th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                        .Columns.Item("5th_Number").DefaultCellStyle.ForeColor = Color.Blue
+                        .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
+                        .Columns.Item("Sort_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                        .Columns.Item("1st_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                        .Columns.Item("2nd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                        .Columns.Item("3rd_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                        .Columns.Item("4th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                        .Columns.Item("5th_Number").SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
+                        .Columns.Item("Sort_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                        .Columns.Item("1st_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                        .Columns.Item("2nd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                        .Columns.Item("3rd_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                        .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                        .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
+                    End With
+                    If Otem = 0 Then
+                        Me.Label2.Text = "000"
+                    Else
+                        Label2.Text = Otem.ToString
+                    End If
+                    ' This branch shows today's date rather than the file's write time.
+                    Label14.Text = Date.Today.ToString("dddd, MMMM dd, " & "yyyy")
+                Catch ex As Exception
+                    MessageBox.Show("FAILED TO LOCATE THE NUMBERS OR FIGURE OUT THAT THE 'numbers.txt' file wasn't already in your 'extra software' folder. Well make the user browse to it.", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                End Try
+            Else
+                Exit Sub
+            End If
+        End If
+    End Sub
+
+End Class

@@ -1,0 +1,673 @@
+Imports System.IO
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+#Region "Enable/Disable"
+    ''' <summary>
+    ''' CheckedChanged fires on the button being unchecked as well as on the one being checked. This
+    ''' body does not test Checked, so it runs on both changes; the same holds for every handler in
+    ''' this region.
+    ''' </summary>
+    Private Sub RadioButtonLotto649DAYS_CheckedChanged(sender As Object, e As EventArgs)
+        SectionGroup01.Enabled = False
+        ActionButton07.Enabled = False
+        HighlightLabel01.ForeColor = Color.Black
+        ActionButton10.Enabled = False
+        HighlightLabel02.ForeColor = Color.Black
+        CaptionLabel04.Text = String.Empty
+        ' Opens GetGroupBox3 and its toggle, marks HighlightLabel03 red, and closes
+        ' SectionGroup01. The entry text and options 19 and 20 are cleared so no earlier input
+        ' carries over.
+        GetGroupBox3.Enabled = True
+        ToggleControl01.Enabled = True
+        HighlightLabel03.ForeColor = Color.Red
+        GetRichTextBox2.Text = String.Empty
+        InputText01.Text = String.Empty
+        OptionCheck20.CheckState = CheckState.Unchecked
+        OptionCheck19.CheckState = CheckState.Unchecked
+        ActionButton01.Enabled = True
+        GetRichTextBox2.Enabled = True
+    End Sub
+    ''' <summary>
+    ''' Opens SectionGroup01 and closes GetGroupBox3 with its button and toggle. Labels 03 and 04 go
+    ''' back to black.
+    ''' </summary>
+    Private Sub RadioButtonL649DRAW_CheckedChanged(sender As Object, e As EventArgs)
+        SectionGroup01.Enabled = True
+        GetGroupBox3.Enabled = False
+        ActionButton08.Enabled = False
+        HighlightLabel03.ForeColor = Color.Black
+        ToggleControl01.Enabled = False
+        HighlightLabel04.ForeColor = Color.Black
+    End Sub
+    ''' <summary>
+    ''' Closes SectionGroup02 and opens SectionGroup01 with ActionButton07, marking HighlightLabel01
+    ''' red. Options 19 to 22 and both captions are cleared.
+    ''' </summary>
+    Private Sub RadioButtonL649DMONTH_CheckedChanged(sender As Object, e As EventArgs)
+        SectionGroup02.Enabled = False
+        ToggleControl02.Enabled = False
+        HighlightLabel05.ForeColor = Color.Black
+        ActionButton11.Enabled = False
+        HighlightLabel06.ForeColor = Color.Black
+        CaptionLabel04.Text = String.Empty
+        SectionGroup01.Enabled = True
+        ActionButton07.Enabled = True
+        HighlightLabel01.ForeColor = Color.Red
+        CaptionLabel05.Text = String.Empty
+        OptionCheck22.CheckState = CheckState.Unchecked
+        OptionCheck21.CheckState = CheckState.Unchecked
+        OptionCheck20.CheckState = CheckState.Unchecked
+        OptionCheck19.CheckState = CheckState.Unchecked
+    End Sub
+    ''' <summary>
+    ''' Opens SectionGroup02 and closes SectionGroup01 with both of its buttons.
+    ''' </summary>
+    Private Sub RadioButtonLOTTO649MONTHLY_CheckedChanged(sender As Object, e As EventArgs)
+        SectionGroup02.Enabled = True
+        SectionGroup01.Enabled = False
+        ActionButton07.Enabled = False
+        HighlightLabel01.ForeColor = Color.Black
+        ActionButton10.Enabled = False
+        HighlightLabel02.ForeColor = Color.Black
+    End Sub
+    ''' <summary>
+    ''' Opens SectionGroup03 and closes SectionGroup02 with its toggle and button.
+    ''' </summary>
+    Private Sub RadioButtonL649DDAY_CheckedChanged(sender As Object, e As EventArgs)
+        SectionGroup03.Enabled = True
+        SectionGroup02.Enabled = False
+        ToggleControl02.Enabled = False
+        HighlightLabel05.ForeColor = Color.Black
+        ActionButton11.Enabled = False
+        HighlightLabel06.ForeColor = Color.Black
+    End Sub
+    ''' <summary>
+    ''' Closes GetGroupBox3 and opens GetGroupBox4 with ActionButton06, marking HighlightLabel07
+    ''' red. The entry text is cleared before EnableAllChecks runs.
+    ''' </summary>
+    Private Sub OptionMode6_CheckedChanged(sender As Object, e As EventArgs)
+        GetGroupBox3.Enabled = False
+        ActionButton08.Enabled = False
+        HighlightLabel03.ForeColor = Color.Black
+        ToggleControl01.Enabled = False
+        HighlightLabel04.ForeColor = Color.Black
+        CaptionLabel03.Text = String.Empty
+        GetGroupBox4.Enabled = True
+        ActionButton06.Enabled = True
+        HighlightLabel07.ForeColor = Color.Red
+        GetRichTextBox2.Text = String.Empty
+        InputText01.Text = String.Empty
+        ActionButton02.Enabled = True
+        EnableAllChecks()
+    End Sub
+    Private Sub OptionMode7_CheckedChanged(sender As Object, e As EventArgs)
+        ' The controls are disabled before ConfigureResultsGrid runs, so they stay off even if
+        ' that call fails.
+        ToggleControl03.Enabled = False
+        ActionButton14.Enabled = False
+        ConfigureResultsGrid()
+    End Sub
+    Private Sub OptionMode8_CheckedChanged(sender As Object, e As EventArgs)
+        ' Reverses OptionMode6: GetGroupBox3 opens again and GetGroupBox4 closes with both of its
+        ' buttons.
+        GetGroupBox3.Enabled = True
+        GetGroupBox4.Enabled = False
+        ActionButton06.Enabled = False
+        HighlightLabel07.ForeColor = Color.Black
+        ActionButton13.Enabled = False
+        HighlightLabel08.ForeColor = Color.Black
+        ActionButton01.Enabled = True
+        GetRichTextBox2.Enabled = True
+    End Sub
+    Private Sub OptionMode9_CheckedChanged(sender As Object, e As EventArgs)
+        ' The controls are switched before LoadRecords runs, so they keep their new state even if
+        ' that call fails.
+        SectionGroup03.Enabled = False
+        ActionButton14.Enabled = True
+        ToggleControl04.Enabled = True
+        ToggleControl05.Enabled = True
+        ToggleControl03.Enabled = False
+        LoadRecords()
+    End Sub
+#End Region
+
+    ''' <summary>
+    ''' Gives fourteen tables the same six columns, in the same order and with the same names.
+    ''' Changing one table's columns makes it differ from the rest. The columns are added to
+    ''' existing tables, so a second call adds a name that is already present.
+    ''' </summary>
+    Private Sub SetDataTable()
+        Try
+            ' A DataColumn with no DataType holds strings, so every column here, "No" and
+            ' "Timestamp" included, stores text. Sorting is textual, so "10" comes before "9".
+            _table01Column1 = New DataColumn()
+            _table01Column1.ColumnName = "No"
+            _table01.Columns.Add(_table01Column1)
+            _table01Column2 = New DataColumn()
+            _table01Column2.ColumnName = "Ticket No."
+            _table01.Columns.Add(_table01Column2)
+            _table01Column3 = New DataColumn()
+            _table01Column3.ColumnName = "Name"
+            _table01.Columns.Add(_table01Column3)
+            _table01Column4 = New DataColumn()
+            _table01Column4.ColumnName = "Phone"
+            _table01.Columns.Add(_table01Column4)
+            _table01Column5 = New DataColumn()
+            ' Column names with a slash, dot or space must be wrapped in square brackets in
+            ' Select, RowFilter or Expression strings, e.g. "[Pay1/tix] = '5'" or "[Ticket No.] =
+            ' '12'".
+            _table01Column5.ColumnName = "Pay1/tix"
+            _table01.Columns.Add(_table01Column5)
+            _table01Column6 = New DataColumn()
+            _table01Column6.ColumnName = "Timestamp"
+            _table01.Columns.Add(_table01Column6)
+
+            _table02Column1 = New DataColumn()
+            _table02Column1.ColumnName = "No"
+            SourceTable.Columns.Add(_table02Column1)
+            _table02Column2 = New DataColumn()
+            _table02Column2.ColumnName = "Ticket No."
+            SourceTable.Columns.Add(_table02Column2)
+            _table02Column3 = New DataColumn()
+            _table02Column3.ColumnName = "Name"
+            SourceTable.Columns.Add(_table02Column3)
+            _table02Column4 = New DataColumn()
+            _table02Column4.ColumnName = "Phone"
+            SourceTable.Columns.Add(_table02Column4)
+            _table02Column5 = New DataColumn()
+            _table02Column5.ColumnName = "Pay1/tix"
+            SourceTable.Columns.Add(_table02Column5)
+            _table02Column6 = New DataColumn()
+            _table02Column6.ColumnName = "Timestamp"
+            SourceTable.Columns.Add(_table02Column6)
+
+            _table03Column1 = New DataColumn()
+            _table03Column1.ColumnName = "No"
+            ResultTable.Columns.Add(_table03Column1)
+            _table03Column2 = New DataColumn()
+            _table03Column2.ColumnName = "Ticket No."
+            ResultTable.Columns.Add(_table03Column2)
+            _table03Column3 = New DataColumn()
+            _table03Column3.ColumnName = "Name"
+            ResultTable.Columns.Add(_table03Column3)
+            _table03Column4 = New DataColumn()
+            _table03Column4.ColumnName = "Phone"
+            ResultTable.Columns.Add(_table03Column4)
+            _table03Column5 = New DataColumn()
+            _table03Column5.ColumnName = "Pay1/tix"
+            ResultTable.Columns.Add(_table03Column5)
+            _table03Column6 = New DataColumn()
+            _table03Column6.ColumnName = "Timestamp"
+            ResultTable.Columns.Add(_table03Column6)
+
+            _table04Column1 = New DataColumn()
+            _table04Column1.ColumnName = "No"
+            HistoryTable.Columns.Add(_table04Column1)
+            _table04Column2 = New DataColumn()
+            _table04Column2.ColumnName = "Ticket No."
+            HistoryTable.Columns.Add(_table04Column2)
+            _table04Column3 = New DataColumn()
+            _table04Column3.ColumnName = "Name"
+            HistoryTable.Columns.Add(_table04Column3)
+            _table04Column4 = New DataColumn()
+            _table04Column4.ColumnName = "Phone"
+            HistoryTable.Columns.Add(_table04Column4)
+            _table04Column5 = New DataColumn()
+            _table04Column5.ColumnName = "Pay1/tix"
+            HistoryTable.Columns.Add(_table04Column5)
+            _table04Column6 = New DataColumn()
+            _table04Column6.ColumnName = "Timestamp"
+            HistoryTable.Columns.Add(_table04Column6)
+
+            _table05Column1 = New DataColumn()
+            _table05Column1.ColumnName = "No"
+            FilteredTable.Columns.Add(_table05Column1)
+            _table05Column2 = New DataColumn()
+            _table05Column2.ColumnName = "Ticket No."
+            FilteredTable.Columns.Add(_table05Column2)
+            _table05Column3 = New DataColumn()
+            _table05Column3.ColumnName = "Name"
+            FilteredTable.Columns.Add(_table05Column3)
+            _table05Column4 = New DataColumn()
+            _table05Column4.ColumnName = "Phone"
+            FilteredTable.Columns.Add(_table05Column4)
+            _table05Column5 = New DataColumn()
+            _table05Column5.ColumnName = "Pay1/tix"
+            FilteredTable.Columns.Add(_table05Column5)
+            _table05Column6 = New DataColumn()
+            _table05Column6.ColumnName = "Timestamp"
+            FilteredTable.Columns.Add(_table05Column6)
+
+            _table06Column1 = New DataColumn()
+            _table06Column1.ColumnName = "No"
+            SecondFilteredTable.Columns.Add(_table06Column1)
+            _table06Column2 = New DataColumn()
+            _table06Column2.ColumnName = "Ticket No."
+            SecondFilteredTable.Columns.Add(_table06Column2)
+            _table06Column3 = New DataColumn()
+            _table06Column3.ColumnName = "Name"
+            SecondFilteredTable.Columns.Add(_table06Column3)
+            _table06Column4 = New DataColumn()
+            _table06Column4.ColumnName = "Phone"
+            SecondFilteredTable.Columns.Add(_table06Column4)
+            _table06Column5 = New DataColumn()
+            _table06Column5.ColumnName = "Pay1/tix"
+            SecondFilteredTable.Columns.Add(_table06Column5)
+            _table06Column6 = New DataColumn()
+            _table06Column6.ColumnName = "Timestamp"
+            SecondFilteredTable.Columns.Add(_table06Column6)
+
+            _table07Column1 = New DataColumn()
+            _table07Column1.ColumnName = "No"
+            _checkedTable.Columns.Add(_table07Column1)
+            _table07Column2 = New DataColumn()
+            _table07Column2.ColumnName = "Ticket No."
+            _checkedTable.Columns.Add(_table07Column2)
+            _table07Column3 = New DataColumn()
+            _table07Column3.ColumnName = "Name"
+            _checkedTable.Columns.Add(_table07Column3)
+            _table07Column4 = New DataColumn()
+            _table07Column4.ColumnName = "Phone"
+            _checkedTable.Columns.Add(_table07Column4)
+            _table07Column5 = New DataColumn()
+            _table07Column5.ColumnName = "Pay1/tix"
+            _checkedTable.Columns.Add(_table07Column5)
+            _table07Column6 = New DataColumn()
+            _table07Column6.ColumnName = "Timestamp"
+            _checkedTable.Columns.Add(_table07Column6)
+
+            _table08Column1 = New DataColumn()
+            _table08Column1.ColumnName = "No"
+            _otherCheckedTable.Columns.Add(_table08Column1)
+            _table08Column2 = New DataColumn()
+            _table08Column2.ColumnName = "Ticket No."
+            _otherCheckedTable.Columns.Add(_table08Column2)
+            _table08Column3 = New DataColumn()
+            _table08Column3.ColumnName = "Name"
+            _otherCheckedTable.Columns.Add(_table08Column3)
+            _table08Column4 = New DataColumn()
+            _table08Column4.ColumnName = "Phone"
+            _otherCheckedTable.Columns.Add(_table08Column4)
+            _table08Column5 = New DataColumn()
+            _table08Column5.ColumnName = "Pay1/tix"
+            _otherCheckedTable.Columns.Add(_table08Column5)
+            _table08Column6 = New DataColumn()
+            _table08Column6.ColumnName = "Timestamp"
+            _otherCheckedTable.Columns.Add(_table08Column6)
+
+            _table09Column1 = New DataColumn()
+            _table09Column1.ColumnName = "No"
+            _matchTable.Columns.Add(_table09Column1)
+            _table09Column2 = New DataColumn()
+            _table09Column2.ColumnName = "Ticket No."
+            _matchTable.Columns.Add(_table09Column2)
+            _table09Column3 = New DataColumn()
+            _table09Column3.ColumnName = "Name"
+            _matchTable.Columns.Add(_table09Column3)
+            _table09Column4 = New DataColumn()
+            _table09Column4.ColumnName = "Phone"
+            _matchTable.Columns.Add(_table09Column4)
+            _table09Column5 = New DataColumn()
+            _table09Column5.ColumnName = "Pay1/tix"
+            _matchTable.Columns.Add(_table09Column5)
+            _table09Column6 = New DataColumn()
+            _table09Column6.ColumnName = "Timestamp"
+            _matchTable.Columns.Add(_table09Column6)
+
+            _table10Column1 = New DataColumn()
+            _table10Column1.ColumnName = "No"
+            _table10.Columns.Add(_table10Column1)
+            _table10Column2 = New DataColumn()
+            _table10Column2.ColumnName = "Ticket No."
+            _table10.Columns.Add(_table10Column2)
+            _table10Column3 = New DataColumn()
+            _table10Column3.ColumnName = "Name"
+            _table10.Columns.Add(_table10Column3)
+            _table10Column4 = New DataColumn()
+            _table10Column4.ColumnName = "Phone"
+            _table10.Columns.Add(_table10Column4)
+            _table10Column5 = New DataColumn()
+            _table10Column5.ColumnName = "Pay1/tix"
+            _table10.Columns.Add(_table10Column5)
+            _table10Column6 = New DataColumn()
+            _table10Column6.ColumnName = "Timestamp"
+            _table10.Columns.Add(_table10Column6)
+
+            _table11Column1 = New DataColumn()
+            _table11Column1.ColumnName = "No"
+            _table11.Columns.Add(_table11Column1)
+            _table11Column2 = New DataColumn()
+            _table11Column2.ColumnName = "Ticket No."
+            _table11.Columns.Add(_table11Column2)
+            _table11Column3 = New DataColumn()
+            _table11Column3.ColumnName = "Name"
+            _table11.Columns.Add(_table11Column3)
+            _table11Column4 = New DataColumn()
+            _table11Column4.ColumnName = "Phone"
+            _table11.Columns.Add(_table11Column4)
+            _table11Column5 = New DataColumn()
+            _table11Column5.ColumnName = "Pay1/tix"
+            _table11.Columns.Add(_table11Column5)
+            _table11Column6 = New DataColumn()
+            _table11Column6.ColumnName = "Timestamp"
+            _table11.Columns.Add(_table11Column6)
+
+            _table12Column1 = New DataColumn()
+            _table12Column1.ColumnName = "No"
+            _dataTable.Columns.Add(_table12Column1)
+            _table12Column2 = New DataColumn()
+            _table12Column2.ColumnName = "Ticket No."
+            _dataTable.Columns.Add(_table12Column2)
+            _table12Column3 = New DataColumn()
+            _table12Column3.ColumnName = "Name"
+            _dataTable.Columns.Add(_table12Column3)
+            _table12Column4 = New DataColumn()
+            _table12Column4.ColumnName = "Phone"
+            _dataTable.Columns.Add(_table12Column4)
+            _table12Column5 = New DataColumn()
+            _table12Column5.ColumnName = "Pay1/tix"
+            _dataTable.Columns.Add(_table12Column5)
+            _table12Column6 = New DataColumn()
+            _table12Column6.ColumnName = "Timestamp"
+            _dataTable.Columns.Add(_table12Column6)
+
+            _table13Column1 = New DataColumn()
+            _table13Column1.ColumnName = "No"
+            _table13.Columns.Add(_table13Column1)
+            _table13Column2 = New DataColumn()
+            _table13Column2.ColumnName = "Ticket No."
+            _table13.Columns.Add(_table13Column2)
+            _table13Column3 = New DataColumn()
+            _table13Column3.ColumnName = "Name"
+            _table13.Columns.Add(_table13Column3)
+            _table13Column4 = New DataColumn()
+            _table13Column4.ColumnName = "Phone"
+            _table13.Columns.Add(_table13Column4)
+            _table13Column5 = New DataColumn()
+            _table13Column5.ColumnName = "Pay1/tix"
+            _table13.Columns.Add(_table13Column5)
+            _table13Column6 = New DataColumn()
+            _table13Column6.ColumnName = "Timestamp"
+            _table13.Columns.Add(_table13Column6)
+
+            _table14Column1 = New DataColumn()
+            _table14Column1.ColumnName = "No"
+            _dataTable2.Columns.Add(_table14Column1)
+            _table14Column2 = New DataColumn()
+            _table14Column2.ColumnName = "Ticket No."
+            _dataTable2.Columns.Add(_table14Column2)
+            _table14Column3 = New DataColumn()
+            _table14Column3.ColumnName = "Name"
+            _dataTable2.Columns.Add(_table14Column3)
+            _table14Column4 = New DataColumn()
+            _table14Column4.ColumnName = "Phone"
+            _dataTable2.Columns.Add(_table14Column4)
+            _table14Column5 = New DataColumn()
+            _table14Column5.ColumnName = "Pay1/tix"
+            _dataTable2.Columns.Add(_table14Column5)
+            _table14Column6 = New DataColumn()
+            _table14Column6.ColumnName = "Timestamp"
+            _dataTable2.Columns.Add(_table14Column6)
+        Catch ex As Exception
+            ' Any failure shows this single message, including a duplicate column name from a
+            ' repeated call. Tables filled before the failure keep their columns and later ones
+            ' stay short.
+            MessageBox.Show("Oops, something went horribly wrong while setting the datatable in memory for processing information!", Me.Text + " ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End Try
+    End Sub
+    Private Sub CopyGridToClipboard()
+        ' Zero selected cells means there is nothing to copy and is reported as an error. A
+        ' positive count also guarantees that row 0 exists.
+        If ResultGrid.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+            Try
+                ' Row 0 is added to the current selection before copying, so the first row is
+                ' always part of what is pasted, whatever else was selected.
+                ResultGrid.Rows(0).Selected = True
+                ' SetDataObject is called without the copy flag, so the copied cells stay on the
+                ' clipboard only while this program runs. An ExternalException, raised when the
+                ' clipboard cannot be set, is caught below. Any other exception leaves this
+                ' method.
+                Clipboard.SetDataObject(ResultGrid.GetClipboardContent)
+                MessageBox.Show("Successfully copied to clipboard!", Me.Text + " INFORMATION", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Catch er As System.Runtime.InteropServices.ExternalException
+                MessageBox.Show("Cannot copy information to clipboard, size too big!", Me.Text + " INFORMATION", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End Try
+        Else
+            MessageBox.Show("No DataGrid rows selected to copy to Clipboard!", Me.Text + " INFORMATION", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        End If
+    End Sub
+#Region "Selection/Clipboard Copy"
+    Private Sub SelectAllToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ResultGrid.SelectAll()
+    End Sub
+    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+        ' The copy mode must be set before GetClipboardContent runs, because that call reads it.
+        ' Header names are left out, so only cell values are pasted.
+        ResultGrid.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
+        CopyGridToClipboard()
+    End Sub
+#End Region
+
+    Private Sub ResetToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TabControl1.SelectedTab = LOTTO649TAB
+        ' Setting CheckState raises the box's change events whenever its state actually changes.
+        ' Any handlers for these boxes run here, before the tables below are cleared.
+        GetCheckBox19.CheckState = CheckState.Unchecked
+        GetCheckBox18.CheckState = CheckState.Unchecked
+        GetCheckBox17.CheckState = CheckState.Unchecked
+        GetCheckBox16.CheckState = CheckState.Unchecked
+        GetCheckBox15.CheckState = CheckState.Unchecked
+        GetCheckBox14.CheckState = CheckState.Unchecked
+        GetCheckBox13.CheckState = CheckState.Unchecked
+        GetCheckBox12.CheckState = CheckState.Unchecked
+        GetCheckBox11.CheckState = CheckState.Unchecked
+        GetCheckBox10.CheckState = CheckState.Unchecked
+        GetCheckBox9.CheckState = CheckState.Unchecked
+        GetCheckBox8.CheckState = CheckState.Unchecked
+        GetCheckBox7.CheckState = CheckState.Unchecked
+        GetCheckBox6.CheckState = CheckState.Unchecked
+        GetCheckBox5.CheckState = CheckState.Unchecked
+        GetCheckBox4.CheckState = CheckState.Unchecked
+        GetCheckBox3.CheckState = CheckState.Unchecked
+        GetCheckBox2.CheckState = CheckState.Unchecked
+        GetCheckBox1.CheckState = CheckState.Unchecked
+        GetCheckBox29.CheckState = CheckState.Unchecked
+        GetCheckBox28.CheckState = CheckState.Unchecked
+        GetCheckBox27.CheckState = CheckState.Unchecked
+        GetCheckBox26.CheckState = CheckState.Unchecked
+        GetCheckBox25.CheckState = CheckState.Unchecked
+        GetCheckBox24.CheckState = CheckState.Unchecked
+        GetCheckBox23.CheckState = CheckState.Unchecked
+        GetCheckBox22.CheckState = CheckState.Unchecked
+        GetCheckBox21.CheckState = CheckState.Unchecked
+        GetCheckBox20.CheckState = CheckState.Unchecked
+        OptionCheck11.CheckState = CheckState.Unchecked
+        OptionCheck09.CheckState = CheckState.Unchecked
+        OptionCheck07.CheckState = CheckState.Unchecked
+        OptionCheck05.CheckState = CheckState.Unchecked
+        OptionCheck03.CheckState = CheckState.Unchecked
+        GetCheckBox39.CheckState = CheckState.Unchecked
+        GetCheckBox37.CheckState = CheckState.Unchecked
+        GetCheckBox35.CheckState = CheckState.Unchecked
+        GetCheckBox33.CheckState = CheckState.Unchecked
+        GetCheckBox31.CheckState = CheckState.Unchecked
+        OptionCheck10.CheckState = CheckState.Unchecked
+        OptionCheck08.CheckState = CheckState.Unchecked
+        OptionCheck06.CheckState = CheckState.Unchecked
+        OptionCheck04.CheckState = CheckState.Unchecked
+        OptionCheck02.CheckState = CheckState.Unchecked
+        GetCheckBox38.CheckState = CheckState.Unchecked
+        GetCheckBox36.CheckState = CheckState.Unchecked
+        GetCheckBox34.CheckState = CheckState.Unchecked
+        GetCheckBox32.CheckState = CheckState.Unchecked
+        GetCheckBox30.CheckState = CheckState.Unchecked
+        OptionCheck15.CheckState = CheckState.Unchecked
+        OptionCheck17.CheckState = CheckState.Unchecked
+        OptionCheck18.CheckState = CheckState.Unchecked
+        OptionCheck16.CheckState = CheckState.Unchecked
+        OptionCheck14.CheckState = CheckState.Unchecked
+        OptionCheck13.CheckState = CheckState.Unchecked
+        OptionCheck12.CheckState = CheckState.Unchecked
+        OptionCheck20.CheckState = CheckState.Unchecked
+        OptionCheck19.CheckState = CheckState.Unchecked
+        OptionCheck22.CheckState = CheckState.Unchecked
+        OptionCheck21.CheckState = CheckState.Unchecked
+        OptionCheck23.CheckState = CheckState.Unchecked
+        OptionCheck24.CheckState = CheckState.Unchecked
+        GetRichTextBox1.Clear()
+        GetRichTextBox2.Clear()
+        ' DataTable.Clear removes rows but keeps columns, so SetDataTable is not run again after a
+        ' reset. Only these ten tables are emptied; _table01, _dataTable, _table13 and _dataTable2
+        ' keep their rows.
+        SourceTable.Clear()
+        ResultTable.Clear()
+        HistoryTable.Clear()
+        FilteredTable.Clear()
+        SecondFilteredTable.Clear()
+        _checkedTable.Clear()
+        _otherCheckedTable.Clear()
+        _matchTable.Clear()
+        _table10.Clear()
+        _table11.Clear()
+        ' The grid is unbound after the tables are emptied, so it shows no rows until something
+        ' binds it again.
+        ResultGrid.DataSource = Nothing
+        ' After a reset only GetGroupBox1 is usable. Every later group, button and toggle is
+        ' disabled, so entry has to start again from the first group.
+        GetGroupBox1.Enabled = True
+        GetGroupBox2.Enabled = False
+        GetGroupBox3.Enabled = False
+        GetGroupBox4.Enabled = False
+        SectionGroup01.Enabled = False
+        SectionGroup02.Enabled = False
+        SectionGroup03.Enabled = False
+        ActionButton03.Enabled = False
+        ActionButton04.Enabled = False
+        ActionButton05.Enabled = False
+        ActionButton06.Enabled = False
+        ActionButton07.Enabled = False
+        ActionButton08.Enabled = False
+        ToggleControl02.Enabled = False
+        ActionButton10.Enabled = False
+        ActionButton11.Enabled = False
+        ToggleControl01.Enabled = False
+        ActionButton13.Enabled = False
+        ToggleControl03.Enabled = False
+        ActionButton14.Enabled = False
+        InputText01.Text = String.Empty
+        GetLabel3.Text = String.Empty
+        CaptionLabel03.Text = String.Empty
+        CaptionLabel04.Text = String.Empty
+        CaptionLabel05.Text = String.Empty
+        CaptionLabel06.Text = String.Empty
+        GetLabel1.Text = String.Empty
+        ' Black marks a step as inactive; the handlers above turn a label red to mark the step now
+        ' open.
+        HighlightLabel09.ForeColor = Color.Black
+        HighlightLabel10.ForeColor = Color.Black
+        HighlightLabel11.ForeColor = Color.Black
+        HighlightLabel07.ForeColor = Color.Black
+        HighlightLabel08.ForeColor = Color.Black
+        HighlightLabel03.ForeColor = Color.Black
+        HighlightLabel04.ForeColor = Color.Black
+        HighlightLabel01.ForeColor = Color.Black
+        HighlightLabel02.ForeColor = Color.Black
+        HighlightLabel05.ForeColor = Color.Black
+        HighlightLabel06.ForeColor = Color.Black
+        HighlightLabel12.ForeColor = Color.Black
+        ToggleControl04.Enabled = False
+        ToggleControl05.Enabled = False
+    End Sub
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' The help file path is built from the start folder, so the file must sit beside the
+        ' executable.
+        Help.ShowHelp(Me, Application.StartupPath + "\Six49ScanToolHelpFileV2.chm")
+    End Sub
+    Private Sub MainStatisticsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' Show is modeless, so this window stays open beside the main form. The Keno and
+        ' exchange-rate windows use ShowDialog and block this form until they close.
+        My.Forms.frmStatistics.Show()
+    End Sub
+    Private Sub KenoWinningNumbersStatisticsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        My.Forms.frmKNWINNER.ShowDialog()
+    End Sub
+    Private Sub WhatsNewToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' The file is looked up in the program's start folder and its full text is shown in one
+        ' message box, with no length limit.
+        Dim DirInfo As New FileInfo(Application.StartupPath + "\changes.txt")
+        Dim contents As String
+        If Not DirInfo.Exists = True Then
+            MessageBox.Show("Sorry, no changes currently available!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Else
+            If DirInfo.Exists = True Then
+                ' FileInfo.ToString returns the path given to the constructor. The read has no
+                ' Try, so an I/O error here leaves the handler.
+                contents = File.ReadAllText(DirInfo.ToString)
+                MessageBox.Show("Information on previous updates: " + vbNewLine + contents, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+        End If
+    End Sub
+    Private Sub LicenceToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        MessageBox.Show("Contact Alex Sample    " + vbNewLine + " for your Licence!", Me.Text + " ABOUT", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+    Private Sub ExchangeRateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        My.Forms.frmExchangeRates.ShowDialog()
+    End Sub
+    Private Sub ExitToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+        Me.Close()
+    End Sub
+    Private Sub LoadPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        ' Loading a preset replaces the box's whole text; nothing typed there before is kept.
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175621251)
+    End Sub
+    ''' <summary>
+    ''' Every Clear Preset item empties the same box, whichever preset was loaded into it.
+    ''' </summary>
+    Private Sub ClearPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630248)
+    End Sub
+    Private Sub ClearPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630609)
+    End Sub
+    Private Sub ClearPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175631194)
+    End Sub
+    Private Sub ClearPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630981)
+    End Sub
+    Private Sub ClearPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630981)
+    End Sub
+    Private Sub ClearPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630981)
+    End Sub
+    Private Sub ClearPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+    Private Sub LoadPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175631604)
+    End Sub
+    Private Sub ClearPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        TextBoxLOTTO649RAW.Clear()
+    End Sub
+
+End Class
