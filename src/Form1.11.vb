@@ -424,7 +424,7 @@ Partial Public Class Form1
         Dim Chart_Series_ As DataVisualization.Charting.Series
 
         'Setup the Chart Area
-        Chart_Area_ = chrt_WheelingInstructions.ChartAreas(0)
+        Chart_Area_ = Chart1.ChartAreas(0)
         With Chart_Area_
             .AxisX.Minimum = 0
             ' X runs from 0 to 26 in steps of 1 on both charts.
@@ -438,7 +438,7 @@ Partial Public Class Form1
             .AxisY.Title = "Average"
         End With
         Chart_Area_ = Nothing
-        Chart_Area_ = ChartColor_Shingles.ChartAreas(0)
+        Chart_Area_ = Chart2.ChartAreas(0)
         With Chart_Area_
             .AxisX.Minimum = 0
             .AxisX.Maximum = 26
@@ -453,7 +453,7 @@ Partial Public Class Form1
         Chart_Area_ = Nothing
 
         'Setup The Series
-        Chart_Series_ = chrt_WheelingInstructions.Series(0)
+        Chart_Series_ = Chart1.Series(0)
         With Chart_Series_
             .Name = "Average"
             ' Binds through DefaultView, with X from the Numbers column and Y from the Percentage
@@ -463,7 +463,7 @@ Partial Public Class Form1
             .BorderWidth = 2
         End With
         Chart_Series_ = Nothing
-        Chart_Series_ = chrt_WheelingInstructions.Series(1)
+        Chart_Series_ = Chart1.Series(1)
         With Chart_Series_
             .Name = "Percentage"
             ' Column series of the first chart, bound to the table holding numbers 1 to 25.
@@ -472,7 +472,7 @@ Partial Public Class Form1
             .BorderWidth = 2
         End With
         Chart_Series_ = Nothing
-        Chart_Series_ = ChartColor_Shingles.Series(0)
+        Chart_Series_ = Chart2.Series(0)
         With Chart_Series_
             .Name = "Average"
             .Points.DataBind(_secondLineTable.DefaultView, "Numbers", "Percentage", Nothing)
@@ -480,7 +480,7 @@ Partial Public Class Form1
             .BorderWidth = 2
         End With
         Chart_Series_ = Nothing
-        Chart_Series_ = ChartColor_Shingles.Series(1)
+        Chart_Series_ = Chart2.Series(1)
         With Chart_Series_
             .Name = "Percentage"
             ' Column series of the second chart, bound to the table holding numbers 26 to 49.
@@ -495,7 +495,7 @@ Partial Public Class Form1
     ''' Event handler with no Handles clause, so it only runs if it is attached elsewhere.
     ''' </summary>
     Private Sub SelectMainTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        tbFormMain.SelectedTab = tpageWheeling
+        MainTabControl.SelectedTab = TabPage3
     End Sub
 
 End Class

@@ -35,7 +35,7 @@ Partial Public Class Form1
                     Dim Temp33 As Integer = 0
                     While Not MyReader.EndOfData
                         ' The count goes up before the Try, so lines rejected by the Catch are
-                        ' still counted. Label2 shows lines read, not rows loaded.
+                        ' still counted. PageLabel15 shows lines read, not rows loaded.
                         Otem += 1
                         'Added in order to avoid 'duplicating' numbers
                         Try
@@ -73,8 +73,8 @@ Partial Public Class Form1
                 _dataTable.AcceptChanges()
                 ' The styling must follow the DataSource assignment, since the named columns are
                 ' looked up in the grid and come from the bound table.
-                Me.DataGridView1.DataSource = _dataTable
-                With DataGridView1
+                Me.DataGridView3.DataSource = _dataTable
+                With DataGridView3
                     .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                     .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
                     .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -101,24 +101,24 @@ Partial Public Class Form1
                 End With
                 ' Zero is shown as "000" rather than "0".
                 If Otem = 0 Then
-                    Label2.Text = "000"
+                    PageLabel15.Text = "000"
                 Else
-                    Label2.Text = Otem.ToString
+                    PageLabel15.Text = Otem.ToString
                 End If
                 ' The format gives the weekday name, the month name, a two-digit day and a
                 ' four-digit year, using the current culture's names.
-                Label14.Text = fCSV_fi.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
+                PageLabel16.Text = fCSV_fi.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
             End If
         End If 'GOES WITH THE IF STATEMENT FOR LIMITING THE NUMBERS LOADED
     End Sub
     ''' <summary>
     ''' This adds a zero-filled row at the top of the grid for new entry. If the table is empty and
-    ''' numbers.txt exists, the file is loaded first. Label2 and Label14 are not updated here.
+    ''' numbers.txt exists, the file is loaded first. PageLabel15 and PageLabel16 are not updated here.
     ''' </summary>
     Private Sub RefreshData(ByVal e As Object, ByVal [as] As System.EventArgs)
         Dim fCSV_fi As New FileInfo(Application.StartupPath & "\numbers.txt")
         ' Every branch below puts a zero-filled row at index 0, so the table always has at least
-        ' one row when DataGridView1.Rows(0) is selected at the end.
+        ' one row when DataGridView3.Rows(0) is selected at the end.
         If _dataTable.Rows.Count < 1 And fCSV_fi.Exists = False Then
             _currentRow = _dataTable.NewRow
             _currentRow.Item("Sort_Number") = 0
@@ -131,8 +131,8 @@ Partial Public Class Form1
             _dataTable.Rows.InsertAt(_currentRow, 0)
             ' Accepting at once makes the blank row count as unchanged, not as a pending insert.
             _dataTable.AcceptChanges()
-            Me.DataGridView1.DataSource = _dataTable
-            With DataGridView1
+            Me.DataGridView3.DataSource = _dataTable
+            With DataGridView3
                 .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                 .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
                 .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -194,8 +194,8 @@ Partial Public Class Form1
             End Using
             'END CODE SECTOR FOR ADDING NUMBERS USING BACKUP AFTER EMPTYING CURRENT ONES
             _dataTable.AcceptChanges()
-            Me.DataGridView1.DataSource = _dataTable
-            With DataGridView1
+            Me.DataGridView3.DataSource = _dataTable
+            With DataGridView3
                 .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                 .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
                 .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -226,7 +226,7 @@ Partial Public Class Form1
             _currentRow.Item("5th_Number") = 0
             _dataTable.Rows.InsertAt(_currentRow, 0)
             _dataTable.AcceptChanges()
-            Me.DataGridView1.DataSource = _dataTable
+            Me.DataGridView3.DataSource = _dataTable
         ElseIf _dataTable.Rows.Count > 0 Then
             _currentRow = _dataTable.NewRow
             _currentRow.Item("Sort_Number") = 0
@@ -237,10 +237,10 @@ Partial Public Class Form1
             _currentRow.Item("5th_Number") = 0
             _dataTable.Rows.InsertAt(_currentRow, 0)
             _dataTable.AcceptChanges()
-            Me.DataGridView1.DataSource = _dataTable
+            Me.DataGridView3.DataSource = _dataTable
         End If
         'BEGIN ADDING 'EMPTY SORT NUMBER TO GRID'
-        Me.DataGridView1.Rows(0).Selected = True
+        Me.DataGridView3.Rows(0).Selected = True
         'END ADDING 'EMPTY SORT NUMBER TO GRID'
         MessageBox.Show("The table has been successfully emptied. This will save blank numbers as you saving them using the 'Save Recent Numbers' button has been modified to do just that: being updated with the blank number show so that you can start entering your numbers!", Text & " Has Been Emptied!", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
@@ -310,7 +310,7 @@ Partial Public Class Form1
                             _currentRow.Item("4th_Number") = Temp32
                             _currentRow.Item("5th_Number") = Temp33
                             _dataTable.Rows.Add(_currentRow)
-                            ' Here the count goes up only after the row is added, so Label2 shows
+                            ' Here the count goes up only after the row is added, so PageLabel15 shows
                             ' rows actually loaded.
                             Otem += 1
                         Catch ex As Exception
@@ -319,8 +319,8 @@ Partial Public Class Form1
                     End While
                 End Using
                 _dataTable.AcceptChanges()
-                Me.DataGridView1.DataSource = _dataTable
-                With DataGridView1
+                Me.DataGridView3.DataSource = _dataTable
+                With DataGridView3
                     .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                     .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
                     .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -342,12 +342,12 @@ Partial Public Class Form1
                     .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                 End With
                 If Otem = 0 Then
-                    Me.Label2.Text = "000"
+                    Me.PageLabel15.Text = "000"
                 Else
-                    Label2.Text = Otem.ToString
+                    PageLabel15.Text = Otem.ToString
                 End If
                 ' The label shows the write date of numbers.txt, with the time of day dropped.
-                Label14.Text = newFile_fi1.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
+                PageLabel16.Text = newFile_fi1.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
             Else
                 Exit Sub
             End If
@@ -408,8 +408,8 @@ Partial Public Class Form1
                         End While
                     End Using
                     _dataTable.AcceptChanges()
-                    Me.DataGridView1.DataSource = _dataTable
-                    With DataGridView1
+                    Me.DataGridView3.DataSource = _dataTable
+                    With DataGridView3
                         .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                         .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
                         .Columns.Item("2nd_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -431,12 +431,12 @@ Partial Public Class Form1
                         .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                     End With
                     If Otem = 0 Then
-                        Me.Label2.Text = "000"
+                        Me.PageLabel15.Text = "000"
                     Else
-                        Label2.Text = Otem.ToString
+                        PageLabel15.Text = Otem.ToString
                     End If
                     ' This branch shows today's date rather than the file's write time.
-                    Label14.Text = Date.Today.ToString("dddd, MMMM dd, " & "yyyy")
+                    PageLabel16.Text = Date.Today.ToString("dddd, MMMM dd, " & "yyyy")
                 Catch ex As Exception
                     MessageBox.Show("FAILED TO LOCATE THE NUMBERS OR FIGURE OUT THAT THE 'numbers.txt' file wasn't already in your 'extra software' folder. Well make the user browse to it.", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End Try

@@ -19,11 +19,11 @@ Partial Public Class Form1
 #Region "Import"
 
     ''' <summary>
-    ''' Writes DataGridView1 to frequency.txt, copies it to myTEMPFile.txt and deletes
+    ''' Writes DataGridView3 to frequency.txt, copies it to myTEMPFile.txt and deletes
     ''' frequency.txt, so only the copy remains. An empty grid returns with no message.
     ''' </summary>
     Private Sub ExportGridToFileAndCopy(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        If DataGridView1.Rows.Count < 1 Then
+        If DataGridView3.Rows.Count < 1 Then
             Exit Sub
         End If
         Dim TC, TR As Integer
@@ -34,10 +34,10 @@ Partial Public Class Form1
         Try
             ' False means any existing frequency.txt is overwritten rather than appended to.
             Dim oline As New StreamWriter(Application.StartupPath & "\frequency.txt", False)
-            For TR = 0 To DataGridView1.Rows.Count - 1
-                For TC = 0 To DataGridView1.Columns.Count - 1
-                    If Not TypeOf (DataGridView1.CurrentRow.Cells(TC).Value) Is DBNull Then
-                        sa = DataGridView1.Item(TC, TR).Value
+            For TR = 0 To DataGridView3.Rows.Count - 1
+                For TC = 0 To DataGridView3.Columns.Count - 1
+                    If Not TypeOf (DataGridView3.CurrentRow.Cells(TC).Value) Is DBNull Then
+                        sa = DataGridView3.Item(TC, TR).Value
                     Else
                         ' A DBNull cell is written as an empty field, which keeps the comma count
                         ' the same on every line.
@@ -45,7 +45,7 @@ Partial Public Class Form1
                     End If
                     ' The last column gets no trailing comma. Example: cells 5, 12 and 33 give the
                     ' line "5,12,33".
-                    If TC = DataGridView1.Columns.Count - 1 Then
+                    If TC = DataGridView3.Columns.Count - 1 Then
                         by = by & sa
                     Else
                         by = by & sa & ","
@@ -58,7 +58,7 @@ Partial Public Class Form1
             MessageBox.Show(StringResolver.Lookup(-1175626463), Me.Text & " - " & "Export DataGridView", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Dim RowDesign As Color = Color.Blue
-            With DataGridView1
+            With DataGridView3
                 .Columns("Num1").DefaultCellStyle.ForeColor = RowDesign
                 .Columns("Num2").DefaultCellStyle.ForeColor = RowDesign
                 .Columns("Num3").DefaultCellStyle.ForeColor = RowDesign
@@ -83,12 +83,12 @@ Partial Public Class Form1
             End With
             ' Rows.Count is at least 1 here because of the check at the top, so the "0" branch is
             ' not reached after that check.
-            If DataGridView1.Rows.Count = 0 Then
-                Label250.Text = "0"
+            If DataGridView3.Rows.Count = 0 Then
+                PageLabel15.Text = "0"
             Else
-                Label250.Text = DataGridView1.Rows.Count.ToString
+                PageLabel15.Text = DataGridView3.Rows.Count.ToString
             End If
-            Label252.Text = DateTime.Now.ToString("dd MMMM yyyy")
+            PageLabel16.Text = DateTime.Now.ToString("dd MMMM yyyy")
         Catch ex As Exception
             MessageBox.Show("Unable to create the file. Check that the file that you are trying to create is not open!", Me.Text & " - " & "Export DataGridView", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
@@ -109,7 +109,7 @@ Partial Public Class Form1
     ''' example, row index 0 shows "#1".
     ''' </summary>
     Private Sub FormatFirstGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
-        DataGridView1.Rows(as1.RowIndex).HeaderCell.Value = "#" & (as1.RowIndex + 1).ToString
+        DataGridView3.Rows(as1.RowIndex).HeaderCell.Value = "#" & (as1.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>
@@ -214,7 +214,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub ShowSelectedTab(ByVal e As System.Object, ByVal as1 As System.EventArgs)
-        TabControl1.SelectedTab = TabPage7
+        MainTabControl.SelectedTab = TabPage5
     End Sub
 
     Private Sub LoadDrawsFromCsv(ByVal sender As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
@@ -236,7 +236,7 @@ Partial Public Class Form1
                 If fi.Exists Then
                     ' Shows the date the chosen file was last written, not the date it was
                     ' imported.
-                    DrawFileDateLabel.Text = fi.LastWriteTime.Date.ToString("dd MMMM yyyy")
+                    InfoLabel1.Text = fi.LastWriteTime.Date.ToString("dd MMMM yyyy")
                     Using OrException As New FileIO.TextFieldParser(fi.ToString)
                         With OrException
                             .SetDelimiters(New [String]() {","})
@@ -275,8 +275,8 @@ Partial Public Class Form1
                     ' Marks every loaded row as unchanged, so the grid starts with no pending
                     ' edits.
                     _dataTable2.AcceptChanges()
-                    Me.DataGridView3.DataSource = _dataTable2
-                    With DataGridView3
+                    Me.DataGridView4.DataSource = _dataTable2
+                    With DataGridView4
                         Dim RowDesign As Color = Color.Blue
                         .Columns("Num1").DefaultCellStyle.ForeColor = RowDesign
                         .Columns("Num2").DefaultCellStyle.ForeColor = RowDesign
@@ -312,7 +312,7 @@ Partial Public Class Form1
     ''' Same numbering as the first grid, but with no "#" prefix.
     ''' </summary>
     Private Sub FormatSecondGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
-        DataGridView3.Rows(as1.RowIndex).HeaderCell.Value = (as1.RowIndex + 1).ToString
+        DataGridView4.Rows(as1.RowIndex).HeaderCell.Value = (as1.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>
@@ -321,37 +321,37 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub CountMatchesAgainstDraws(ByVal e As System.Object, ByVal as1 As System.EventArgs)
         Try
-            If DataGridView3.Rows.Count < 1 Then
+            If DataGridView4.Rows.Count < 1 Then
                 MessageBox.Show("No data to read ", Me.Text & StringResolver.Lookup(-1175628075), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' CDbl throws on empty or non-numeric text. The outer Catch then shows the "Data is
             ' not loaded" message instead of a range message.
-            If CDbl(GetInputBox07.Text) < 1 Or CDbl(GetInputBox07.Text) > 49 Or (CDbl(LastN2.Text) < 1 Or CDbl(LastN2.Text) > 49) Or (CDbl(LastN3.Text) < 1 Or CDbl(LastN3.Text) > 49) Or (CDbl(LastN4.Text) < 1 Or CDbl(LastN4.Text) > 49) Or (CDbl(GetInputBox03.Text) < 1 Or CDbl(GetInputBox03.Text) > 49) Or (CDbl(GetInputBox02.Text) < 1 Or CDbl(GetInputBox02.Text) > 49) Then
+            If CDbl(InputBox07.Text) < 1 Or CDbl(InputBox07.Text) > 49 Or (CDbl(InputBox06.Text) < 1 Or CDbl(InputBox06.Text) > 49) Or (CDbl(InputBox05.Text) < 1 Or CDbl(InputBox05.Text) > 49) Or (CDbl(InputBox04.Text) < 1 Or CDbl(InputBox04.Text) > 49) Or (CDbl(InputBox03.Text) < 1 Or CDbl(InputBox03.Text) > 49) Or (CDbl(InputBox02.Text) < 1 Or CDbl(InputBox02.Text) > 49) Then
                 MessageBox.Show("You did not enter the last drawn numbers" & vbNewLine & "from the 2nd to 7th position", Me.Text & " - TOP", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
             ' The bonus box accepts 0, unlike the six picks, so 0 can stand for no bonus number.
-            If CDbl(GetInputBox01.Text) < 0 Or CDbl(GetInputBox01.Text) > 49 Then
+            If CDbl(InputBox01.Text) < 0 Or CDbl(InputBox01.Text) > 49 Then
                 MessageBox.Show("You did not enter a number in the Ammitted Box", Me.Text & " - TOP", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
-            If GetInputBox01.Text = GetInputBox07.Text Or GetInputBox01.Text = LastN2.Text Or GetInputBox01.Text = LastN3.Text Or GetInputBox01.Text = LastN4.Text Or GetInputBox01.Text = GetInputBox03.Text Or GetInputBox01.Text = GetInputBox02.Text Then
+            If InputBox01.Text = InputBox07.Text Or InputBox01.Text = InputBox06.Text Or InputBox01.Text = InputBox05.Text Or InputBox01.Text = InputBox04.Text Or InputBox01.Text = InputBox03.Text Or InputBox01.Text = InputBox02.Text Then
                 If MessageBox.Show("The 'Ammitted' Number have also been entered on one of the" & vbNewLine & "'last drawn numbers' position. Do you wish to proceed?" & vbNewLine & "Click 'Yes' to proceed OR 'No' to check details", Me.Text & StringResolver.Lookup(-1175627806), MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
                     ' Setting the bonus pick to 0 takes it out of the bonus checks as long as no
                     ' loaded draw holds 0. Picks must be 1 to 49, so 0 can never equal a pick.
-                    GetInputBox01.Text = 0
+                    InputBox01.Text = 0
                 End If
             End If
             ' Text is converted to Integer on assignment. This only runs after the range checks
             ' above have accepted every box.
-            _pick1 = GetInputBox07.Text
-            _pick2 = LastN2.Text
-            _pick3 = LastN3.Text
-            _pick4 = LastN4.Text
-            _pick5 = GetInputBox03.Text
-            _pick6 = GetInputBox02.Text
-            _bonusPick = GetInputBox01.Text
+            _pick1 = InputBox07.Text
+            _pick2 = InputBox06.Text
+            _pick3 = InputBox05.Text
+            _pick4 = InputBox04.Text
+            _pick5 = InputBox03.Text
+            _pick6 = InputBox02.Text
+            _bonusPick = InputBox01.Text
 
             ' Reset every run so that pressing the button again does not add to the previous
             ' totals.
@@ -438,15 +438,15 @@ Partial Public Class Form1
                 End If
             End While
             datareaderr.Close()
-            GetInputBox16.Text = _match6Count.ToString
-            GetInputBox15.Text = _match5BonusCount.ToString
-            p4.Text = _match5Count.ToString
-            GetInputBox13.Text = _match4BonusCount.ToString
-            GetInputBox12.Text = _match4Count.ToString
-            GetInputBox11.Text = _match3BonusCount.ToString
-            GetInputBox10.Text = _match3Count.ToString
-            GetInputBox09.Text = _match2BonusCount.ToString
-            GetInputBox08.Text = _match2Count.ToString
+            InputBox16.Text = _match6Count.ToString
+            InputBox15.Text = _match5BonusCount.ToString
+            InputBox14.Text = _match5Count.ToString
+            InputBox13.Text = _match4BonusCount.ToString
+            InputBox12.Text = _match4Count.ToString
+            InputBox11.Text = _match3BonusCount.ToString
+            InputBox10.Text = _match3Count.ToString
+            InputBox09.Text = _match2BonusCount.ToString
+            InputBox08.Text = _match2Count.ToString
         Catch ex As Exception
             MessageBox.Show("Data is not loaded! Load from menu or Click yes 'RePopulate'", Me.Text & " - TOP", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try

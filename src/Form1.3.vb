@@ -71,6 +71,58 @@ Partial Public Class Form1
     ''' ToolStrip rather than added to the form directly.
     ''' </summary>
     Friend WithEvents DropDownButton As ToolStripDropDownButton
+    Friend WithEvents PageLabel01 As Label
+    Friend WithEvents PageLabel02 As Label
+    Friend WithEvents PageLabel03 As Label
+    Friend WithEvents PageLabel04 As Label
+    Friend WithEvents PageLabel05 As Label
+    Friend WithEvents PageLabel06 As Label
+    Friend WithEvents PageLabel07 As Label
+    Friend WithEvents PageLabel08 As Label
+    Friend WithEvents PageLabel09 As Label
+    Friend WithEvents PageLabel10 As Label
+    Friend WithEvents PageLabel11 As Label
+    Friend WithEvents PageLabel12 As Label
+    Friend WithEvents PageLabel13 As Label
+    Friend WithEvents PageLabel14 As Label
+    Friend WithEvents PageLabel15 As Label
+    Friend WithEvents PageLabel16 As Label
+    Friend WithEvents PageLabel17 As Label
+    Friend WithEvents PageLabel18 As Label
+    Friend WithEvents ColumnLabel1 As Label
+    Friend WithEvents ColumnLabel2 As Label
+    Friend WithEvents ColumnLabel3 As Label
+    Friend WithEvents InfoLabel1 As Label
+    Friend WithEvents InfoLabel2 As Label
+    Friend WithEvents InfoLabel3 As Label
+    Friend WithEvents TitleLabel As Label
+    Friend WithEvents PageButton1 As Button
+    Friend WithEvents PageButton2 As Button
+    Friend WithEvents PageButton3 As Button
+    Friend WithEvents PageButton4 As Button
+    Friend WithEvents DataGridView2 As DataGridView
+    Friend WithEvents DataGridView3 As DataGridView
+    Friend WithEvents DataGridView4 As DataGridView
+    Friend WithEvents DropDownButton1 As ToolStripDropDownButton
+    Friend WithEvents DropDownButton2 As ToolStripDropDownButton
+    Friend WithEvents DropDown1Item1 As ToolStripMenuItem
+    Friend WithEvents DropDown1Item2 As ToolStripMenuItem
+    Friend WithEvents DropDown1Item3 As ToolStripMenuItem
+    Friend WithEvents DropDown1Item4 As ToolStripMenuItem
+    Friend WithEvents DropDown1Item5 As ToolStripMenuItem
+    Friend WithEvents DropDown1Item6 As ToolStripMenuItem
+    Friend WithEvents DropDown2Item1 As ToolStripMenuItem
+    Friend WithEvents DropDown2Item2 As ToolStripMenuItem
+    Friend WithEvents DropDown3Item1 As ToolStripMenuItem
+    Friend WithEvents DropDown3Item2 As ToolStripMenuItem
+    Friend WithEvents DropDown3Item3 As ToolStripMenuItem
+    Friend WithEvents DropDown3Item4 As ToolStripMenuItem
+    Friend WithEvents DropDown3Item5 As ToolStripMenuItem
+    Friend WithEvents DropDown3Item6 As ToolStripMenuItem
+    Friend WithEvents Separator1 As ToolStripSeparator
+    Friend WithEvents Separator2 As ToolStripSeparator
+    Friend WithEvents Separator3 As ToolStripSeparator
+    Friend WithEvents MainTabControl As TabControl
 #End Region
 
 End Class

@@ -11,49 +11,49 @@ Partial Public Class Form1
     Private Sub RadioButtonLotto649DAYS_CheckedChanged(sender As Object, e As EventArgs)
         SectionGroup01.Enabled = False
         ActionButton07.Enabled = False
-        HighlightLabel01.ForeColor = Color.Black
+        PageLabel06.ForeColor = Color.Black
         ActionButton10.Enabled = False
-        HighlightLabel02.ForeColor = Color.Black
+        PageLabel05.ForeColor = Color.Black
         CaptionLabel04.Text = String.Empty
-        ' Opens GetGroupBox3 and its toggle, marks HighlightLabel03 red, and closes
+        ' Opens GroupBox3 and its toggle, marks PageLabel07 red, and closes
         ' SectionGroup01. The entry text and options 19 and 20 are cleared so no earlier input
         ' carries over.
-        GetGroupBox3.Enabled = True
-        ToggleControl01.Enabled = True
-        HighlightLabel03.ForeColor = Color.Red
-        GetRichTextBox2.Text = String.Empty
-        InputText01.Text = String.Empty
+        GroupBox3.Enabled = True
+        ActionButton12.Enabled = True
+        PageLabel07.ForeColor = Color.Red
+        RichTextBox2.Text = String.Empty
+        CaptionLabel01.Text = String.Empty
         OptionCheck20.CheckState = CheckState.Unchecked
         OptionCheck19.CheckState = CheckState.Unchecked
         ActionButton01.Enabled = True
-        GetRichTextBox2.Enabled = True
+        RichTextBox2.Enabled = True
     End Sub
     ''' <summary>
-    ''' Opens SectionGroup01 and closes GetGroupBox3 with its button and toggle. Labels 03 and 04 go
+    ''' Opens SectionGroup01 and closes GroupBox3 with its button and toggle. Labels 03 and 04 go
     ''' back to black.
     ''' </summary>
     Private Sub RadioButtonL649DRAW_CheckedChanged(sender As Object, e As EventArgs)
         SectionGroup01.Enabled = True
-        GetGroupBox3.Enabled = False
+        GroupBox3.Enabled = False
         ActionButton08.Enabled = False
-        HighlightLabel03.ForeColor = Color.Black
-        ToggleControl01.Enabled = False
-        HighlightLabel04.ForeColor = Color.Black
+        PageLabel07.ForeColor = Color.Black
+        ActionButton12.Enabled = False
+        PageLabel08.ForeColor = Color.Black
     End Sub
     ''' <summary>
-    ''' Closes SectionGroup02 and opens SectionGroup01 with ActionButton07, marking HighlightLabel01
+    ''' Closes SectionGroup02 and opens SectionGroup01 with ActionButton07, marking PageLabel06
     ''' red. Options 19 to 22 and both captions are cleared.
     ''' </summary>
     Private Sub RadioButtonL649DMONTH_CheckedChanged(sender As Object, e As EventArgs)
         SectionGroup02.Enabled = False
-        ToggleControl02.Enabled = False
-        HighlightLabel05.ForeColor = Color.Black
+        ActionButton09.Enabled = False
+        PageLabel04.ForeColor = Color.Black
         ActionButton11.Enabled = False
-        HighlightLabel06.ForeColor = Color.Black
+        PageLabel03.ForeColor = Color.Black
         CaptionLabel04.Text = String.Empty
         SectionGroup01.Enabled = True
         ActionButton07.Enabled = True
-        HighlightLabel01.ForeColor = Color.Red
+        PageLabel06.ForeColor = Color.Red
         CaptionLabel05.Text = String.Empty
         OptionCheck22.CheckState = CheckState.Unchecked
         OptionCheck21.CheckState = CheckState.Unchecked
@@ -67,9 +67,9 @@ Partial Public Class Form1
         SectionGroup02.Enabled = True
         SectionGroup01.Enabled = False
         ActionButton07.Enabled = False
-        HighlightLabel01.ForeColor = Color.Black
+        PageLabel06.ForeColor = Color.Black
         ActionButton10.Enabled = False
-        HighlightLabel02.ForeColor = Color.Black
+        PageLabel05.ForeColor = Color.Black
     End Sub
     ''' <summary>
     ''' Opens SectionGroup03 and closes SectionGroup02 with its toggle and button.
@@ -77,57 +77,57 @@ Partial Public Class Form1
     Private Sub RadioButtonL649DDAY_CheckedChanged(sender As Object, e As EventArgs)
         SectionGroup03.Enabled = True
         SectionGroup02.Enabled = False
-        ToggleControl02.Enabled = False
-        HighlightLabel05.ForeColor = Color.Black
+        ActionButton09.Enabled = False
+        PageLabel04.ForeColor = Color.Black
         ActionButton11.Enabled = False
-        HighlightLabel06.ForeColor = Color.Black
+        PageLabel03.ForeColor = Color.Black
     End Sub
     ''' <summary>
-    ''' Closes GetGroupBox3 and opens GetGroupBox4 with ActionButton06, marking HighlightLabel07
+    ''' Closes GroupBox3 and opens GroupBox4 with ActionButton06, marking PageLabel10
     ''' red. The entry text is cleared before EnableAllChecks runs.
     ''' </summary>
     Private Sub OptionMode6_CheckedChanged(sender As Object, e As EventArgs)
-        GetGroupBox3.Enabled = False
+        GroupBox3.Enabled = False
         ActionButton08.Enabled = False
-        HighlightLabel03.ForeColor = Color.Black
-        ToggleControl01.Enabled = False
-        HighlightLabel04.ForeColor = Color.Black
+        PageLabel07.ForeColor = Color.Black
+        ActionButton12.Enabled = False
+        PageLabel08.ForeColor = Color.Black
         CaptionLabel03.Text = String.Empty
-        GetGroupBox4.Enabled = True
+        GroupBox4.Enabled = True
         ActionButton06.Enabled = True
-        HighlightLabel07.ForeColor = Color.Red
-        GetRichTextBox2.Text = String.Empty
-        InputText01.Text = String.Empty
+        PageLabel10.ForeColor = Color.Red
+        RichTextBox2.Text = String.Empty
+        CaptionLabel01.Text = String.Empty
         ActionButton02.Enabled = True
         EnableAllChecks()
     End Sub
     Private Sub OptionMode7_CheckedChanged(sender As Object, e As EventArgs)
         ' The controls are disabled before ConfigureResultsGrid runs, so they stay off even if
         ' that call fails.
-        ToggleControl03.Enabled = False
+        ActionButton15.Enabled = False
         ActionButton14.Enabled = False
         ConfigureResultsGrid()
     End Sub
     Private Sub OptionMode8_CheckedChanged(sender As Object, e As EventArgs)
-        ' Reverses OptionMode6: GetGroupBox3 opens again and GetGroupBox4 closes with both of its
+        ' Reverses OptionMode6: GroupBox3 opens again and GroupBox4 closes with both of its
         ' buttons.
-        GetGroupBox3.Enabled = True
-        GetGroupBox4.Enabled = False
+        GroupBox3.Enabled = True
+        GroupBox4.Enabled = False
         ActionButton06.Enabled = False
-        HighlightLabel07.ForeColor = Color.Black
+        PageLabel10.ForeColor = Color.Black
         ActionButton13.Enabled = False
-        HighlightLabel08.ForeColor = Color.Black
+        PageLabel09.ForeColor = Color.Black
         ActionButton01.Enabled = True
-        GetRichTextBox2.Enabled = True
+        RichTextBox2.Enabled = True
     End Sub
     Private Sub OptionMode9_CheckedChanged(sender As Object, e As EventArgs)
         ' The controls are switched before LoadRecords runs, so they keep their new state even if
         ' that call fails.
         SectionGroup03.Enabled = False
         ActionButton14.Enabled = True
-        ToggleControl04.Enabled = True
-        ToggleControl05.Enabled = True
-        ToggleControl03.Enabled = False
+        DropDown1Item2.Enabled = True
+        DropDown1Item3.Enabled = True
+        ActionButton15.Enabled = False
         LoadRecords()
     End Sub
 #End Region
@@ -450,58 +450,58 @@ Partial Public Class Form1
 #End Region
 
     Private Sub ResetToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TabControl1.SelectedTab = LOTTO649TAB
+        MainTabControl.SelectedTab = TabPage2
         ' Setting CheckState raises the box's change events whenever its state actually changes.
         ' Any handlers for these boxes run here, before the tables below are cleared.
-        GetCheckBox19.CheckState = CheckState.Unchecked
-        GetCheckBox18.CheckState = CheckState.Unchecked
-        GetCheckBox17.CheckState = CheckState.Unchecked
-        GetCheckBox16.CheckState = CheckState.Unchecked
-        GetCheckBox15.CheckState = CheckState.Unchecked
-        GetCheckBox14.CheckState = CheckState.Unchecked
-        GetCheckBox13.CheckState = CheckState.Unchecked
-        GetCheckBox12.CheckState = CheckState.Unchecked
-        GetCheckBox11.CheckState = CheckState.Unchecked
-        GetCheckBox10.CheckState = CheckState.Unchecked
-        GetCheckBox9.CheckState = CheckState.Unchecked
-        GetCheckBox8.CheckState = CheckState.Unchecked
-        GetCheckBox7.CheckState = CheckState.Unchecked
-        GetCheckBox6.CheckState = CheckState.Unchecked
-        GetCheckBox5.CheckState = CheckState.Unchecked
-        GetCheckBox4.CheckState = CheckState.Unchecked
-        GetCheckBox3.CheckState = CheckState.Unchecked
-        GetCheckBox2.CheckState = CheckState.Unchecked
-        GetCheckBox1.CheckState = CheckState.Unchecked
-        GetCheckBox29.CheckState = CheckState.Unchecked
-        GetCheckBox28.CheckState = CheckState.Unchecked
-        GetCheckBox27.CheckState = CheckState.Unchecked
-        GetCheckBox26.CheckState = CheckState.Unchecked
-        GetCheckBox25.CheckState = CheckState.Unchecked
-        GetCheckBox24.CheckState = CheckState.Unchecked
-        GetCheckBox23.CheckState = CheckState.Unchecked
-        GetCheckBox22.CheckState = CheckState.Unchecked
-        GetCheckBox21.CheckState = CheckState.Unchecked
-        GetCheckBox20.CheckState = CheckState.Unchecked
+        CheckBox19.CheckState = CheckState.Unchecked
+        CheckBox18.CheckState = CheckState.Unchecked
+        CheckBox17.CheckState = CheckState.Unchecked
+        CheckBox16.CheckState = CheckState.Unchecked
+        CheckBox15.CheckState = CheckState.Unchecked
+        CheckBox14.CheckState = CheckState.Unchecked
+        CheckBox13.CheckState = CheckState.Unchecked
+        CheckBox12.CheckState = CheckState.Unchecked
+        CheckBox11.CheckState = CheckState.Unchecked
+        CheckBox10.CheckState = CheckState.Unchecked
+        CheckBox9.CheckState = CheckState.Unchecked
+        CheckBox8.CheckState = CheckState.Unchecked
+        CheckBox7.CheckState = CheckState.Unchecked
+        CheckBox6.CheckState = CheckState.Unchecked
+        CheckBox5.CheckState = CheckState.Unchecked
+        CheckBox4.CheckState = CheckState.Unchecked
+        CheckBox3.CheckState = CheckState.Unchecked
+        CheckBox2.CheckState = CheckState.Unchecked
+        CheckBox1.CheckState = CheckState.Unchecked
+        CheckBox29.CheckState = CheckState.Unchecked
+        CheckBox28.CheckState = CheckState.Unchecked
+        CheckBox27.CheckState = CheckState.Unchecked
+        CheckBox26.CheckState = CheckState.Unchecked
+        CheckBox25.CheckState = CheckState.Unchecked
+        CheckBox24.CheckState = CheckState.Unchecked
+        CheckBox23.CheckState = CheckState.Unchecked
+        CheckBox22.CheckState = CheckState.Unchecked
+        CheckBox21.CheckState = CheckState.Unchecked
+        CheckBox20.CheckState = CheckState.Unchecked
         OptionCheck11.CheckState = CheckState.Unchecked
         OptionCheck09.CheckState = CheckState.Unchecked
         OptionCheck07.CheckState = CheckState.Unchecked
         OptionCheck05.CheckState = CheckState.Unchecked
         OptionCheck03.CheckState = CheckState.Unchecked
-        GetCheckBox39.CheckState = CheckState.Unchecked
-        GetCheckBox37.CheckState = CheckState.Unchecked
-        GetCheckBox35.CheckState = CheckState.Unchecked
-        GetCheckBox33.CheckState = CheckState.Unchecked
-        GetCheckBox31.CheckState = CheckState.Unchecked
+        CheckBox39.CheckState = CheckState.Unchecked
+        CheckBox37.CheckState = CheckState.Unchecked
+        CheckBox35.CheckState = CheckState.Unchecked
+        CheckBox33.CheckState = CheckState.Unchecked
+        CheckBox31.CheckState = CheckState.Unchecked
         OptionCheck10.CheckState = CheckState.Unchecked
         OptionCheck08.CheckState = CheckState.Unchecked
         OptionCheck06.CheckState = CheckState.Unchecked
         OptionCheck04.CheckState = CheckState.Unchecked
         OptionCheck02.CheckState = CheckState.Unchecked
-        GetCheckBox38.CheckState = CheckState.Unchecked
-        GetCheckBox36.CheckState = CheckState.Unchecked
-        GetCheckBox34.CheckState = CheckState.Unchecked
-        GetCheckBox32.CheckState = CheckState.Unchecked
-        GetCheckBox30.CheckState = CheckState.Unchecked
+        CheckBox38.CheckState = CheckState.Unchecked
+        CheckBox36.CheckState = CheckState.Unchecked
+        CheckBox34.CheckState = CheckState.Unchecked
+        CheckBox32.CheckState = CheckState.Unchecked
+        CheckBox30.CheckState = CheckState.Unchecked
         OptionCheck15.CheckState = CheckState.Unchecked
         OptionCheck17.CheckState = CheckState.Unchecked
         OptionCheck18.CheckState = CheckState.Unchecked
@@ -515,8 +515,8 @@ Partial Public Class Form1
         OptionCheck21.CheckState = CheckState.Unchecked
         OptionCheck23.CheckState = CheckState.Unchecked
         OptionCheck24.CheckState = CheckState.Unchecked
-        GetRichTextBox1.Clear()
-        GetRichTextBox2.Clear()
+        RichTextBox1.Clear()
+        RichTextBox2.Clear()
         ' DataTable.Clear removes rows but keeps columns, so SetDataTable is not run again after a
         ' reset. Only these ten tables are emptied; _table01, _dataTable, _table13 and _dataTable2
         ' keep their rows.
@@ -533,12 +533,12 @@ Partial Public Class Form1
         ' The grid is unbound after the tables are emptied, so it shows no rows until something
         ' binds it again.
         ResultGrid.DataSource = Nothing
-        ' After a reset only GetGroupBox1 is usable. Every later group, button and toggle is
+        ' After a reset only GroupBox1 is usable. Every later group, button and toggle is
         ' disabled, so entry has to start again from the first group.
-        GetGroupBox1.Enabled = True
-        GetGroupBox2.Enabled = False
-        GetGroupBox3.Enabled = False
-        GetGroupBox4.Enabled = False
+        GroupBox1.Enabled = True
+        GroupBox2.Enabled = False
+        GroupBox3.Enabled = False
+        GroupBox4.Enabled = False
         SectionGroup01.Enabled = False
         SectionGroup02.Enabled = False
         SectionGroup03.Enabled = False
@@ -548,36 +548,36 @@ Partial Public Class Form1
         ActionButton06.Enabled = False
         ActionButton07.Enabled = False
         ActionButton08.Enabled = False
-        ToggleControl02.Enabled = False
+        ActionButton09.Enabled = False
         ActionButton10.Enabled = False
         ActionButton11.Enabled = False
-        ToggleControl01.Enabled = False
+        ActionButton12.Enabled = False
         ActionButton13.Enabled = False
-        ToggleControl03.Enabled = False
+        ActionButton15.Enabled = False
         ActionButton14.Enabled = False
-        InputText01.Text = String.Empty
-        GetLabel3.Text = String.Empty
+        CaptionLabel01.Text = String.Empty
+        Label3.Text = String.Empty
         CaptionLabel03.Text = String.Empty
         CaptionLabel04.Text = String.Empty
         CaptionLabel05.Text = String.Empty
         CaptionLabel06.Text = String.Empty
-        GetLabel1.Text = String.Empty
+        Label1.Text = String.Empty
         ' Black marks a step as inactive; the handlers above turn a label red to mark the step now
         ' open.
-        HighlightLabel09.ForeColor = Color.Black
-        HighlightLabel10.ForeColor = Color.Black
-        HighlightLabel11.ForeColor = Color.Black
-        HighlightLabel07.ForeColor = Color.Black
-        HighlightLabel08.ForeColor = Color.Black
-        HighlightLabel03.ForeColor = Color.Black
-        HighlightLabel04.ForeColor = Color.Black
-        HighlightLabel01.ForeColor = Color.Black
-        HighlightLabel02.ForeColor = Color.Black
-        HighlightLabel05.ForeColor = Color.Black
-        HighlightLabel06.ForeColor = Color.Black
-        HighlightLabel12.ForeColor = Color.Black
-        ToggleControl04.Enabled = False
-        ToggleControl05.Enabled = False
+        PageLabel13.ForeColor = Color.Black
+        PageLabel12.ForeColor = Color.Black
+        PageLabel11.ForeColor = Color.Black
+        PageLabel10.ForeColor = Color.Black
+        PageLabel09.ForeColor = Color.Black
+        PageLabel07.ForeColor = Color.Black
+        PageLabel08.ForeColor = Color.Black
+        PageLabel06.ForeColor = Color.Black
+        PageLabel05.ForeColor = Color.Black
+        PageLabel04.ForeColor = Color.Black
+        PageLabel03.ForeColor = Color.Black
+        PageLabel02.ForeColor = Color.Black
+        DropDown1Item2.Enabled = False
+        DropDown1Item3.Enabled = False
     End Sub
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs)
         ' The help file path is built from the start folder, so the file must sit beside the
@@ -619,55 +619,55 @@ Partial Public Class Form1
     End Sub
     Private Sub LoadPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
         ' Loading a preset replaces the box's whole text; nothing typed there before is kept.
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175621251)
+        TextBox1.Text = StringResolver.Lookup(-1175621251)
     End Sub
     ''' <summary>
     ''' Every Clear Preset item empties the same box, whichever preset was loaded into it.
     ''' </summary>
     Private Sub ClearPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630248)
+        TextBox1.Text = StringResolver.Lookup(-1175630248)
     End Sub
     Private Sub ClearPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630609)
+        TextBox1.Text = StringResolver.Lookup(-1175630609)
     End Sub
     Private Sub ClearPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175631194)
+        TextBox1.Text = StringResolver.Lookup(-1175631194)
     End Sub
     Private Sub ClearPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630981)
+        TextBox1.Text = StringResolver.Lookup(-1175630981)
     End Sub
     Private Sub ClearPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630981)
+        TextBox1.Text = StringResolver.Lookup(-1175630981)
     End Sub
     Private Sub ClearPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175630981)
+        TextBox1.Text = StringResolver.Lookup(-1175630981)
     End Sub
     Private Sub ClearPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
     Private Sub LoadPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Text = StringResolver.Lookup(-1175631604)
+        TextBox1.Text = StringResolver.Lookup(-1175631604)
     End Sub
     Private Sub ClearPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
-        TextBoxLOTTO649RAW.Clear()
+        TextBox1.Clear()
     End Sub
 
 End Class

@@ -13,18 +13,18 @@ Partial Public Class Form1
     Private Sub ToggleModeInput(ByVal e As Object, ByVal ea As EventArgs)
         If OptionCheck17.CheckState = CheckState.Checked Then
             _filterMode = 1
-            GetLabel1.Text = StringResolver.Lookup(-1175631905)
+            Label1.Text = StringResolver.Lookup(-1175631905)
             ActionButton03.Enabled = True
-            ModeActionLabel.ForeColor = Color.Red
+            PageLabel13.ForeColor = Color.Red
         ElseIf OptionCheck17.CheckState = CheckState.Unchecked Then
-            GetLabel1.Text = String.Empty
+            Label1.Text = String.Empty
             ActionButton03.Enabled = False
-            ModeActionLabel.ForeColor = Color.Black
+            PageLabel13.ForeColor = Color.Black
         End If
     End Sub
 
     ''' <summary>
-    ''' Finds the file draws whose six numbers add up to the total typed in GetRichTextBox1. The
+    ''' Finds the file draws whose six numbers add up to the total typed in RichTextBox1. The
     ''' total must lie between 21 and 279 and have the parity the mode demands. Each rejection shows
     ''' a message, puts a default back in the box and exits before the table is touched.
     ''' </summary>
@@ -35,31 +35,31 @@ Partial Public Class Form1
         Try
             ' 21 = 1+2+3+4+5+6 and 279 = 44+45+46+47+48+49, the smallest and largest sums of six
             ' different numbers from 1 to 49.
-            If GetRichTextBox1.Text < 21 Or GetRichTextBox1.Text > 279 Then
+            If RichTextBox1.Text < 21 Or RichTextBox1.Text > 279 Then
                 MessageBox.Show(StringResolver.Lookup(-1175631896), Me.Text + StringResolver.Lookup(-1175632036), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' 149 is odd, so in an even mode the next attempt will still fail the parity
                 ' check.
-                GetRichTextBox1.Text = 149
+                RichTextBox1.Text = 149
                 Exit Sub
             End If
         Catch ex As Exception
             MessageBox.Show(StringResolver.Lookup(-1175631896), Me.Text + StringResolver.Lookup(-1175632036), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetRichTextBox1.Text = 149
+            RichTextBox1.Text = 149
             Exit Sub
         End Try
 
         ' Any mode value outside 0 to 6 skips the parity check entirely.
         If _filterMode = 0 Or _filterMode = 2 Or _filterMode = 4 Or _filterMode = 6 Then
-            If GetRichTextBox1.Text Mod 2 = 1 Then
+            If RichTextBox1.Text Mod 2 = 1 Then
                 MessageBox.Show(StringResolver.Lookup(-1175632049), Me.Text + StringResolver.Lookup(-1175632036), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 ' Each default satisfies the rule that failed: 148 is even and 149 is odd.
-                GetRichTextBox1.Text = 148
+                RichTextBox1.Text = 148
                 Exit Sub
             End If
         ElseIf _filterMode = 1 Or _filterMode = 3 Or _filterMode = 5 Then
-            If GetRichTextBox1.Text Mod 2 = 0 Then
+            If RichTextBox1.Text Mod 2 = 0 Then
                 MessageBox.Show(StringResolver.Lookup(-1175632694), Me.Text + StringResolver.Lookup(-1175632036), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                GetRichTextBox1.Text = 149
+                RichTextBox1.Text = 149
                 Exit Sub
             End If
         End If
@@ -69,15 +69,15 @@ Partial Public Class Form1
         SourceTable.Clear()
 
         ' This method never turns the button back on.
-        GetButton1.Enabled = False
+        Button1.Enabled = False
 
 
         ' Mode 1 picks one of two files by total: 21 to 149 uses the first suffix, 150 to 279 the
         ' second. Any other mode keeps the suffix set by an earlier run.
         If _filterMode = 1 Then
-            If GetRichTextBox1.Text > 0 And GetRichTextBox1.Text < 150 Then
+            If RichTextBox1.Text > 0 And RichTextBox1.Text < 150 Then
                 _fileSuffix = StringResolver.Lookup(-1175632830)
-            ElseIf GetRichTextBox1.Text > 149 And GetRichTextBox1.Text < 280 Then
+            ElseIf RichTextBox1.Text > 149 And RichTextBox1.Text < 280 Then
                 _fileSuffix = StringResolver.Lookup(-1175632781)
             End If
         End If
@@ -89,7 +89,7 @@ Partial Public Class Form1
         Dim odiFF As New FileInfo(Application.StartupPath & _fileSuffix)
         _filePath = odiFF.ToString
         ' The total is captured once, so every line is compared with the same value.
-        _numericSettingB = GetRichTextBox1.Text
+        _numericSettingB = RichTextBox1.Text
 
         Using odtt As New FileIO.TextFieldParser(_filePath)
             odtt.SetDelimiters(StringResolver.Lookup(-1175632796))
@@ -143,19 +143,19 @@ Partial Public Class Form1
         ' The two branches differ only in the label suffix: one for exactly one match, the other
         ' for any other count, zero included. Both lock the input box.
         If _matchCount2 = 1 Then
-            GetLabel3.Text = _matchCount2.ToString() & StringResolver.Lookup(-1175632505)
+            Label3.Text = _matchCount2.ToString() & StringResolver.Lookup(-1175632505)
             ActionButton04.Enabled = True
-            SumActionLabel1.ForeColor = Color.Red
+            PageLabel12.ForeColor = Color.Red
             ActionButton05.Enabled = True
-            SumActionLabel2.ForeColor = Color.Red
-            GetRichTextBox1.Enabled = False
+            PageLabel11.ForeColor = Color.Red
+            RichTextBox1.Enabled = False
         Else
-            GetLabel3.Text = _matchCount2.ToString() & StringResolver.Lookup(-1175632474)
+            Label3.Text = _matchCount2.ToString() & StringResolver.Lookup(-1175632474)
             ActionButton04.Enabled = True
-            SumActionLabel1.ForeColor = Color.Red
+            PageLabel12.ForeColor = Color.Red
             ActionButton05.Enabled = True
-            SumActionLabel2.ForeColor = Color.Red
-            GetRichTextBox1.Enabled = False
+            PageLabel11.ForeColor = Color.Red
+            RichTextBox1.Enabled = False
         End If
 
     End Sub
@@ -172,18 +172,18 @@ Partial Public Class Form1
         ' Non-numeric text fails the late-bound comparison and is treated like an out-of-range
         ' value, so the box is reset to 0.
         Try
-            If GetRichTextBox2.Text < 0 Or GetRichTextBox2.Text > 19 Then
+            If RichTextBox2.Text < 0 Or RichTextBox2.Text > 19 Then
                 MessageBox.Show(StringResolver.Lookup(-1175632442), Me.Text + StringResolver.Lookup(-1175632584), MessageBoxButtons.OK, MessageBoxIcon.Error)
-                GetRichTextBox2.Text = 0
+                RichTextBox2.Text = 0
                 Exit Sub
             End If
         Catch ex As Exception
             MessageBox.Show(StringResolver.Lookup(-1175632442), Me.Text + StringResolver.Lookup(-1175632584), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetRichTextBox2.Text = 0
+            RichTextBox2.Text = 0
             Exit Sub
         End Try
 
-        _extraMatchLimit = GetRichTextBox2.Text
+        _extraMatchLimit = RichTextBox2.Text
         ActionButton01.Enabled = False
 
 
@@ -231,7 +231,7 @@ Partial Public Class Form1
                 MessageBox.Show(StringResolver.Lookup(-1175632559), Me.Text + StringResolver.Lookup(-1175632584), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' The box is emptied and the button re-enabled so another value can be tried. The
                 ' input box itself was never disabled on this path.
-                GetRichTextBox2.Text = String.Empty
+                RichTextBox2.Text = String.Empty
                 ActionButton01.Enabled = True
                 Exit Sub
             End If
@@ -273,19 +273,19 @@ Partial Public Class Form1
         ' As in LoadDrawFile, the branches differ only in the singular or plural label suffix, and
         ' both lock the input box.
         If _resultCount = 1 Then
-            FamilyCountLabel.Text = _resultCount.ToString() & StringResolver.Lookup(-1175633219)
+            CaptionLabel01.Text = _resultCount.ToString() & StringResolver.Lookup(-1175633219)
             ActionButton08.Enabled = True
-            FamilyActionLabel1.ForeColor = Color.Red
-            FamilyActionButton.Enabled = True
-            FamilyActionLabel2.ForeColor = Color.Red
-            GetRichTextBox2.Enabled = False
+            PageLabel07.ForeColor = Color.Red
+            ActionButton12.Enabled = True
+            PageLabel08.ForeColor = Color.Red
+            RichTextBox2.Enabled = False
         Else
-            FamilyCountLabel.Text = _resultCount.ToString() & StringResolver.Lookup(-1175633189)
+            CaptionLabel01.Text = _resultCount.ToString() & StringResolver.Lookup(-1175633189)
             ActionButton08.Enabled = True
-            FamilyActionLabel1.ForeColor = Color.Red
-            FamilyActionButton.Enabled = True
-            FamilyActionLabel2.ForeColor = Color.Red
-            GetRichTextBox2.Enabled = False
+            PageLabel07.ForeColor = Color.Red
+            ActionButton12.Enabled = True
+            PageLabel08.ForeColor = Color.Red
+            RichTextBox2.Enabled = False
         End If
 
     End Sub
@@ -295,219 +295,219 @@ Partial Public Class Form1
     ''' <summary>
     ''' Stores the ball number itself rather than a flag, so FilterHistory can compare typed values
     ''' directly; 0 means not picked. An Indeterminate box leaves the value unchanged. Box names do
-    ''' not follow ball order: ball 1 reads GetCheckBox19, ball 2 reads GetCheckBox18, and so on
-    ''' down to GetCheckBox1 for ball 19.
+    ''' not follow ball order: ball 1 reads CheckBox19, ball 2 reads CheckBox18, and so on
+    ''' down to CheckBox1 for ball 19.
     ''' </summary>
     Private Sub SetPickedNumber1(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox19.CheckState = CheckState.Checked Then
+        If CheckBox19.CheckState = CheckState.Checked Then
             Number1 = 1
-        ElseIf GetCheckBox19.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox19.CheckState = CheckState.Unchecked Then
             Number1 = 0
         End If
     End Sub
     Private Sub SetPickedNumber2(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox18.CheckState = CheckState.Checked Then
+        If CheckBox18.CheckState = CheckState.Checked Then
             Number2 = 2
-        ElseIf GetCheckBox18.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox18.CheckState = CheckState.Unchecked Then
             Number2 = 0
         End If
     End Sub
     Private Sub SetPickedNumber3(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox17.CheckState = CheckState.Checked Then
+        If CheckBox17.CheckState = CheckState.Checked Then
             Number3 = 3
-        ElseIf GetCheckBox17.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox17.CheckState = CheckState.Unchecked Then
             Number3 = 0
         End If
     End Sub
     Private Sub SetPickedNumber4(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox16.CheckState = CheckState.Checked Then
+        If CheckBox16.CheckState = CheckState.Checked Then
             Number4 = 4
-        ElseIf GetCheckBox16.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox16.CheckState = CheckState.Unchecked Then
             Number4 = 0
         End If
     End Sub
     Private Sub SetPickedNumber5(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox15.CheckState = CheckState.Checked Then
+        If CheckBox15.CheckState = CheckState.Checked Then
             Number5 = 5
-        ElseIf GetCheckBox15.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox15.CheckState = CheckState.Unchecked Then
             Number5 = 0
         End If
     End Sub
     Private Sub SetPickedNumber6(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox14.CheckState = CheckState.Checked Then
+        If CheckBox14.CheckState = CheckState.Checked Then
             Number6 = 6
-        ElseIf GetCheckBox14.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox14.CheckState = CheckState.Unchecked Then
             Number6 = 0
         End If
     End Sub
     Private Sub SetPickedNumber7(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox13.CheckState = CheckState.Checked Then
+        If CheckBox13.CheckState = CheckState.Checked Then
             Number7 = 7
-        ElseIf GetCheckBox13.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox13.CheckState = CheckState.Unchecked Then
             Number7 = 0
         End If
     End Sub
     Private Sub SetPickedNumber8(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox12.CheckState = CheckState.Checked Then
+        If CheckBox12.CheckState = CheckState.Checked Then
             Number8 = 8
-        ElseIf GetCheckBox12.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox12.CheckState = CheckState.Unchecked Then
             Number8 = 0
         End If
     End Sub
     Private Sub SetPickedNumber9(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox11.CheckState = CheckState.Checked Then
+        If CheckBox11.CheckState = CheckState.Checked Then
             Number9 = 9
-        ElseIf GetCheckBox11.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox11.CheckState = CheckState.Unchecked Then
             Number9 = 0
         End If
     End Sub
     Private Sub SetPickedNumber10(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox10.CheckState = CheckState.Checked Then
+        If CheckBox10.CheckState = CheckState.Checked Then
             Number10 = 10
-        ElseIf GetCheckBox10.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox10.CheckState = CheckState.Unchecked Then
             Number10 = 0
         End If
     End Sub
     Private Sub SetPickedNumber11(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox9.CheckState = CheckState.Checked Then
+        If CheckBox9.CheckState = CheckState.Checked Then
             Number11 = 11
-        ElseIf GetCheckBox9.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox9.CheckState = CheckState.Unchecked Then
             Number11 = 0
         End If
     End Sub
     Private Sub SetPickedNumber12(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox8.CheckState = CheckState.Checked Then
+        If CheckBox8.CheckState = CheckState.Checked Then
             Number12 = 12
-        ElseIf GetCheckBox8.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox8.CheckState = CheckState.Unchecked Then
             Number12 = 0
         End If
     End Sub
     Private Sub SetPickedNumber13(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox7.CheckState = CheckState.Checked Then
+        If CheckBox7.CheckState = CheckState.Checked Then
             Number13 = 13
-        ElseIf GetCheckBox7.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox7.CheckState = CheckState.Unchecked Then
             Number13 = 0
         End If
     End Sub
     Private Sub SetPickedNumber14(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox6.CheckState = CheckState.Checked Then
+        If CheckBox6.CheckState = CheckState.Checked Then
             Number14 = 14
-        ElseIf GetCheckBox6.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox6.CheckState = CheckState.Unchecked Then
             Number14 = 0
         End If
     End Sub
     Private Sub SetPickedNumber15(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox5.CheckState = CheckState.Checked Then
+        If CheckBox5.CheckState = CheckState.Checked Then
             Number15 = 15
-        ElseIf GetCheckBox5.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox5.CheckState = CheckState.Unchecked Then
             Number15 = 0
         End If
     End Sub
     Private Sub SetPickedNumber16(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox4.CheckState = CheckState.Checked Then
+        If CheckBox4.CheckState = CheckState.Checked Then
             Number16 = 16
-        ElseIf GetCheckBox4.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox4.CheckState = CheckState.Unchecked Then
             Number16 = 0
         End If
     End Sub
     Private Sub SetPickedNumber17(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox3.CheckState = CheckState.Checked Then
+        If CheckBox3.CheckState = CheckState.Checked Then
             Number17 = 17
-        ElseIf GetCheckBox3.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox3.CheckState = CheckState.Unchecked Then
             Number17 = 0
         End If
     End Sub
     Private Sub SetPickedNumber18(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox2.CheckState = CheckState.Checked Then
+        If CheckBox2.CheckState = CheckState.Checked Then
             Number18 = 18
-        ElseIf GetCheckBox2.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox2.CheckState = CheckState.Unchecked Then
             Number18 = 0
         End If
     End Sub
     Private Sub SetPickedNumber19(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox1.CheckState = CheckState.Checked Then
+        If CheckBox1.CheckState = CheckState.Checked Then
             Number19 = 19
-        ElseIf GetCheckBox1.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox1.CheckState = CheckState.Unchecked Then
             Number19 = 0
         End If
     End Sub
     ''' <summary>
-    ''' From ball 20 the box numbering runs down again: GetCheckBox29 for ball 20 through
-    ''' GetCheckBox20 for ball 29.
+    ''' From ball 20 the box numbering runs down again: CheckBox29 for ball 20 through
+    ''' CheckBox20 for ball 29.
     ''' </summary>
     Private Sub SetPickedNumber20(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox29.CheckState = CheckState.Checked Then
+        If CheckBox29.CheckState = CheckState.Checked Then
             Number20 = 20
-        ElseIf GetCheckBox29.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox29.CheckState = CheckState.Unchecked Then
             Number20 = 0
         End If
     End Sub
     Private Sub SetPickedNumber21(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox28.CheckState = CheckState.Checked Then
+        If CheckBox28.CheckState = CheckState.Checked Then
             Number21 = 21
-        ElseIf GetCheckBox28.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox28.CheckState = CheckState.Unchecked Then
             Number21 = 0
         End If
     End Sub
     Private Sub SetPickedNumber22(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox27.CheckState = CheckState.Checked Then
+        If CheckBox27.CheckState = CheckState.Checked Then
             Number22 = 22
-        ElseIf GetCheckBox27.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox27.CheckState = CheckState.Unchecked Then
             Number22 = 0
         End If
     End Sub
     Private Sub SetPickedNumber23(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox26.CheckState = CheckState.Checked Then
+        If CheckBox26.CheckState = CheckState.Checked Then
             Number23 = 23
-        ElseIf GetCheckBox26.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox26.CheckState = CheckState.Unchecked Then
             Number23 = 0
         End If
     End Sub
     Private Sub SetPickedNumber24(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox25.CheckState = CheckState.Checked Then
+        If CheckBox25.CheckState = CheckState.Checked Then
             Number24 = 24
-        ElseIf GetCheckBox25.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox25.CheckState = CheckState.Unchecked Then
             Number24 = 0
         End If
     End Sub
     Private Sub SetPickedNumber25(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox24.CheckState = CheckState.Checked Then
+        If CheckBox24.CheckState = CheckState.Checked Then
             Number25 = 25
-        ElseIf GetCheckBox24.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox24.CheckState = CheckState.Unchecked Then
             Number25 = 0
         End If
     End Sub
     Private Sub SetPickedNumber26(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox23.CheckState = CheckState.Checked Then
+        If CheckBox23.CheckState = CheckState.Checked Then
             Number26 = 26
-        ElseIf GetCheckBox23.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox23.CheckState = CheckState.Unchecked Then
             Number26 = 0
         End If
     End Sub
     Private Sub SetPickedNumber27(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox22.CheckState = CheckState.Checked Then
+        If CheckBox22.CheckState = CheckState.Checked Then
             Number27 = 27
-        ElseIf GetCheckBox22.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox22.CheckState = CheckState.Unchecked Then
             Number27 = 0
         End If
     End Sub
     Private Sub SetPickedNumber28(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox21.CheckState = CheckState.Checked Then
+        If CheckBox21.CheckState = CheckState.Checked Then
             Number28 = 28
-        ElseIf GetCheckBox21.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox21.CheckState = CheckState.Unchecked Then
             Number28 = 0
         End If
     End Sub
     Private Sub SetPickedNumber29(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox20.CheckState = CheckState.Checked Then
+        If CheckBox20.CheckState = CheckState.Checked Then
             Number29 = 29
-        ElseIf GetCheckBox20.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox20.CheckState = CheckState.Unchecked Then
             Number29 = 0
         End If
     End Sub
     ''' <summary>
     ''' Balls 30 to 34 read OptionCheck11 down to OptionCheck03 (odd numbers only). Balls 35 to 39
-    ''' read GetCheckBox39 down to GetCheckBox31 (odd numbers only). Balls 40 to 44 read
+    ''' read CheckBox39 down to CheckBox31 (odd numbers only). Balls 40 to 44 read
     ''' OptionCheck10 down to OptionCheck02 (even numbers only).
     ''' </summary>
     Private Sub SetPickedNumber30(ByVal e As Object, ByVal ea As EventArgs)
@@ -546,37 +546,37 @@ Partial Public Class Form1
         End If
     End Sub
     Private Sub SetPickedNumber35(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox39.CheckState = CheckState.Checked Then
+        If CheckBox39.CheckState = CheckState.Checked Then
             Number35 = 35
-        ElseIf GetCheckBox39.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox39.CheckState = CheckState.Unchecked Then
             Number35 = 0
         End If
     End Sub
     Private Sub SetPickedNumber36(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox37.CheckState = CheckState.Checked Then
+        If CheckBox37.CheckState = CheckState.Checked Then
             Number36 = 36
-        ElseIf GetCheckBox37.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox37.CheckState = CheckState.Unchecked Then
             Number36 = 0
         End If
     End Sub
     Private Sub SetPickedNumber37(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox35.CheckState = CheckState.Checked Then
+        If CheckBox35.CheckState = CheckState.Checked Then
             Number37 = 37
-        ElseIf GetCheckBox35.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox35.CheckState = CheckState.Unchecked Then
             Number37 = 0
         End If
     End Sub
     Private Sub SetPickedNumber38(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox33.CheckState = CheckState.Checked Then
+        If CheckBox33.CheckState = CheckState.Checked Then
             Number38 = 38
-        ElseIf GetCheckBox33.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox33.CheckState = CheckState.Unchecked Then
             Number38 = 0
         End If
     End Sub
     Private Sub SetPickedNumber39(ByVal e As Object, ByVal ea As EventArgs)
-        If GetCheckBox31.CheckState = CheckState.Checked Then
+        If CheckBox31.CheckState = CheckState.Checked Then
             Number39 = 39
-        ElseIf GetCheckBox31.CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox31.CheckState = CheckState.Unchecked Then
             Number39 = 0
         End If
     End Sub

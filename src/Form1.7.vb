@@ -2,46 +2,46 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The control name does not follow the number: GetCheckBox38 sets 45, 36 sets 46, 34 sets 47,
+    ''' The control name does not follow the number: CheckBox38 sets 45, 36 sets 46, 34 sets 47,
     ''' 32 sets 48 and 30 sets 49. An Indeterminate state matches neither branch and leaves the
     ''' field as it was.
     ''' </summary>
     Private Sub OnCheck45Changed(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox38().CheckState = CheckState.Checked Then
+        If CheckBox38.CheckState = CheckState.Checked Then
             Number45 = 45
-        ElseIf GetCheckBox38().CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox38.CheckState = CheckState.Unchecked Then
             Number45 = 0
         End If
     End Sub
 
     Private Sub OnCheck46Changed(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox36().CheckState = CheckState.Checked Then
+        If CheckBox36.CheckState = CheckState.Checked Then
             Number46 = 46
-        ElseIf GetCheckBox36().CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox36.CheckState = CheckState.Unchecked Then
             Number46 = 0
         End If
     End Sub
 
     Private Sub OnCheck47Changed(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox34().CheckState = CheckState.Checked Then
+        If CheckBox34.CheckState = CheckState.Checked Then
             Number47 = 47
-        ElseIf GetCheckBox34().CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox34.CheckState = CheckState.Unchecked Then
             Number47 = 0
         End If
     End Sub
 
     Private Sub OnCheck48Changed(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox32().CheckState = CheckState.Checked Then
+        If CheckBox32.CheckState = CheckState.Checked Then
             Number48 = 48
-        ElseIf GetCheckBox32().CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox32.CheckState = CheckState.Unchecked Then
             Number48 = 0
         End If
     End Sub
 
     Private Sub OnCheck49Changed(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox30().CheckState = CheckState.Checked Then
+        If CheckBox30.CheckState = CheckState.Checked Then
             Number49 = 49
-        ElseIf GetCheckBox30().CheckState = CheckState.Unchecked Then
+        ElseIf CheckBox30.CheckState = CheckState.Unchecked Then
             Number49 = 0
         End If
     End Sub
@@ -51,91 +51,91 @@ Partial Public Class Form1
         ' add to the previous total. The boxes are read directly, not through the NumberN fields.
         ' Their order follows the control names, not the numbers they stand for.
         CheckedCount = 0
-        If GetCheckBox19().CheckState = CheckState.Checked Then
+        If CheckBox19.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox18().CheckState = CheckState.Checked Then
+        If CheckBox18.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox17().CheckState = CheckState.Checked Then
+        If CheckBox17.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox16().CheckState = CheckState.Checked Then
+        If CheckBox16.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox15().CheckState = CheckState.Checked Then
+        If CheckBox15.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox14().CheckState = CheckState.Checked Then
+        If CheckBox14.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox13().CheckState = CheckState.Checked Then
+        If CheckBox13.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox12().CheckState = CheckState.Checked Then
+        If CheckBox12.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox11().CheckState = CheckState.Checked Then
+        If CheckBox11.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox10().CheckState = CheckState.Checked Then
+        If CheckBox10.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox9().CheckState = CheckState.Checked Then
+        If CheckBox9.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox8().CheckState = CheckState.Checked Then
+        If CheckBox8.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox7().CheckState = CheckState.Checked Then
+        If CheckBox7.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox6().CheckState = CheckState.Checked Then
+        If CheckBox6.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox5().CheckState = CheckState.Checked Then
+        If CheckBox5.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox4().CheckState = CheckState.Checked Then
+        If CheckBox4.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox3().CheckState = CheckState.Checked Then
+        If CheckBox3.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox2().CheckState = CheckState.Checked Then
+        If CheckBox2.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox1().CheckState = CheckState.Checked Then
+        If CheckBox1.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox29().CheckState = CheckState.Checked Then
+        If CheckBox29.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox28().CheckState = CheckState.Checked Then
+        If CheckBox28.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox27().CheckState = CheckState.Checked Then
+        If CheckBox27.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox26().CheckState = CheckState.Checked Then
+        If CheckBox26.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox25().CheckState = CheckState.Checked Then
+        If CheckBox25.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox24().CheckState = CheckState.Checked Then
+        If CheckBox24.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox23().CheckState = CheckState.Checked Then
+        If CheckBox23.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox22().CheckState = CheckState.Checked Then
+        If CheckBox22.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox21().CheckState = CheckState.Checked Then
+        If CheckBox21.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox20().CheckState = CheckState.Checked Then
+        If CheckBox20.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
         If OptionCheck11().CheckState = CheckState.Checked Then
@@ -153,19 +153,19 @@ Partial Public Class Form1
         If OptionCheck03().CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox39().CheckState = CheckState.Checked Then
+        If CheckBox39.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox37().CheckState = CheckState.Checked Then
+        If CheckBox37.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox35().CheckState = CheckState.Checked Then
+        If CheckBox35.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox33().CheckState = CheckState.Checked Then
+        If CheckBox33.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox31().CheckState = CheckState.Checked Then
+        If CheckBox31.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
         If OptionCheck10().CheckState = CheckState.Checked Then
@@ -183,19 +183,19 @@ Partial Public Class Form1
         If OptionCheck02().CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox38().CheckState = CheckState.Checked Then
+        If CheckBox38.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox36().CheckState = CheckState.Checked Then
+        If CheckBox36.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox34().CheckState = CheckState.Checked Then
+        If CheckBox34.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox32().CheckState = CheckState.Checked Then
+        If CheckBox32.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
-        If GetCheckBox30().CheckState = CheckState.Checked Then
+        If CheckBox30.CheckState = CheckState.Checked Then
             CheckedCount += 1
         End If
         ' Up to 20 exclusions are accepted, and 0 is allowed, in which case nothing is excluded.
@@ -204,55 +204,55 @@ Partial Public Class Form1
             MessageBox.Show("Please Select #20 or Less No W# !", Text + " Error ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Every box is cleared, not only those past the twentieth, so the user reselects from
             ' scratch. ResultTable and the caption keep whatever they showed before.
-            GetCheckBox19().CheckState = CheckState.Unchecked
-            GetCheckBox18().CheckState = CheckState.Unchecked
-            GetCheckBox17().CheckState = CheckState.Unchecked
-            GetCheckBox16().CheckState = CheckState.Unchecked
-            GetCheckBox15().CheckState = CheckState.Unchecked
-            GetCheckBox14().CheckState = CheckState.Unchecked
-            GetCheckBox13().CheckState = CheckState.Unchecked
-            GetCheckBox12().CheckState = CheckState.Unchecked
-            GetCheckBox11().CheckState = CheckState.Unchecked
-            GetCheckBox10().CheckState = CheckState.Unchecked
-            GetCheckBox9().CheckState = CheckState.Unchecked
-            GetCheckBox8().CheckState = CheckState.Unchecked
-            GetCheckBox7().CheckState = CheckState.Unchecked
-            GetCheckBox6().CheckState = CheckState.Unchecked
-            GetCheckBox5().CheckState = CheckState.Unchecked
-            GetCheckBox4().CheckState = CheckState.Unchecked
-            GetCheckBox3().CheckState = CheckState.Unchecked
-            GetCheckBox2().CheckState = CheckState.Unchecked
-            GetCheckBox1().CheckState = CheckState.Unchecked
-            GetCheckBox29().CheckState = CheckState.Unchecked
-            GetCheckBox28().CheckState = CheckState.Unchecked
-            GetCheckBox27().CheckState = CheckState.Unchecked
-            GetCheckBox26().CheckState = CheckState.Unchecked
-            GetCheckBox25().CheckState = CheckState.Unchecked
-            GetCheckBox24().CheckState = CheckState.Unchecked
-            GetCheckBox23().CheckState = CheckState.Unchecked
-            GetCheckBox22().CheckState = CheckState.Unchecked
-            GetCheckBox21().CheckState = CheckState.Unchecked
-            GetCheckBox20().CheckState = CheckState.Unchecked
+            CheckBox19.CheckState = CheckState.Unchecked
+            CheckBox18.CheckState = CheckState.Unchecked
+            CheckBox17.CheckState = CheckState.Unchecked
+            CheckBox16.CheckState = CheckState.Unchecked
+            CheckBox15.CheckState = CheckState.Unchecked
+            CheckBox14.CheckState = CheckState.Unchecked
+            CheckBox13.CheckState = CheckState.Unchecked
+            CheckBox12.CheckState = CheckState.Unchecked
+            CheckBox11.CheckState = CheckState.Unchecked
+            CheckBox10.CheckState = CheckState.Unchecked
+            CheckBox9.CheckState = CheckState.Unchecked
+            CheckBox8.CheckState = CheckState.Unchecked
+            CheckBox7.CheckState = CheckState.Unchecked
+            CheckBox6.CheckState = CheckState.Unchecked
+            CheckBox5.CheckState = CheckState.Unchecked
+            CheckBox4.CheckState = CheckState.Unchecked
+            CheckBox3.CheckState = CheckState.Unchecked
+            CheckBox2.CheckState = CheckState.Unchecked
+            CheckBox1.CheckState = CheckState.Unchecked
+            CheckBox29.CheckState = CheckState.Unchecked
+            CheckBox28.CheckState = CheckState.Unchecked
+            CheckBox27.CheckState = CheckState.Unchecked
+            CheckBox26.CheckState = CheckState.Unchecked
+            CheckBox25.CheckState = CheckState.Unchecked
+            CheckBox24.CheckState = CheckState.Unchecked
+            CheckBox23.CheckState = CheckState.Unchecked
+            CheckBox22.CheckState = CheckState.Unchecked
+            CheckBox21.CheckState = CheckState.Unchecked
+            CheckBox20.CheckState = CheckState.Unchecked
             OptionCheck11().CheckState = CheckState.Unchecked
             OptionCheck09().CheckState = CheckState.Unchecked
             OptionCheck07().CheckState = CheckState.Unchecked
             OptionCheck05().CheckState = CheckState.Unchecked
             OptionCheck03().CheckState = CheckState.Unchecked
-            GetCheckBox39().CheckState = CheckState.Unchecked
-            GetCheckBox37().CheckState = CheckState.Unchecked
-            GetCheckBox35().CheckState = CheckState.Unchecked
-            GetCheckBox33().CheckState = CheckState.Unchecked
-            GetCheckBox31().CheckState = CheckState.Unchecked
+            CheckBox39.CheckState = CheckState.Unchecked
+            CheckBox37.CheckState = CheckState.Unchecked
+            CheckBox35.CheckState = CheckState.Unchecked
+            CheckBox33.CheckState = CheckState.Unchecked
+            CheckBox31.CheckState = CheckState.Unchecked
             OptionCheck10().CheckState = CheckState.Unchecked
             OptionCheck08().CheckState = CheckState.Unchecked
             OptionCheck06().CheckState = CheckState.Unchecked
             OptionCheck04().CheckState = CheckState.Unchecked
             OptionCheck02().CheckState = CheckState.Unchecked
-            GetCheckBox38().CheckState = CheckState.Unchecked
-            GetCheckBox36().CheckState = CheckState.Unchecked
-            GetCheckBox34().CheckState = CheckState.Unchecked
-            GetCheckBox32().CheckState = CheckState.Unchecked
-            GetCheckBox30().CheckState = CheckState.Unchecked
+            CheckBox38.CheckState = CheckState.Unchecked
+            CheckBox36.CheckState = CheckState.Unchecked
+            CheckBox34.CheckState = CheckState.Unchecked
+            CheckBox32.CheckState = CheckState.Unchecked
+            CheckBox30.CheckState = CheckState.Unchecked
         Else
             ActionButton02().Enabled = False
             ' This is cleared, and the count below reset, so a second run replaces the first
@@ -301,18 +301,18 @@ Partial Public Class Form1
             If AcceptedRowCount = 1 Then
                 CaptionLabel03().Text = AcceptedRowCount.ToString + " RECORD COMBO FOUND "
                 ActionButton06().Enabled = True
-                ActionLabel06().ForeColor = Color.Red
+                PageLabel10().ForeColor = Color.Red
                 ActionButton13().Enabled = True
-                ActionLabel13().ForeColor = Color.Red
+                PageLabel09().ForeColor = Color.Red
                 ' This locks the exclusion boxes so the picks that produced the list cannot change
                 ' while it is shown. EnableAllChecks reverses it.
                 DisableAllChecks()
             Else
                 CaptionLabel03().Text = AcceptedRowCount.ToString + " RECORDS COMBO FOUND "
                 ActionButton06().Enabled = True
-                ActionLabel06().ForeColor = Color.Red
+                PageLabel10().ForeColor = Color.Red
                 ActionButton13().Enabled = True
-                ActionLabel13().ForeColor = Color.Red
+                PageLabel09().ForeColor = Color.Red
                 DisableAllChecks()
             End If
         End If
@@ -353,107 +353,107 @@ Partial Public Class Form1
     ''' EnableAllChecks. A box added to one list must be added to all three.
     ''' </summary>
     Private Sub DisableAllChecks()
-        GetCheckBox19().Enabled = False
-        GetCheckBox18().Enabled = False
-        GetCheckBox17().Enabled = False
-        GetCheckBox16().Enabled = False
-        GetCheckBox15().Enabled = False
-        GetCheckBox14().Enabled = False
-        GetCheckBox13().Enabled = False
-        GetCheckBox12().Enabled = False
-        GetCheckBox11().Enabled = False
-        GetCheckBox10().Enabled = False
-        GetCheckBox9().Enabled = False
-        GetCheckBox8().Enabled = False
-        GetCheckBox7().Enabled = False
-        GetCheckBox6().Enabled = False
-        GetCheckBox5().Enabled = False
-        GetCheckBox4().Enabled = False
-        GetCheckBox3().Enabled = False
-        GetCheckBox2().Enabled = False
-        GetCheckBox1().Enabled = False
-        GetCheckBox29().Enabled = False
-        GetCheckBox28().Enabled = False
-        GetCheckBox27().Enabled = False
-        GetCheckBox26().Enabled = False
-        GetCheckBox25().Enabled = False
-        GetCheckBox24().Enabled = False
-        GetCheckBox23().Enabled = False
-        GetCheckBox22().Enabled = False
-        GetCheckBox21().Enabled = False
-        GetCheckBox20().Enabled = False
+        CheckBox19.Enabled = False
+        CheckBox18.Enabled = False
+        CheckBox17.Enabled = False
+        CheckBox16.Enabled = False
+        CheckBox15.Enabled = False
+        CheckBox14.Enabled = False
+        CheckBox13.Enabled = False
+        CheckBox12.Enabled = False
+        CheckBox11.Enabled = False
+        CheckBox10.Enabled = False
+        CheckBox9.Enabled = False
+        CheckBox8.Enabled = False
+        CheckBox7.Enabled = False
+        CheckBox6.Enabled = False
+        CheckBox5.Enabled = False
+        CheckBox4.Enabled = False
+        CheckBox3.Enabled = False
+        CheckBox2.Enabled = False
+        CheckBox1.Enabled = False
+        CheckBox29.Enabled = False
+        CheckBox28.Enabled = False
+        CheckBox27.Enabled = False
+        CheckBox26.Enabled = False
+        CheckBox25.Enabled = False
+        CheckBox24.Enabled = False
+        CheckBox23.Enabled = False
+        CheckBox22.Enabled = False
+        CheckBox21.Enabled = False
+        CheckBox20.Enabled = False
         OptionCheck11().Enabled = False
         OptionCheck09().Enabled = False
         OptionCheck07().Enabled = False
         OptionCheck05().Enabled = False
         OptionCheck03().Enabled = False
-        GetCheckBox39().Enabled = False
-        GetCheckBox37().Enabled = False
-        GetCheckBox35().Enabled = False
-        GetCheckBox33().Enabled = False
-        GetCheckBox31().Enabled = False
+        CheckBox39.Enabled = False
+        CheckBox37.Enabled = False
+        CheckBox35.Enabled = False
+        CheckBox33.Enabled = False
+        CheckBox31.Enabled = False
         OptionCheck10().Enabled = False
         OptionCheck08().Enabled = False
         OptionCheck06().Enabled = False
         OptionCheck04().Enabled = False
         OptionCheck02().Enabled = False
-        GetCheckBox38().Enabled = False
-        GetCheckBox36().Enabled = False
-        GetCheckBox34().Enabled = False
-        GetCheckBox32().Enabled = False
-        GetCheckBox30().Enabled = False
+        CheckBox38.Enabled = False
+        CheckBox36.Enabled = False
+        CheckBox34.Enabled = False
+        CheckBox32.Enabled = False
+        CheckBox30.Enabled = False
     End Sub
 
     Private Sub EnableAllChecks()
-        GetCheckBox19().Enabled = True
-        GetCheckBox18().Enabled = True
-        GetCheckBox17().Enabled = True
-        GetCheckBox16().Enabled = True
-        GetCheckBox15().Enabled = True
-        GetCheckBox14().Enabled = True
-        GetCheckBox13().Enabled = True
-        GetCheckBox12().Enabled = True
-        GetCheckBox11().Enabled = True
-        GetCheckBox10().Enabled = True
-        GetCheckBox9().Enabled = True
-        GetCheckBox8().Enabled = True
-        GetCheckBox7().Enabled = True
-        GetCheckBox6().Enabled = True
-        GetCheckBox5().Enabled = True
-        GetCheckBox4().Enabled = True
-        GetCheckBox3().Enabled = True
-        GetCheckBox2().Enabled = True
-        GetCheckBox1().Enabled = True
-        GetCheckBox29().Enabled = True
-        GetCheckBox28().Enabled = True
-        GetCheckBox27().Enabled = True
-        GetCheckBox26().Enabled = True
-        GetCheckBox25().Enabled = True
-        GetCheckBox24().Enabled = True
-        GetCheckBox23().Enabled = True
-        GetCheckBox22().Enabled = True
-        GetCheckBox21().Enabled = True
-        GetCheckBox20().Enabled = True
+        CheckBox19.Enabled = True
+        CheckBox18.Enabled = True
+        CheckBox17.Enabled = True
+        CheckBox16.Enabled = True
+        CheckBox15.Enabled = True
+        CheckBox14.Enabled = True
+        CheckBox13.Enabled = True
+        CheckBox12.Enabled = True
+        CheckBox11.Enabled = True
+        CheckBox10.Enabled = True
+        CheckBox9.Enabled = True
+        CheckBox8.Enabled = True
+        CheckBox7.Enabled = True
+        CheckBox6.Enabled = True
+        CheckBox5.Enabled = True
+        CheckBox4.Enabled = True
+        CheckBox3.Enabled = True
+        CheckBox2.Enabled = True
+        CheckBox1.Enabled = True
+        CheckBox29.Enabled = True
+        CheckBox28.Enabled = True
+        CheckBox27.Enabled = True
+        CheckBox26.Enabled = True
+        CheckBox25.Enabled = True
+        CheckBox24.Enabled = True
+        CheckBox23.Enabled = True
+        CheckBox22.Enabled = True
+        CheckBox21.Enabled = True
+        CheckBox20.Enabled = True
         OptionCheck11().Enabled = True
         OptionCheck09().Enabled = True
         OptionCheck07().Enabled = True
         OptionCheck05().Enabled = True
         OptionCheck03().Enabled = True
-        GetCheckBox39().Enabled = True
-        GetCheckBox37().Enabled = True
-        GetCheckBox35().Enabled = True
-        GetCheckBox33().Enabled = True
-        GetCheckBox31().Enabled = True
+        CheckBox39.Enabled = True
+        CheckBox37.Enabled = True
+        CheckBox35.Enabled = True
+        CheckBox33.Enabled = True
+        CheckBox31.Enabled = True
         OptionCheck10().Enabled = True
         OptionCheck08().Enabled = True
         OptionCheck06().Enabled = True
         OptionCheck04().Enabled = True
         OptionCheck02().Enabled = True
-        GetCheckBox38().Enabled = True
-        GetCheckBox36().Enabled = True
-        GetCheckBox34().Enabled = True
-        GetCheckBox32().Enabled = True
-        GetCheckBox30().Enabled = True
+        CheckBox38.Enabled = True
+        CheckBox36.Enabled = True
+        CheckBox34.Enabled = True
+        CheckBox32.Enabled = True
+        CheckBox30.Enabled = True
     End Sub
 
     ''' <summary>
@@ -524,24 +524,24 @@ Partial Public Class Form1
             If FilteredCount = 1 Then
                 CaptionLabel04().Text = FilteredCount.ToString + " RECORD COMBO FOUND "
                 ActionButton07().Enabled = True
-                ActionLabel07().ForeColor = Color.Red
+                PageLabel06().ForeColor = Color.Red
                 ActionButton10().Enabled = True
-                ActionLabel10().ForeColor = Color.Red
+                PageLabel05().ForeColor = Color.Red
             Else
                 CaptionLabel04().Text = FilteredCount.ToString + " RECORDS COMBO FOUND "
                 ActionButton07().Enabled = True
-                ActionLabel07().ForeColor = Color.Red
+                PageLabel06().ForeColor = Color.Red
                 ActionButton10().Enabled = True
-                ActionLabel10().ForeColor = Color.Red
+                PageLabel05().ForeColor = Color.Red
             End If
         ElseIf OptionCheck20().CheckState = CheckState.Unchecked Then
             ' Unchecking undoes everything the checked branch set: the other option, the two
             ' actions, the caption and the list.
             OptionCheck19().Enabled = True
             ActionButton07().Enabled = False
-            ActionLabel07().ForeColor = Color.Black
+            PageLabel06().ForeColor = Color.Black
             ActionButton10().Enabled = False
-            ActionLabel10().ForeColor = Color.Black
+            PageLabel05().ForeColor = Color.Black
             CaptionLabel04().Text = String.Empty
             FilteredTable.Clear()
         End If
@@ -580,24 +580,24 @@ Partial Public Class Form1
             If SecondFilteredCount = 1 Then
                 CaptionLabel04().Text = SecondFilteredCount.ToString + " RECORD COMBO FOUND "
                 ActionButton07().Enabled = True
-                ActionLabel07().ForeColor = Color.Red
+                PageLabel06().ForeColor = Color.Red
                 ActionButton10().Enabled = True
-                ActionLabel10().ForeColor = Color.Red
+                PageLabel05().ForeColor = Color.Red
             Else
                 CaptionLabel04().Text = SecondFilteredCount.ToString + " RECORDS COMBO FOUND "
                 ActionButton07().Enabled = True
-                ActionLabel07().ForeColor = Color.Red
+                PageLabel06().ForeColor = Color.Red
                 ActionButton10().Enabled = True
-                ActionLabel10().ForeColor = Color.Red
+                PageLabel05().ForeColor = Color.Red
             End If
         ElseIf OptionCheck19().CheckState = CheckState.Unchecked Then
             ' This reverses the checked branch, so OptionCheck20 becomes usable again and the
             ' shared caption and actions are reset.
             OptionCheck20().Enabled = True
             ActionButton07().Enabled = False
-            ActionLabel07().ForeColor = Color.Black
+            PageLabel06().ForeColor = Color.Black
             ActionButton10().Enabled = False
-            ActionLabel10().ForeColor = Color.Black
+            PageLabel05().ForeColor = Color.Black
             CaptionLabel04().Text = String.Empty
             SecondFilteredTable.Clear()
         End If

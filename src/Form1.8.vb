@@ -85,24 +85,24 @@ Partial Public Class Form1
             ' Apart from the text, both branches set the controls the same way.
             If _insertedCountA = 1 Then
                 CaptionLabel05.Text = _insertedCountA.ToString & StringResolver.Lookup(-1175633219)
-                Button5.Enabled = True
-                CountCaptionLabel.ForeColor = Color.Red
+                ActionButton09.Enabled = True
+                PageLabel04.ForeColor = Color.Red
                 ActionButton11.Enabled = True
-                Button6.ForeColor = Color.Red
+                PageLabel03.ForeColor = Color.Red
             Else
                 CaptionLabel05.Text = _insertedCountA.ToString & StringResolver.Lookup(-1175633189)
-                Button5.Enabled = True
-                CountCaptionLabel.ForeColor = Color.Red
+                ActionButton09.Enabled = True
+                PageLabel04.ForeColor = Color.Red
                 ActionButton11.Enabled = True
-                Button6.ForeColor = Color.Red
+                PageLabel03.ForeColor = Color.Red
             End If
 
         ElseIf OptionCheck22.CheckState = CheckState.Unchecked Then
             OptionCheck21.Enabled = True
-            Button5.Enabled = False
-            CountCaptionLabel.ForeColor = Color.Black
+            ActionButton09.Enabled = False
+            PageLabel04.ForeColor = Color.Black
             ActionButton11.Enabled = False
-            Button6.ForeColor = Color.Black
+            PageLabel03.ForeColor = Color.Black
             CaptionLabel05.Text = String.Empty
             _checkedTable.Clear()
         End If
@@ -164,24 +164,24 @@ Partial Public Class Form1
 
             If _insertedCountB = 1 Then
                 CaptionLabel05.Text = _insertedCountB.ToString & StringResolver.Lookup(-1175633219)
-                Button5.Enabled = True
-                CountCaptionLabel.ForeColor = Color.Red
+                ActionButton09.Enabled = True
+                PageLabel04.ForeColor = Color.Red
                 ActionButton11.Enabled = True
-                Button6.ForeColor = Color.Red
+                PageLabel03.ForeColor = Color.Red
             Else
                 CaptionLabel05.Text = _insertedCountB.ToString & StringResolver.Lookup(-1175633189)
-                Button5.Enabled = True
-                CountCaptionLabel.ForeColor = Color.Red
+                ActionButton09.Enabled = True
+                PageLabel04.ForeColor = Color.Red
                 ActionButton11.Enabled = True
-                Button6.ForeColor = Color.Red
+                PageLabel03.ForeColor = Color.Red
             End If
 
         ElseIf OptionCheck21.CheckState = CheckState.Unchecked Then
             OptionCheck22.Enabled = True
-            Button5.Enabled = False
-            CountCaptionLabel.ForeColor = Color.Black
+            ActionButton09.Enabled = False
+            PageLabel04.ForeColor = Color.Black
             ActionButton11.Enabled = False
-            Button6.ForeColor = Color.Black
+            PageLabel03.ForeColor = Color.Black
             CaptionLabel05.Text = String.Empty
             _otherCheckedTable.Clear()
         End If
@@ -402,7 +402,7 @@ Partial Public Class Form1
     ''' threshold lets more rows through.
     ''' </summary>
     Private Sub OnMatchOptionOneToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetEnableCheckBox.CheckState = CheckState.Checked Then
+        If EnableCheckBox.CheckState = CheckState.Checked Then
             OptionCheck23.Enabled = False
             OptionCheck24.Enabled = False
             ' The threshold is reset first, so a value from another option cannot carry over. If
@@ -430,15 +430,15 @@ Partial Public Class Form1
             End If
             If _resultCount2 = 1 Then
                 CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633219)
-                Button2.Enabled = True
+                ActionButton15.Enabled = True
             Else
                 CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633189)
-                Button2.Enabled = True
+                ActionButton15.Enabled = True
             End If
-        ElseIf GetEnableCheckBox.CheckState = CheckState.Unchecked Then
+        ElseIf EnableCheckBox.CheckState = CheckState.Unchecked Then
             OptionCheck23.Enabled = True
             OptionCheck24.Enabled = True
-            Button2.Enabled = False
+            ActionButton15.Enabled = False
             CaptionLabel06.Text = String.Empty
             _matchTable.Clear()
         End If
@@ -449,7 +449,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub OnMatchOptionTwoToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If OptionCheck23.CheckState = CheckState.Checked Then
-            GetEnableCheckBox.Enabled = False
+            EnableCheckBox.Enabled = False
             OptionCheck24.Enabled = False
             _matchThreshold = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
@@ -469,16 +469,16 @@ Partial Public Class Form1
             End If
             If _resultCount2 = 1 Then
                 CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633219)
-                Button2.Enabled = True
+                ActionButton15.Enabled = True
             Else
                 CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633189)
-                Button2.Enabled = True
+                ActionButton15.Enabled = True
             End If
 
         ElseIf OptionCheck23.CheckState = CheckState.Unchecked Then
-            GetEnableCheckBox.Enabled = True
+            EnableCheckBox.Enabled = True
             OptionCheck24.Enabled = True
-            Button2.Enabled = False
+            ActionButton15.Enabled = False
             CaptionLabel06.Text = String.Empty
             _matchTable.Clear()
         End If
@@ -491,7 +491,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub OnMatchOptionThreeToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
         If OptionCheck24.CheckState = CheckState.Checked Then
-            GetEnableCheckBox.Enabled = False
+            EnableCheckBox.Enabled = False
             OptionCheck23.Enabled = False
             _matchThreshold = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
@@ -511,15 +511,15 @@ Partial Public Class Form1
             End If
             If _resultCount2 = 1 Then
                 CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633219)
-                Button2.Enabled = True
+                ActionButton15.Enabled = True
             Else
                 CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633189)
-                Button2.Enabled = True
+                ActionButton15.Enabled = True
             End If
         ElseIf OptionCheck24.CheckState = CheckState.Unchecked Then
-            GetEnableCheckBox.Enabled = True
+            EnableCheckBox.Enabled = True
             OptionCheck23.Enabled = True
-            Button2.Enabled = False
+            ActionButton15.Enabled = False
             CaptionLabel06.Text = String.Empty
             _matchTable.Clear()
         End If

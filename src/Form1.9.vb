@@ -341,7 +341,7 @@ Partial Public Class Form1
     '------------------------------------------------------------------------------------
     Private Sub OnResetClick(sender As Object, e As EventArgs)
 
-        Me.tabFrontEnd.SelectedTab = Me.tabStats
+        Me.MainTabControl.SelectedTab = Me.TabPage4
 
         ' Clear removes rows only, so the columns built by CreateColumns remain.
         _firstLineTable.Clear()
@@ -589,13 +589,13 @@ Partial Public Class Form1
                     End While
                 End Using
                 _table13.AcceptChanges()
-                cDATA_GRID_9.DataSource = _table13
+                DataGridView2.DataSource = _table13
 
             End If
 
             ' Fewer than 50 grid rows means nothing is written, because the loop below always
             ' reads grid rows 0 through 49.
-            If cDATA_GRID_9.Rows.Count < 50 Then
+            If DataGridView2.Rows.Count < 50 Then
                 MessageBox.Show("At least 50 rows of numbers are needed to save the stats.",
                                 Me.Text & cERROR1,
                                 MessageBoxButtons.OK,
@@ -610,20 +610,20 @@ Partial Public Class Form1
                     ' Exactly 50 rows are written, numbered 0 to 49, whatever the grid holds
                     ' beyond them.
                     While j <= 49
-                        For i = 0 To cDATA_GRID_9.Columns.Count - 1
+                        For i = 0 To DataGridView2.Columns.Count - 1
                             Dim sum As String
                             ' An empty cell becomes an empty field, so the line keeps the same
                             ' number of commas as the other lines.
-                            If Not TypeOf cDATA_GRID_9.Item(i, j).Value Is DBNull Then
+                            If Not TypeOf DataGridView2.Item(i, j).Value Is DBNull Then
 
-                                sum = CStr(cDATA_GRID_9.Item(i, j).Value)
+                                sum = CStr(DataGridView2.Item(i, j).Value)
 
                             Else
                                 sum = String.Empty
                             End If
                             ' The comma is added only between fields, never after the last one. A
                             ' row of 3, 12, 19, 27, 33, 41 becomes "3,12,19,27,33,41".
-                            If i = (cDATA_GRID_9.Columns.Count - 1) Then
+                            If i = (DataGridView2.Columns.Count - 1) Then
                                 row_selected_3 += sum
                             Else
                                 row_selected_3 = row_selected_3 + sum + cCOMMA

@@ -37,4 +37,78 @@ Public NotInheritable Class PrintReport
     Private Shared firstPage As Boolean = True
     Private Shared printHeader As Boolean = True
     Private Shared pageNumber As Short = 0
+
+    ''' <summary>
+    ''' Prints the grid to the default printer: a title, the column names and every row, over as
+    ''' many pages as the rows need.
+    ''' </summary>
+    Public Shared Sub Print(ByVal grid As DataGridView)
+        gridView = grid
+        titleText = grid.FindForm().Text
+        dateText = Date.Now.ToString("dd MMMM yyyy")
+        columnCount = CShort(grid.Columns.Count)
+        columnNames.Clear()
+        columnWidths.Clear()
+        rowValues.Clear()
+        For Each column As DataGridViewColumn In grid.Columns
+            columnNames.Add(column.HeaderText)
+            columnWidths.Add(column.Width)
+        Next
+        For Each row As DataGridViewRow In grid.Rows
+            If Not row.IsNewRow Then
+                Dim values(columnCount - 1) As String
+                For i = 0 To columnCount - 1
+                    values(i) = Convert.ToString(row.Cells(i).Value)
+                Next
+                rowValues.Add(values)
+            End If
+        Next
+        rowCount = CShort(rowValues.Count)
+        rowIndex = 0
+        pageNumber = 0
+        firstPage = True
+        textFormat = New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter}
+        headerFormat = New StringFormat With {.Alignment = StringAlignment.Center}
+        PrintDoc.DocumentName = titleText
+        PrintDoc.Print()
+    End Sub
+
+    ''' <summary>
+    ''' Draws one page: the title and date on the first page, the column names on every page, then
+    ''' rows until the page is full. Asks for another page while rows remain.
+    ''' </summary>
+    Private Shared Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDoc.PrintPage
+        Dim g = e.Graphics
+        Dim bounds = e.MarginBounds
+        pageWidth = CShort(bounds.Width)
+        pageHeight = CShort(bounds.Height)
+        pageNumber += 1S
+        Dim y As Single = bounds.Top
+        If firstPage Then
+            g.DrawString(titleText, titleFont, Brushes.Black, bounds.Left, y)
+            y += titleFont.GetHeight(g)
+            g.DrawString(dateText, normalFont, Brushes.Black, bounds.Left, y)
+            y += normalFont.GetHeight(g) * 2
+            firstPage = False
+        End If
+        Dim cellWidth As Single = pageWidth / Math.Max(1, columnCount)
+        Dim lineHeight = boldFont.GetHeight(g) + 4
+        If printHeader Then
+            For i = 0 To columnCount - 1
+                g.DrawString(CStr(columnNames(i)), boldFont, Brushes.Black, New RectangleF(bounds.Left + i * cellWidth, y, cellWidth, lineHeight), headerFormat)
+            Next
+            y += lineHeight
+            g.DrawLine(Pens.Black, bounds.Left, y, bounds.Right, y)
+        End If
+        While rowIndex < rowCount AndAlso y + lineHeight <= bounds.Bottom
+            Dim values = CType(rowValues(rowIndex), String())
+            For i = 0 To columnCount - 1
+                g.DrawString(values(i), normalFont, Brushes.Black, New RectangleF(bounds.Left + i * cellWidth, y, cellWidth, lineHeight), textFormat)
+            Next
+            y += lineHeight
+            rowIndex += 1S
+        End While
+        g.DrawString(pageNumber.ToString(), normalFont, Brushes.Black, bounds.Left, bounds.Bottom)
+        e.HasMorePages = rowIndex < rowCount
+    End Sub
 End Class

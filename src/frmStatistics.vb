@@ -1,0 +1,6 @@
+''' <summary>
+''' Opened from the History menu; it has no members of its own.
+''' </summary>
+Public Class frmStatistics
+    Inherits System.Windows.Forms.Form
+End Class
