@@ -123,7 +123,7 @@ Partial Public Class Form1
     ''' Runs on every cell format, so each header is rewritten many times per repaint. Keep it
     ''' cheap. Numbering is 1-based: row index 4 shows the looked-up prefix followed by 5.
     ''' </summary>
-    Private Sub SetRowHeaderNumber(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub SetRowHeaderNumber(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles ResultGrid.CellFormatting
         Me.ResultGrid.Rows(e.RowIndex).HeaderCell.Value = (StringResolver.Lookup(-1175621026) & (e.RowIndex + 1).ToString)
     End Sub
 
@@ -131,7 +131,7 @@ Partial Public Class Form1
     ''' Swaps the groups so that only GroupBox2 is usable while editing. Disabling ActionButton03
     ''' stops edit mode being entered twice.
     ''' </summary>
-    Private Sub OnEnableEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEnableEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton03.Click
         GroupBox2.Enabled = True
         GroupBox1.Enabled = False
         Me.ActionButton03.Enabled = False
@@ -146,7 +146,7 @@ Partial Public Class Form1
     ''' Undoes OnEnableEditClick. It also empties the text box and Label3, so unsaved input is
     ''' lost, and it locks ActionButton04 and ActionButton05 again.
     ''' </summary>
-    Private Sub OnCancelEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCancelEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton04.Click
         Me.RichTextBox1.Text = String.Empty
         Label3.Text = String.Empty
         Me.ActionButton03.Enabled = True
@@ -163,7 +163,7 @@ Partial Public Class Form1
     ''' Leaves the editing stage: GroupBox2 is locked, and GroupBox4 plus ActionButton02 are
     ''' opened for the selection stage.
     ''' </summary>
-    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton05.Click
         Me.GroupBox4.Enabled = True
         GroupBox2.Enabled = False
         Me.ActionButton04.Enabled = False
@@ -180,7 +180,7 @@ Partial Public Class Form1
     ''' here too, or it survives a clear. Each box that was checked raises its CheckedChanged and
     ''' CheckStateChanged handlers as it flips.
     ''' </summary>
-    Private Sub OnClearAllClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnClearAllClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ActionButton06.Click
         CheckBox19.CheckState = CheckState.Unchecked
         CheckBox18.CheckState = CheckState.Unchecked
         CheckBox17.CheckState = CheckState.Unchecked

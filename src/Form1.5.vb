@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' body does not test Checked, so it runs on both changes; the same holds for every handler in
     ''' this region.
     ''' </summary>
-    Private Sub RadioButtonLotto649DAYS_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButtonLotto649DAYS_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton07.Click
         SectionGroup01.Enabled = False
         ActionButton07.Enabled = False
         PageLabel06.ForeColor = Color.Black
@@ -32,7 +32,7 @@ Partial Public Class Form1
     ''' Opens SectionGroup01 and closes GroupBox3 with its button and toggle. Labels 03 and 04 go
     ''' back to black.
     ''' </summary>
-    Private Sub RadioButtonL649DRAW_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButtonL649DRAW_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton08.Click
         SectionGroup01.Enabled = True
         GroupBox3.Enabled = False
         ActionButton08.Enabled = False
@@ -44,7 +44,7 @@ Partial Public Class Form1
     ''' Closes SectionGroup02 and opens SectionGroup01 with ActionButton07, marking PageLabel06
     ''' red. Options 19 to 22 and both captions are cleared.
     ''' </summary>
-    Private Sub RadioButtonL649DMONTH_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButtonL649DMONTH_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton09.Click
         SectionGroup02.Enabled = False
         ActionButton09.Enabled = False
         PageLabel04.ForeColor = Color.Black
@@ -63,7 +63,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens SectionGroup02 and closes SectionGroup01 with both of its buttons.
     ''' </summary>
-    Private Sub RadioButtonLOTTO649MONTHLY_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButtonLOTTO649MONTHLY_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton10.Click
         SectionGroup02.Enabled = True
         SectionGroup01.Enabled = False
         ActionButton07.Enabled = False
@@ -74,7 +74,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens SectionGroup03 and closes SectionGroup02 with its toggle and button.
     ''' </summary>
-    Private Sub RadioButtonL649DDAY_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub RadioButtonL649DDAY_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton11.Click
         SectionGroup03.Enabled = True
         SectionGroup02.Enabled = False
         ActionButton09.Enabled = False
@@ -86,7 +86,7 @@ Partial Public Class Form1
     ''' Closes GroupBox3 and opens GroupBox4 with ActionButton06, marking PageLabel10
     ''' red. The entry text is cleared before EnableAllChecks runs.
     ''' </summary>
-    Private Sub OptionMode6_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OptionMode6_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton12.Click
         GroupBox3.Enabled = False
         ActionButton08.Enabled = False
         PageLabel07.ForeColor = Color.Black
@@ -101,14 +101,14 @@ Partial Public Class Form1
         ActionButton02.Enabled = True
         EnableAllChecks()
     End Sub
-    Private Sub OptionMode7_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OptionMode7_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton14.Click
         ' The controls are disabled before ConfigureResultsGrid runs, so they stay off even if
         ' that call fails.
         ActionButton15.Enabled = False
         ActionButton14.Enabled = False
         ConfigureResultsGrid()
     End Sub
-    Private Sub OptionMode8_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OptionMode8_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton13.Click
         ' Reverses OptionMode6: GroupBox3 opens again and GroupBox4 closes with both of its
         ' buttons.
         GroupBox3.Enabled = True
@@ -120,7 +120,7 @@ Partial Public Class Form1
         ActionButton01.Enabled = True
         RichTextBox2.Enabled = True
     End Sub
-    Private Sub OptionMode9_CheckedChanged(sender As Object, e As EventArgs)
+    Private Sub OptionMode9_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton15.Click
         ' The controls are switched before LoadRecords runs, so they keep their new state even if
         ' that call fails.
         SectionGroup03.Enabled = False
@@ -133,9 +133,9 @@ Partial Public Class Form1
 #End Region
 
     ''' <summary>
-    ''' Gives fourteen tables the same six columns, in the same order and with the same names.
-    ''' Changing one table's columns makes it differ from the rest. The columns are added to
-    ''' existing tables, so a second call adds a name that is already present.
+    ''' Gives fourteen tables six columns each, named as the code that fills each table reads
+    ''' them; tables read by position keep generic names. The columns are added to existing
+    ''' tables, so a second call adds a name that is already present.
     ''' </summary>
     Private Sub SetDataTable()
         Try
@@ -164,155 +164,155 @@ Partial Public Class Form1
             _table01.Columns.Add(_table01Column6)
 
             _table02Column1 = New DataColumn()
-            _table02Column1.ColumnName = "No"
+            _table02Column1.ColumnName = StringResolver.Lookup(-1175622921)
             SourceTable.Columns.Add(_table02Column1)
             _table02Column2 = New DataColumn()
-            _table02Column2.ColumnName = "Ticket No."
+            _table02Column2.ColumnName = StringResolver.Lookup(-1175623152)
             SourceTable.Columns.Add(_table02Column2)
             _table02Column3 = New DataColumn()
-            _table02Column3.ColumnName = "Name"
+            _table02Column3.ColumnName = StringResolver.Lookup(-1175622946)
             SourceTable.Columns.Add(_table02Column3)
             _table02Column4 = New DataColumn()
-            _table02Column4.ColumnName = "Phone"
+            _table02Column4.ColumnName = StringResolver.Lookup(-1175623028)
             SourceTable.Columns.Add(_table02Column4)
             _table02Column5 = New DataColumn()
-            _table02Column5.ColumnName = "Pay1/tix"
+            _table02Column5.ColumnName = StringResolver.Lookup(-1175622299)
             SourceTable.Columns.Add(_table02Column5)
             _table02Column6 = New DataColumn()
-            _table02Column6.ColumnName = "Timestamp"
+            _table02Column6.ColumnName = StringResolver.Lookup(-1175622324)
             SourceTable.Columns.Add(_table02Column6)
 
             _table03Column1 = New DataColumn()
-            _table03Column1.ColumnName = "No"
+            _table03Column1.ColumnName = "A"
             ResultTable.Columns.Add(_table03Column1)
             _table03Column2 = New DataColumn()
-            _table03Column2.ColumnName = "Ticket No."
+            _table03Column2.ColumnName = "B"
             ResultTable.Columns.Add(_table03Column2)
             _table03Column3 = New DataColumn()
-            _table03Column3.ColumnName = "Name"
+            _table03Column3.ColumnName = "C"
             ResultTable.Columns.Add(_table03Column3)
             _table03Column4 = New DataColumn()
-            _table03Column4.ColumnName = "Phone"
+            _table03Column4.ColumnName = "D"
             ResultTable.Columns.Add(_table03Column4)
             _table03Column5 = New DataColumn()
-            _table03Column5.ColumnName = "Pay1/tix"
+            _table03Column5.ColumnName = "E"
             ResultTable.Columns.Add(_table03Column5)
             _table03Column6 = New DataColumn()
-            _table03Column6.ColumnName = "Timestamp"
+            _table03Column6.ColumnName = "F"
             ResultTable.Columns.Add(_table03Column6)
 
             _table04Column1 = New DataColumn()
-            _table04Column1.ColumnName = "No"
+            _table04Column1.ColumnName = StringResolver.Lookup(-1175622921)
             HistoryTable.Columns.Add(_table04Column1)
             _table04Column2 = New DataColumn()
-            _table04Column2.ColumnName = "Ticket No."
+            _table04Column2.ColumnName = StringResolver.Lookup(-1175623152)
             HistoryTable.Columns.Add(_table04Column2)
             _table04Column3 = New DataColumn()
-            _table04Column3.ColumnName = "Name"
+            _table04Column3.ColumnName = StringResolver.Lookup(-1175622946)
             HistoryTable.Columns.Add(_table04Column3)
             _table04Column4 = New DataColumn()
-            _table04Column4.ColumnName = "Phone"
+            _table04Column4.ColumnName = StringResolver.Lookup(-1175623028)
             HistoryTable.Columns.Add(_table04Column4)
             _table04Column5 = New DataColumn()
-            _table04Column5.ColumnName = "Pay1/tix"
+            _table04Column5.ColumnName = StringResolver.Lookup(-1175622299)
             HistoryTable.Columns.Add(_table04Column5)
             _table04Column6 = New DataColumn()
-            _table04Column6.ColumnName = "Timestamp"
+            _table04Column6.ColumnName = StringResolver.Lookup(-1175622324)
             HistoryTable.Columns.Add(_table04Column6)
 
             _table05Column1 = New DataColumn()
-            _table05Column1.ColumnName = "No"
+            _table05Column1.ColumnName = "A"
             FilteredTable.Columns.Add(_table05Column1)
             _table05Column2 = New DataColumn()
-            _table05Column2.ColumnName = "Ticket No."
+            _table05Column2.ColumnName = "B"
             FilteredTable.Columns.Add(_table05Column2)
             _table05Column3 = New DataColumn()
-            _table05Column3.ColumnName = "Name"
+            _table05Column3.ColumnName = "C"
             FilteredTable.Columns.Add(_table05Column3)
             _table05Column4 = New DataColumn()
-            _table05Column4.ColumnName = "Phone"
+            _table05Column4.ColumnName = "D"
             FilteredTable.Columns.Add(_table05Column4)
             _table05Column5 = New DataColumn()
-            _table05Column5.ColumnName = "Pay1/tix"
+            _table05Column5.ColumnName = "E"
             FilteredTable.Columns.Add(_table05Column5)
             _table05Column6 = New DataColumn()
-            _table05Column6.ColumnName = "Timestamp"
+            _table05Column6.ColumnName = "F"
             FilteredTable.Columns.Add(_table05Column6)
 
             _table06Column1 = New DataColumn()
-            _table06Column1.ColumnName = "No"
+            _table06Column1.ColumnName = "A"
             SecondFilteredTable.Columns.Add(_table06Column1)
             _table06Column2 = New DataColumn()
-            _table06Column2.ColumnName = "Ticket No."
+            _table06Column2.ColumnName = "B"
             SecondFilteredTable.Columns.Add(_table06Column2)
             _table06Column3 = New DataColumn()
-            _table06Column3.ColumnName = "Name"
+            _table06Column3.ColumnName = "C"
             SecondFilteredTable.Columns.Add(_table06Column3)
             _table06Column4 = New DataColumn()
-            _table06Column4.ColumnName = "Phone"
+            _table06Column4.ColumnName = "D"
             SecondFilteredTable.Columns.Add(_table06Column4)
             _table06Column5 = New DataColumn()
-            _table06Column5.ColumnName = "Pay1/tix"
+            _table06Column5.ColumnName = "E"
             SecondFilteredTable.Columns.Add(_table06Column5)
             _table06Column6 = New DataColumn()
-            _table06Column6.ColumnName = "Timestamp"
+            _table06Column6.ColumnName = "F"
             SecondFilteredTable.Columns.Add(_table06Column6)
 
             _table07Column1 = New DataColumn()
-            _table07Column1.ColumnName = "No"
+            _table07Column1.ColumnName = StringResolver.Lookup(-1175622921)
             _checkedTable.Columns.Add(_table07Column1)
             _table07Column2 = New DataColumn()
-            _table07Column2.ColumnName = "Ticket No."
+            _table07Column2.ColumnName = StringResolver.Lookup(-1175623152)
             _checkedTable.Columns.Add(_table07Column2)
             _table07Column3 = New DataColumn()
-            _table07Column3.ColumnName = "Name"
+            _table07Column3.ColumnName = StringResolver.Lookup(-1175622946)
             _checkedTable.Columns.Add(_table07Column3)
             _table07Column4 = New DataColumn()
-            _table07Column4.ColumnName = "Phone"
+            _table07Column4.ColumnName = StringResolver.Lookup(-1175623028)
             _checkedTable.Columns.Add(_table07Column4)
             _table07Column5 = New DataColumn()
-            _table07Column5.ColumnName = "Pay1/tix"
+            _table07Column5.ColumnName = StringResolver.Lookup(-1175622299)
             _checkedTable.Columns.Add(_table07Column5)
             _table07Column6 = New DataColumn()
-            _table07Column6.ColumnName = "Timestamp"
+            _table07Column6.ColumnName = StringResolver.Lookup(-1175622324)
             _checkedTable.Columns.Add(_table07Column6)
 
             _table08Column1 = New DataColumn()
-            _table08Column1.ColumnName = "No"
+            _table08Column1.ColumnName = StringResolver.Lookup(-1175622921)
             _otherCheckedTable.Columns.Add(_table08Column1)
             _table08Column2 = New DataColumn()
-            _table08Column2.ColumnName = "Ticket No."
+            _table08Column2.ColumnName = StringResolver.Lookup(-1175623152)
             _otherCheckedTable.Columns.Add(_table08Column2)
             _table08Column3 = New DataColumn()
-            _table08Column3.ColumnName = "Name"
+            _table08Column3.ColumnName = StringResolver.Lookup(-1175622946)
             _otherCheckedTable.Columns.Add(_table08Column3)
             _table08Column4 = New DataColumn()
-            _table08Column4.ColumnName = "Phone"
+            _table08Column4.ColumnName = StringResolver.Lookup(-1175623028)
             _otherCheckedTable.Columns.Add(_table08Column4)
             _table08Column5 = New DataColumn()
-            _table08Column5.ColumnName = "Pay1/tix"
+            _table08Column5.ColumnName = StringResolver.Lookup(-1175622299)
             _otherCheckedTable.Columns.Add(_table08Column5)
             _table08Column6 = New DataColumn()
-            _table08Column6.ColumnName = "Timestamp"
+            _table08Column6.ColumnName = StringResolver.Lookup(-1175622324)
             _otherCheckedTable.Columns.Add(_table08Column6)
 
             _table09Column1 = New DataColumn()
-            _table09Column1.ColumnName = "No"
+            _table09Column1.ColumnName = StringResolver.Lookup(-1175622921)
             _matchTable.Columns.Add(_table09Column1)
             _table09Column2 = New DataColumn()
-            _table09Column2.ColumnName = "Ticket No."
+            _table09Column2.ColumnName = StringResolver.Lookup(-1175623152)
             _matchTable.Columns.Add(_table09Column2)
             _table09Column3 = New DataColumn()
-            _table09Column3.ColumnName = "Name"
+            _table09Column3.ColumnName = StringResolver.Lookup(-1175622946)
             _matchTable.Columns.Add(_table09Column3)
             _table09Column4 = New DataColumn()
-            _table09Column4.ColumnName = "Phone"
+            _table09Column4.ColumnName = StringResolver.Lookup(-1175623028)
             _matchTable.Columns.Add(_table09Column4)
             _table09Column5 = New DataColumn()
-            _table09Column5.ColumnName = "Pay1/tix"
+            _table09Column5.ColumnName = StringResolver.Lookup(-1175622299)
             _matchTable.Columns.Add(_table09Column5)
             _table09Column6 = New DataColumn()
-            _table09Column6.ColumnName = "Timestamp"
+            _table09Column6.ColumnName = StringResolver.Lookup(-1175622324)
             _matchTable.Columns.Add(_table09Column6)
 
             _table10Column1 = New DataColumn()
@@ -335,41 +335,41 @@ Partial Public Class Form1
             _table10.Columns.Add(_table10Column6)
 
             _table11Column1 = New DataColumn()
-            _table11Column1.ColumnName = "No"
+            _table11Column1.ColumnName = StringResolver.Lookup(-1175622921)
             _table11.Columns.Add(_table11Column1)
             _table11Column2 = New DataColumn()
-            _table11Column2.ColumnName = "Ticket No."
+            _table11Column2.ColumnName = StringResolver.Lookup(-1175623152)
             _table11.Columns.Add(_table11Column2)
             _table11Column3 = New DataColumn()
-            _table11Column3.ColumnName = "Name"
+            _table11Column3.ColumnName = StringResolver.Lookup(-1175622946)
             _table11.Columns.Add(_table11Column3)
             _table11Column4 = New DataColumn()
-            _table11Column4.ColumnName = "Phone"
+            _table11Column4.ColumnName = StringResolver.Lookup(-1175623028)
             _table11.Columns.Add(_table11Column4)
             _table11Column5 = New DataColumn()
-            _table11Column5.ColumnName = "Pay1/tix"
+            _table11Column5.ColumnName = StringResolver.Lookup(-1175622299)
             _table11.Columns.Add(_table11Column5)
             _table11Column6 = New DataColumn()
-            _table11Column6.ColumnName = "Timestamp"
+            _table11Column6.ColumnName = StringResolver.Lookup(-1175622324)
             _table11.Columns.Add(_table11Column6)
 
             _table12Column1 = New DataColumn()
-            _table12Column1.ColumnName = "No"
+            _table12Column1.ColumnName = "Sort_Number"
             _dataTable.Columns.Add(_table12Column1)
             _table12Column2 = New DataColumn()
-            _table12Column2.ColumnName = "Ticket No."
+            _table12Column2.ColumnName = "1st_Number"
             _dataTable.Columns.Add(_table12Column2)
             _table12Column3 = New DataColumn()
-            _table12Column3.ColumnName = "Name"
+            _table12Column3.ColumnName = "2nd_Number"
             _dataTable.Columns.Add(_table12Column3)
             _table12Column4 = New DataColumn()
-            _table12Column4.ColumnName = "Phone"
+            _table12Column4.ColumnName = "3rd_Number"
             _dataTable.Columns.Add(_table12Column4)
             _table12Column5 = New DataColumn()
-            _table12Column5.ColumnName = "Pay1/tix"
+            _table12Column5.ColumnName = "4th_Number"
             _dataTable.Columns.Add(_table12Column5)
             _table12Column6 = New DataColumn()
-            _table12Column6.ColumnName = "Timestamp"
+            _table12Column6.ColumnName = "5th_Number"
             _dataTable.Columns.Add(_table12Column6)
 
             _table13Column1 = New DataColumn()
@@ -392,22 +392,22 @@ Partial Public Class Form1
             _table13.Columns.Add(_table13Column6)
 
             _table14Column1 = New DataColumn()
-            _table14Column1.ColumnName = "No"
+            _table14Column1.ColumnName = "Num1"
             _dataTable2.Columns.Add(_table14Column1)
             _table14Column2 = New DataColumn()
-            _table14Column2.ColumnName = "Ticket No."
+            _table14Column2.ColumnName = "Num2"
             _dataTable2.Columns.Add(_table14Column2)
             _table14Column3 = New DataColumn()
-            _table14Column3.ColumnName = "Name"
+            _table14Column3.ColumnName = "Num3"
             _dataTable2.Columns.Add(_table14Column3)
             _table14Column4 = New DataColumn()
-            _table14Column4.ColumnName = "Phone"
+            _table14Column4.ColumnName = "Num4"
             _dataTable2.Columns.Add(_table14Column4)
             _table14Column5 = New DataColumn()
-            _table14Column5.ColumnName = "Pay1/tix"
+            _table14Column5.ColumnName = "Num5"
             _dataTable2.Columns.Add(_table14Column5)
             _table14Column6 = New DataColumn()
-            _table14Column6.ColumnName = "Timestamp"
+            _table14Column6.ColumnName = "Num6"
             _dataTable2.Columns.Add(_table14Column6)
         Catch ex As Exception
             ' Any failure shows this single message, including a duplicate column name from a
@@ -449,7 +449,7 @@ Partial Public Class Form1
     End Sub
 #End Region
 
-    Private Sub ResetToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ResetToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DropDown1Item1.Click
         MainTabControl.SelectedTab = TabPage2
         ' Setting CheckState raises the box's change events whenever its state actually changes.
         ' Any handlers for these boxes run here, before the tables below are cleared.

@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' 32 sets 48 and 30 sets 49. An Indeterminate state matches neither branch and leaves the
     ''' field as it was.
     ''' </summary>
-    Private Sub OnCheck45Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheck45Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox38.CheckedChanged
         If CheckBox38.CheckState = CheckState.Checked Then
             Number45 = 45
         ElseIf CheckBox38.CheckState = CheckState.Unchecked Then
@@ -14,7 +14,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck46Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheck46Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox36.CheckedChanged
         If CheckBox36.CheckState = CheckState.Checked Then
             Number46 = 46
         ElseIf CheckBox36.CheckState = CheckState.Unchecked Then
@@ -22,7 +22,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck47Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheck47Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox34.CheckedChanged
         If CheckBox34.CheckState = CheckState.Checked Then
             Number47 = 47
         ElseIf CheckBox34.CheckState = CheckState.Unchecked Then
@@ -30,7 +30,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck48Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheck48Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox32.CheckedChanged
         If CheckBox32.CheckState = CheckState.Checked Then
             Number48 = 48
         ElseIf CheckBox32.CheckState = CheckState.Unchecked Then
@@ -38,7 +38,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck49Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnCheck49Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox30.CheckedChanged
         If CheckBox30.CheckState = CheckState.Checked Then
             Number49 = 49
         ElseIf CheckBox30.CheckState = CheckState.Unchecked Then
@@ -46,7 +46,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnGenerateClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnGenerateClick(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton02.Click
         ' The field outlives the call, so it is reset here; without the reset a second click would
         ' add to the previous total. The boxes are read directly, not through the NumberN fields.
         ' Their order follows the control names, not the numbers they stand for.
@@ -462,7 +462,7 @@ Partial Public Class Form1
     ''' more. Example: 3 12 20 30 40 47 passes, 17 20 25 30 40 47 fails at position one, and 2 4 15
     ''' 30 40 47 fails at position two.
     ''' </summary>
-    Private Sub OnFirstFilterToggled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFirstFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck20.CheckedChanged
         ' Checking this box disables OptionCheck19, and unchecking it re-enables it. Only one of
         ' the two lists drives CaptionLabel04 and ActionButton07 and 10 at a time.
         If OptionCheck20().CheckState = CheckState.Checked Then
@@ -552,7 +552,7 @@ Partial Public Class Form1
     ''' same mutual exclusion with OptionCheck20. It also has no Try, so a cell CInt cannot convert
     ''' ends the handler with the table partly filled.
     ''' </summary>
-    Private Sub OnSecondFilterToggled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSecondFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck19.CheckedChanged
         If OptionCheck19().CheckState = CheckState.Checked Then
             OptionCheck20().Enabled = False
             SecondFilteredTable.Clear()

@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' consecutive numbers. Checking this option disables the other source option, so only one copy
     ''' table is filled at a time.
     ''' </summary>
-    Private Sub OnFirstSourceToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFirstSourceToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck22.CheckedChanged
         If OptionCheck22.CheckState = CheckState.Checked Then
             OptionCheck21.Enabled = False
             ' OptionCheck20 selects FilteredTable and OptionCheck19 selects SecondFilteredTable.
@@ -110,7 +110,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same as OnFirstSourceToggled, but it fills _otherCheckedTable and keeps every source row.
     ''' </summary>
-    Private Sub OnSecondSourceToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSecondSourceToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck21.CheckedChanged
         If OptionCheck21.CheckState = CheckState.Checked Then
             OptionCheck22.Enabled = False
             If OptionCheck20.CheckState = CheckState.Checked Then
@@ -401,7 +401,7 @@ Partial Public Class Form1
     ''' its own pair of thresholds: option one 2/1, option two 3/2, option three 4/3. A higher
     ''' threshold lets more rows through.
     ''' </summary>
-    Private Sub OnMatchOptionOneToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMatchOptionOneToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableCheckBox.CheckedChanged
         If EnableCheckBox.CheckState = CheckState.Checked Then
             OptionCheck23.Enabled = False
             OptionCheck24.Enabled = False
@@ -447,7 +447,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same as OnMatchOptionOneToggled, with thresholds 3 under 8000 rows and 2 from 8000 on.
     ''' </summary>
-    Private Sub OnMatchOptionTwoToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMatchOptionTwoToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck23.CheckedChanged
         If OptionCheck23.CheckState = CheckState.Checked Then
             EnableCheckBox.Enabled = False
             OptionCheck24.Enabled = False
@@ -489,7 +489,7 @@ Partial Public Class Form1
     ''' the sixth-number check in place, a candidate is then blocked only when it shares 5 or 6
     ''' numbers with a kept row.
     ''' </summary>
-    Private Sub OnMatchOptionThreeToggled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMatchOptionThreeToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck24.CheckedChanged
         If OptionCheck24.CheckState = CheckState.Checked Then
             EnableCheckBox.Enabled = False
             OptionCheck23.Enabled = False
