@@ -51,13 +51,18 @@ Public Class WizardTests
         _form.ActionButton01.PerformClick()
     End Sub
 
-    ' Every first number, the bands, no consecutive numbers, then the first overlap option.
-    Private Sub OverlapStep()
+    ' Every first number, the bands, then no consecutive numbers.
+    Private Sub ConsecutiveStep()
         FirstNumberStep("0")
         _form.ActionButton08.PerformClick()
         _form.OptionCheck20.Checked = True
         _form.ActionButton10.PerformClick()
         _form.OptionCheck22.Checked = True
+    End Sub
+
+    ' Then the first overlap option.
+    Private Sub OverlapStep()
+        ConsecutiveStep()
         _form.ActionButton11.PerformClick()
         _form.EnableCheckBox.Checked = True
     End Sub
@@ -160,11 +165,7 @@ Public Class WizardTests
     ' The consecutive box drops rows with two consecutive numbers; the other box keeps them all.
     <Fact>
     Public Sub TheConsecutiveStepDropsConsecutiveNumbers()
-        FirstNumberStep("0")
-        _form.ActionButton08.PerformClick()
-        _form.OptionCheck20.Checked = True
-        _form.ActionButton10.PerformClick()
-        _form.OptionCheck22.Checked = True
+        ConsecutiveStep()
         Assert.Equal({A, B, E}, Rows("_checkedTable"))
         Assert.Equal("3-1175633189", _form.CaptionLabel05.Text)
         _form.OptionCheck22.Checked = False
@@ -213,11 +214,7 @@ Public Class WizardTests
     ' Each back arrow reopens the step before it, its choices cleared; File > New starts again.
     <Fact>
     Public Sub TheBackArrowsReturnToTheEarlierStep()
-        FirstNumberStep("0")
-        _form.ActionButton08.PerformClick()
-        _form.OptionCheck20.Checked = True
-        _form.ActionButton10.PerformClick()
-        _form.OptionCheck22.Checked = True
+        ConsecutiveStep()
         _form.ActionButton09.PerformClick()
         Assert.True(_form.SectionGroup01.Enabled)
         Assert.False(_form.SectionGroup02.Enabled)
