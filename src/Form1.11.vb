@@ -491,10 +491,7 @@ Partial Public Class Form1
         Chart_Series_ = Nothing
     End Sub
 
-    ''' <summary>
-    ''' Event handler with no Handles clause, so it only runs if it is attached elsewhere.
-    ''' </summary>
-    Private Sub SelectMainTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectMainTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown2Item1.Click
         MainTabControl.SelectedTab = TabPage3
     End Sub
 

@@ -8,7 +8,7 @@ Partial Public Class Form1
     ''' from the application folder once, styles the grid, and shows the line count and the file's
     ''' date.
     ''' </summary>
-    Private Sub LoadDataFile(ByVal e As Object, ByVal [as] As System.EventArgs)
+    Private Sub LoadDataFile(ByVal e As Object, ByVal [as] As System.EventArgs) Handles PageButton4.Click
         'Added in order to avoid 'duplicating' numbers
         If _dataTable.Rows.Count > 0 Then
         Else
@@ -115,7 +115,7 @@ Partial Public Class Form1
     ''' This adds a zero-filled row at the top of the grid for new entry. If the table is empty and
     ''' numbers.txt exists, the file is loaded first. PageLabel15 and PageLabel16 are not updated here.
     ''' </summary>
-    Private Sub RefreshData(ByVal e As Object, ByVal [as] As System.EventArgs)
+    Private Sub RefreshData(ByVal e As Object, ByVal [as] As System.EventArgs) Handles PageButton3.Click
         Dim fCSV_fi As New FileInfo(Application.StartupPath & "\numbers.txt")
         ' Every branch below puts a zero-filled row at index 0, so the table always has at least
         ' one row when DataGridView3.Rows(0) is selected at the end.
@@ -249,7 +249,7 @@ Partial Public Class Form1
     ''' This replaces numbers.txt in the application folder with a file the user picks, then reloads
     ''' the grid from it. When a file already exists, the user must confirm first.
     ''' </summary>
-    Private Sub ImportDataFile(ByVal e As Object, ByVal [as] As System.EventArgs)
+    Private Sub ImportDataFile(ByVal e As Object, ByVal [as] As System.EventArgs) Handles PageButton2.Click
         Dim newFile_fi1 As New FileInfo(Application.StartupPath & "\numbers.txt")
         If newFile_fi1.Exists Then
             ' Answering No leaves both the file and the table untouched.

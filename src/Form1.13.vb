@@ -22,7 +22,7 @@ Partial Public Class Form1
     ''' Writes DataGridView3 to frequency.txt, copies it to myTEMPFile.txt and deletes
     ''' frequency.txt, so only the copy remains. An empty grid returns with no message.
     ''' </summary>
-    Private Sub ExportGridToFileAndCopy(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportGridToFileAndCopy(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles PageButton1.Click
         If DataGridView3.Rows.Count < 1 Then
             Exit Sub
         End If
@@ -59,27 +59,27 @@ Partial Public Class Form1
 
             Dim RowDesign As Color = Color.Blue
             With DataGridView3
-                .Columns("Num1").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("Num2").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("Num3").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("Num4").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("Num5").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("Num6").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("Sort_Number").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("1st_Number").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("2nd_Number").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("3rd_Number").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("4th_Number").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("5th_Number").DefaultCellStyle.ForeColor = RowDesign
                 .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
                 ' Sorting is turned off so the on-screen row order stays the order in which rows
                 ' were added.
-                .Columns("Num1").SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns("Num2").SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns("Num3").SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns("Num4").SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns("Num5").SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns("Num6").SortMode = DataGridViewColumnSortMode.NotSortable
-                .Columns("Num1").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                .Columns("Num2").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                .Columns("Num3").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                .Columns("Num4").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                .Columns("Num5").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
-                .Columns("Num6").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns("Sort_Number").SortMode = DataGridViewColumnSortMode.NotSortable
+                .Columns("1st_Number").SortMode = DataGridViewColumnSortMode.NotSortable
+                .Columns("2nd_Number").SortMode = DataGridViewColumnSortMode.NotSortable
+                .Columns("3rd_Number").SortMode = DataGridViewColumnSortMode.NotSortable
+                .Columns("4th_Number").SortMode = DataGridViewColumnSortMode.NotSortable
+                .Columns("5th_Number").SortMode = DataGridViewColumnSortMode.NotSortable
+                .Columns("Sort_Number").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns("1st_Number").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns("2nd_Number").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns("3rd_Number").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns("4th_Number").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
+                .Columns("5th_Number").AutoSizeMode = DataGridViewAutoSizeColumnMode.Fill
             End With
             ' Rows.Count is at least 1 here because of the check at the top, so the "0" branch is
             ' not reached after that check.
@@ -108,7 +108,7 @@ Partial Public Class Form1
     ''' Runs on cell formatting, so the header text is set as rows are drawn, numbered from 1. For
     ''' example, row index 0 shows "#1".
     ''' </summary>
-    Private Sub FormatFirstGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FormatFirstGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView3.CellFormatting
         DataGridView3.Rows(as1.RowIndex).HeaderCell.Value = "#" & (as1.RowIndex + 1).ToString
     End Sub
 
@@ -213,11 +213,11 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ShowSelectedTab(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ShowSelectedTab(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles DropDown1Item4.Click
         MainTabControl.SelectedTab = TabPage5
     End Sub
 
-    Private Sub LoadDrawsFromCsv(ByVal sender As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LoadDrawsFromCsv(ByVal sender As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' The table is cleared before the dialog opens, so cancelling the dialog still leaves no
         ' draws loaded.
         _dataTable2.Clear()
@@ -311,7 +311,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same numbering as the first grid, but with no "#" prefix.
     ''' </summary>
-    Private Sub FormatSecondGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs)
+    Private Sub FormatSecondGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView4.CellFormatting
         DataGridView4.Rows(as1.RowIndex).HeaderCell.Value = (as1.RowIndex + 1).ToString
     End Sub
 
@@ -319,7 +319,7 @@ Partial Public Class Form1
     ''' Counts, for each loaded draw, how many of its six numbers are among the player's six picks,
     ''' then tallies draws by that count. Draws with zero or one match are not tallied.
     ''' </summary>
-    Private Sub CountMatchesAgainstDraws(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub CountMatchesAgainstDraws(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles SubmitButton.Click
         Try
             If DataGridView4.Rows.Count < 1 Then
                 MessageBox.Show("No data to read ", Me.Text & StringResolver.Lookup(-1175628075), MessageBoxButtons.OK, MessageBoxIcon.Error)
