@@ -416,7 +416,7 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Sets the same axis ranges on both charts and binds two series to each. Each chart must
+    ''' Sets the axis ranges of both charts, each to its own numbers, and binds two series to each. Each chart must
     ''' already have a ChartArea at index 0 and series at indexes 0 and 1, or the indexers throw.
     ''' </summary>
     Private Sub ConfigureCharts()
@@ -427,7 +427,8 @@ Partial Public Class Form1
         Chart_Area_ = Chart1.ChartAreas(0)
         With Chart_Area_
             .AxisX.Minimum = 0
-            ' X runs from 0 to 26 in steps of 1 on both charts.
+            ' X runs in steps of 1: 0 to 26 here for numbers 1 to 25, 25 to 50 on the second chart
+            ' for numbers 26 to 49.
             .AxisX.Maximum = 26
             .AxisX.Interval = 1
             .AxisY.Minimum = 0
@@ -440,8 +441,8 @@ Partial Public Class Form1
         Chart_Area_ = Nothing
         Chart_Area_ = Chart2.ChartAreas(0)
         With Chart_Area_
-            .AxisX.Minimum = 0
-            .AxisX.Maximum = 26
+            .AxisX.Minimum = 25
+            .AxisX.Maximum = 50
             .AxisX.Interval = 1
             .AxisY.Minimum = 0
             .AxisY.Maximum = 35
@@ -456,9 +457,8 @@ Partial Public Class Form1
         Chart_Series_ = Chart1.Series(0)
         With Chart_Series_
             .Name = "Average"
-            ' Binds through DefaultView, with X from the Numbers column and Y from the Percentage
-            ' column.
-            .Points.DataBind(_firstLineTable.DefaultView, "Numbers", "Percentage", Nothing)
+            ' Binds through DefaultView, with X from the no column and Y from the percentage column.
+            .Points.DataBind(_firstLineTable.DefaultView, "no", "Percentage", Nothing)
             .ChartType = DataVisualization.Charting.SeriesChartType.Line
             .BorderWidth = 2
         End With
@@ -475,7 +475,7 @@ Partial Public Class Form1
         Chart_Series_ = Chart2.Series(0)
         With Chart_Series_
             .Name = "Average"
-            .Points.DataBind(_secondLineTable.DefaultView, "Numbers", "Percentage", Nothing)
+            .Points.DataBind(_secondLineTable.DefaultView, "no", "Percentage", Nothing)
             .ChartType = DataVisualization.Charting.SeriesChartType.Line
             .BorderWidth = 2
         End With

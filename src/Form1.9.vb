@@ -339,7 +339,7 @@ Partial Public Class Form1
     '------------------------------------------------------------------------------------
     '- This routine resets the stats tab Front End
     '------------------------------------------------------------------------------------
-    Private Sub OnResetClick(sender As Object, e As EventArgs)
+    Private Sub OnResetClick(sender As Object, e As EventArgs) Handles DropDown2Item2.Click
 
         Me.MainTabControl.SelectedTab = Me.TabPage4
 
@@ -462,55 +462,55 @@ Partial Public Class Form1
     '- This routine builds the tables to hold the stats
     '------------------------------------------------------------------------------------
     Private Sub CreateColumns()
-        ' Must run only once per table set, because adding a second column named "NUMERATOR" to
-        ' the same table throws. Each of the four tables gets the same three columns. No DataType
-        ' is set, so the columns hold strings.
+        ' Must run only once per table set, because adding a second column named "no" to the same
+        ' table throws. The two line tables get the columns BuildResultRows writes, the two column
+        ' tables those BuildFrequencyTables writes. No DataType is set, so the columns hold strings.
         _table15Column1 = New DataColumn
-        _table15Column1.ColumnName = "NUMERATOR"
+        _table15Column1.ColumnName = "no"
         _firstLineTable.Columns.Add(_table15Column1)
 
         _table15Column2 = New DataColumn
-        _table15Column2.ColumnName = "DENOMINATOR"
+        _table15Column2.ColumnName = "percentage"
         _firstLineTable.Columns.Add(_table15Column2)
 
         _table15Column3 = New DataColumn
-        _table15Column3.ColumnName = "AVERAGE"
+        _table15Column3.ColumnName = "summary"
         _firstLineTable.Columns.Add(_table15Column3)
 
         _table16Column1 = New DataColumn
-        _table16Column1.ColumnName = "NUMERATOR"
+        _table16Column1.ColumnName = "no"
         _secondLineTable.Columns.Add(_table16Column1)
 
         _table16Column2 = New DataColumn
-        _table16Column2.ColumnName = "DENOMINATOR"
+        _table16Column2.ColumnName = "percentage"
         _secondLineTable.Columns.Add(_table16Column2)
 
         _table16Column3 = New DataColumn
-        _table16Column3.ColumnName = "AVERAGE"
+        _table16Column3.ColumnName = "summary"
         _secondLineTable.Columns.Add(_table16Column3)
 
         _table17Column1 = New DataColumn
-        _table17Column1.ColumnName = "NUMERATOR"
+        _table17Column1.ColumnName = "Numbers"
         _firstColumnTable.Columns.Add(_table17Column1)
 
         _table17Column2 = New DataColumn
-        _table17Column2.ColumnName = "DENOMINATOR"
+        _table17Column2.ColumnName = "Percentage"
         _firstColumnTable.Columns.Add(_table17Column2)
 
         _table17Column3 = New DataColumn
-        _table17Column3.ColumnName = "AVERAGE"
+        _table17Column3.ColumnName = "Average"
         _firstColumnTable.Columns.Add(_table17Column3)
 
         _table18Column1 = New DataColumn
-        _table18Column1.ColumnName = "NUMERATOR"
+        _table18Column1.ColumnName = "Numbers"
         _secondColumnTable.Columns.Add(_table18Column1)
 
         _table18Column2 = New DataColumn
-        _table18Column2.ColumnName = "DENOMINATOR"
+        _table18Column2.ColumnName = "Percentage"
         _secondColumnTable.Columns.Add(_table18Column2)
 
         _table18Column3 = New DataColumn
-        _table18Column3.ColumnName = "AVERAGE"
+        _table18Column3.ColumnName = "Average"
         _secondColumnTable.Columns.Add(_table18Column3)
     End Sub
 

@@ -1745,6 +1745,7 @@ Partial Public Class Form1
         Me.Chart2.TabIndex = 2
         Me.Chart2.TabStop = False
         Me.Chart2.Text = StringResolver.Lookup(-1175618696)
+        Me.DataGridView2.AllowUserToAddRows = False
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(242, 384)
         Me.DataGridView2.Name = StringResolver.Lookup(-1175619455)

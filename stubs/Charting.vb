@@ -42,14 +42,14 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
 
-        ' Adds a point for each item of the source, X and Y read from the named fields.
+        ' Adds a point for each item of the source, X and Y read from the named fields (in any case).
         Public Sub DataBind(ByVal dataSource As Collections.IEnumerable, ByVal xField As String, ByVal yFields As String, ByVal otherFields As String)
             Clear()
             For Each record In dataSource
                 Dim properties = TypeDescriptor.GetProperties(record)
                 Add(New DataPoint With {
-                    .XValue = Convert.ToDouble(properties(xField).GetValue(record)),
-                    .YValues = {Convert.ToDouble(properties(yFields).GetValue(record))}})
+                    .XValue = Convert.ToDouble(properties.Find(xField, True).GetValue(record)),
+                    .YValues = {Convert.ToDouble(properties.Find(yFields, True).GetValue(record))}})
             Next
         End Sub
     End Class
@@ -85,7 +85,8 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         End Sub
 
         ' Draws the first area's axes, then each series over them: columns as bars, lines as a
-        ' polyline, scaled between the axis limits (or the points' own range where none is set).
+        ' polyline, scaled between the axis limits (or the points' own range where none is set)
+        ' and clipped to the plot, so points outside the limits are not drawn.
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
             MyBase.OnPaint(e)
             If ChartAreas.Count = 0 Then Return
@@ -108,6 +109,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Dim toX = Function(x As Double) CSng(plot.Left + (x - xMin) / (xMax - xMin) * plot.Width)
             Dim toY = Function(y As Double) CSng(plot.Bottom - (Math.Min(y, yMax) - yMin) / (yMax - yMin) * plot.Height)
             Dim colours = {Color.SteelBlue, Color.OrangeRed, Color.SeaGreen, Color.Purple}
+            g.SetClip(plot)
             For index = 0 To Series.Count - 1
                 Dim s = Series(index)
                 Dim colour = colours(index Mod colours.Length)
