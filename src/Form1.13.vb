@@ -115,7 +115,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Exports ResultGrid in the same comma-separated format to a path chosen by the user.
     ''' </summary>
-    Private Sub ExportGridWithSaveDialog(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportGridWithSaveDialog(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles DropDown1Item2.Click
         If ResultGrid.Rows.Count < 1 Then
             MessageBox.Show("There is no data to save. Please load data to save!", Me.Text & " - " & "No data", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
@@ -165,7 +165,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ConfigureGridSettings(ByVal e As System.Object, ByVal as1 As System.EventArgs)
+    Private Sub ConfigureGridSettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles DropDown1Item3.Click
         PrintReport.Print(ResultGrid)
     End Sub
 
@@ -173,7 +173,7 @@ Partial Public Class Form1
     ''' Same line format as the export above, but from ResultGrid. Here frequency.txt is kept next
     ''' to its myTEMPFile.txt copy.
     ''' </summary>
-    Private Sub ExportGridToFile(ByVal e As Object, ByVal as1 As System.EventArgs)
+    Private Sub ExportGridToFile(ByVal e As Object, ByVal as1 As System.EventArgs) Handles DropDown1Item5.Click
         If ResultGrid.Rows.Count < 1 Then
             MessageBox.Show("There is no data to copy. Please load data to copy!", Me.Text & " - " & "No data", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub

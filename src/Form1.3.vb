@@ -123,6 +123,26 @@ Partial Public Class Form1
     Friend WithEvents Separator2 As ToolStripSeparator
     Friend WithEvents Separator3 As ToolStripSeparator
     Friend WithEvents MainTabControl As TabControl
+    Friend WithEvents MainStatisticsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents KenoWinningNumbersStatisticsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ExchangeRateToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents PresetContextMenu As ContextMenuStrip
+    Friend WithEvents LoadPreset1ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset1ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset2ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset2ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset3ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset3ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset4ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset4ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset5ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset5ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset6ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset6ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset7ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset7ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents LoadPreset8ToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearPreset8ToolStripMenuItem As ToolStripMenuItem
 #End Region
 
 End Class

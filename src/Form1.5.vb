@@ -419,7 +419,7 @@ Partial Public Class Form1
     Private Sub CopyGridToClipboard()
         ' Zero selected cells means there is nothing to copy and is reported as an error. A
         ' positive count also guarantees that row 0 exists.
-        If ResultGrid.GetCellCount(DataGridViewElementStates.Selected) > 0 Then
+        If ResultGrid.SelectedCells.Count > 0 Then
             Try
                 ' Row 0 is added to the current selection before copying, so the first row is
                 ' always part of what is pasted, whatever else was selected.
@@ -438,10 +438,10 @@ Partial Public Class Form1
         End If
     End Sub
 #Region "Selection/Clipboard Copy"
-    Private Sub SelectAllToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SelectAllToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MenuItem01.Click
         ResultGrid.SelectAll()
     End Sub
-    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs)
+    Private Sub CopyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles MenuItem02.Click
         ' The copy mode must be set before GetClipboardContent runs, because that call reads it.
         ' Header names are left out, so only cell values are pasted.
         ResultGrid.ClipboardCopyMode = DataGridViewClipboardCopyMode.EnableWithoutHeaderText
@@ -579,20 +579,20 @@ Partial Public Class Form1
         DropDown1Item2.Enabled = False
         DropDown1Item3.Enabled = False
     End Sub
-    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DropDown3Item2.Click
         ' The help file path is built from the start folder, so the file must sit beside the
         ' executable.
         Help.ShowHelp(Me, Application.StartupPath + "\Six49ScanToolHelpFileV2.chm")
     End Sub
-    Private Sub MainStatisticsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub MainStatisticsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MainStatisticsToolStripMenuItem.Click
         ' Show is modeless, so this window stays open beside the main form. The Keno and
         ' exchange-rate windows use ShowDialog and block this form until they close.
         My.Forms.frmStatistics.Show()
     End Sub
-    Private Sub KenoWinningNumbersStatisticsToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub KenoWinningNumbersStatisticsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KenoWinningNumbersStatisticsToolStripMenuItem.Click
         My.Forms.frmKNWINNER.ShowDialog()
     End Sub
-    Private Sub WhatsNewToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub WhatsNewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DropDown3Item6.Click
         ' The file is looked up in the program's start folder and its full text is shown in one
         ' message box, with no length limit.
         Dim DirInfo As New FileInfo(Application.StartupPath + "\changes.txt")
@@ -608,65 +608,65 @@ Partial Public Class Form1
             End If
         End If
     End Sub
-    Private Sub LicenceToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LicenceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DropDown3Item3.Click
         MessageBox.Show("Contact Alex Sample    " + vbNewLine + " for your Licence!", Me.Text + " ABOUT", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
-    Private Sub ExchangeRateToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ExchangeRateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExchangeRateToolStripMenuItem.Click
         My.Forms.frmExchangeRates.ShowDialog()
     End Sub
-    Private Sub ExitToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+    Private Sub ExitToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles DropDown1Item6.Click
         Me.Close()
     End Sub
-    Private Sub LoadPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset1ToolStripMenuItem.Click
         ' Loading a preset replaces the box's whole text; nothing typed there before is kept.
         TextBox1.Text = StringResolver.Lookup(-1175621251)
     End Sub
     ''' <summary>
     ''' Every Clear Preset item empties the same box, whichever preset was loaded into it.
     ''' </summary>
-    Private Sub ClearPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset1ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset1ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset2ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175630248)
     End Sub
-    Private Sub ClearPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset2ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset3ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175630609)
     End Sub
-    Private Sub ClearPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset3ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset3ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset4ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175631194)
     End Sub
-    Private Sub ClearPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset4ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset4ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset5ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175630981)
     End Sub
-    Private Sub ClearPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset5ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset5ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset6ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175630981)
     End Sub
-    Private Sub ClearPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset6ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset6ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset7ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175630981)
     End Sub
-    Private Sub ClearPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset7ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset7ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
-    Private Sub LoadPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub LoadPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LoadPreset8ToolStripMenuItem.Click
         TextBox1.Text = StringResolver.Lookup(-1175631604)
     End Sub
-    Private Sub ClearPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub ClearPreset8ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearPreset8ToolStripMenuItem.Click
         TextBox1.Clear()
     End Sub
 

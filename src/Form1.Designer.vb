@@ -44,6 +44,9 @@ Partial Public Class Form1
         Me.DropDownButton2 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.DropDown2Item1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DropDown2Item2 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.MainStatisticsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KenoWinningNumbersStatisticsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ExchangeRateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Separator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.DropDownButton = New System.Windows.Forms.ToolStripDropDownButton()
         Me.DropDown3Item1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -231,6 +234,23 @@ Partial Public Class Form1
         Me.TabPage8 = New System.Windows.Forms.TabPage()
         Me.TabPage9 = New System.Windows.Forms.TabPage()
         Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.PresetContextMenu = New System.Windows.Forms.ContextMenuStrip(Me._components)
+        Me.LoadPreset1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset2ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset3ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset4ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset4ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset5ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset6ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset6ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset7ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset7ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoadPreset8ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearPreset8ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.GroupBox1.SuspendLayout()
         Me.GroupBox2.SuspendLayout()
         Me.ToolStrip1.SuspendLayout()
@@ -238,6 +258,7 @@ Partial Public Class Form1
         Me.GroupBox4.SuspendLayout()
         CType(Me.ResultGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ItemContextMenu.SuspendLayout()
+        Me.PresetContextMenu.SuspendLayout()
         Me.SectionGroup01.SuspendLayout()
         Me.SectionGroup02.SuspendLayout()
         Me.SectionGroup03.SuspendLayout()
@@ -442,7 +463,7 @@ Partial Public Class Form1
         Me.Separator1.Size = New System.Drawing.Size(6, 25)
         Me.DropDownButton2.AutoSize = False
         Me.DropDownButton2.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
-        Me.DropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DropDown2Item1, Me.DropDown2Item2})
+        Me.DropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DropDown2Item1, Me.DropDown2Item2, Me.MainStatisticsToolStripMenuItem, Me.KenoWinningNumbersStatisticsToolStripMenuItem, Me.ExchangeRateToolStripMenuItem})
         Me.DropDownButton2.Image = CType(resources.GetObject(StringResolver.Lookup(-1175623586)), System.Drawing.Image)
         Me.DropDownButton2.ImageTransparentColor = System.Drawing.Color.Magenta
         Me.DropDownButton2.Name = StringResolver.Lookup(-1175623557)
@@ -454,6 +475,15 @@ Partial Public Class Form1
         Me.DropDown2Item2.Name = StringResolver.Lookup(-1175623224)
         Me.DropDown2Item2.Size = New System.Drawing.Size(190, 22)
         Me.DropDown2Item2.Text = StringResolver.Lookup(-1175623186)
+        Me.MainStatisticsToolStripMenuItem.Name = "MainStatisticsToolStripMenuItem"
+        Me.MainStatisticsToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
+        Me.MainStatisticsToolStripMenuItem.Text = "Main statistics"
+        Me.KenoWinningNumbersStatisticsToolStripMenuItem.Name = "KenoWinningNumbersStatisticsToolStripMenuItem"
+        Me.KenoWinningNumbersStatisticsToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
+        Me.KenoWinningNumbersStatisticsToolStripMenuItem.Text = "Keno winning numbers statistics"
+        Me.ExchangeRateToolStripMenuItem.Name = "ExchangeRateToolStripMenuItem"
+        Me.ExchangeRateToolStripMenuItem.Size = New System.Drawing.Size(190, 22)
+        Me.ExchangeRateToolStripMenuItem.Text = "Exchange rate"
         Me.Separator2.Name = StringResolver.Lookup(-1175623417)
         Me.Separator2.Size = New System.Drawing.Size(6, 25)
         Me.DropDownButton.AutoSize = False
@@ -2249,10 +2279,62 @@ Partial Public Class Form1
         Me.TabPage9.Size = New System.Drawing.Size(1004, 642)
         Me.TabPage9.TabIndex = 8
         Me.TabPage9.Text = StringResolver.Lookup(-1175621098)
+        Me.TextBox1.ContextMenuStrip = Me.PresetContextMenu
         Me.TextBox1.Location = New System.Drawing.Point(397, 602)
         Me.TextBox1.Name = StringResolver.Lookup(-1175621115)
         Me.TextBox1.Size = New System.Drawing.Size(100, 20)
         Me.TextBox1.TabIndex = 1
+        Me.PresetContextMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoadPreset1ToolStripMenuItem, Me.ClearPreset1ToolStripMenuItem, Me.LoadPreset2ToolStripMenuItem, Me.ClearPreset2ToolStripMenuItem, Me.LoadPreset3ToolStripMenuItem, Me.ClearPreset3ToolStripMenuItem, Me.LoadPreset4ToolStripMenuItem, Me.ClearPreset4ToolStripMenuItem, Me.LoadPreset5ToolStripMenuItem, Me.ClearPreset5ToolStripMenuItem, Me.LoadPreset6ToolStripMenuItem, Me.ClearPreset6ToolStripMenuItem, Me.LoadPreset7ToolStripMenuItem, Me.ClearPreset7ToolStripMenuItem, Me.LoadPreset8ToolStripMenuItem, Me.ClearPreset8ToolStripMenuItem})
+        Me.PresetContextMenu.Name = "PresetContextMenu"
+        Me.PresetContextMenu.Size = New System.Drawing.Size(153, 356)
+        Me.LoadPreset1ToolStripMenuItem.Name = "LoadPreset1ToolStripMenuItem"
+        Me.LoadPreset1ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset1ToolStripMenuItem.Text = "Load preset 1"
+        Me.ClearPreset1ToolStripMenuItem.Name = "ClearPreset1ToolStripMenuItem"
+        Me.ClearPreset1ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset1ToolStripMenuItem.Text = "Clear preset 1"
+        Me.LoadPreset2ToolStripMenuItem.Name = "LoadPreset2ToolStripMenuItem"
+        Me.LoadPreset2ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset2ToolStripMenuItem.Text = "Load preset 2"
+        Me.ClearPreset2ToolStripMenuItem.Name = "ClearPreset2ToolStripMenuItem"
+        Me.ClearPreset2ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset2ToolStripMenuItem.Text = "Clear preset 2"
+        Me.LoadPreset3ToolStripMenuItem.Name = "LoadPreset3ToolStripMenuItem"
+        Me.LoadPreset3ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset3ToolStripMenuItem.Text = "Load preset 3"
+        Me.ClearPreset3ToolStripMenuItem.Name = "ClearPreset3ToolStripMenuItem"
+        Me.ClearPreset3ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset3ToolStripMenuItem.Text = "Clear preset 3"
+        Me.LoadPreset4ToolStripMenuItem.Name = "LoadPreset4ToolStripMenuItem"
+        Me.LoadPreset4ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset4ToolStripMenuItem.Text = "Load preset 4"
+        Me.ClearPreset4ToolStripMenuItem.Name = "ClearPreset4ToolStripMenuItem"
+        Me.ClearPreset4ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset4ToolStripMenuItem.Text = "Clear preset 4"
+        Me.LoadPreset5ToolStripMenuItem.Name = "LoadPreset5ToolStripMenuItem"
+        Me.LoadPreset5ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset5ToolStripMenuItem.Text = "Load preset 5"
+        Me.ClearPreset5ToolStripMenuItem.Name = "ClearPreset5ToolStripMenuItem"
+        Me.ClearPreset5ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset5ToolStripMenuItem.Text = "Clear preset 5"
+        Me.LoadPreset6ToolStripMenuItem.Name = "LoadPreset6ToolStripMenuItem"
+        Me.LoadPreset6ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset6ToolStripMenuItem.Text = "Load preset 6"
+        Me.ClearPreset6ToolStripMenuItem.Name = "ClearPreset6ToolStripMenuItem"
+        Me.ClearPreset6ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset6ToolStripMenuItem.Text = "Clear preset 6"
+        Me.LoadPreset7ToolStripMenuItem.Name = "LoadPreset7ToolStripMenuItem"
+        Me.LoadPreset7ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset7ToolStripMenuItem.Text = "Load preset 7"
+        Me.ClearPreset7ToolStripMenuItem.Name = "ClearPreset7ToolStripMenuItem"
+        Me.ClearPreset7ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset7ToolStripMenuItem.Text = "Clear preset 7"
+        Me.LoadPreset8ToolStripMenuItem.Name = "LoadPreset8ToolStripMenuItem"
+        Me.LoadPreset8ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.LoadPreset8ToolStripMenuItem.Text = "Load preset 8"
+        Me.ClearPreset8ToolStripMenuItem.Name = "ClearPreset8ToolStripMenuItem"
+        Me.ClearPreset8ToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ClearPreset8ToolStripMenuItem.Text = "Clear preset 8"
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Gainsboro
@@ -2280,6 +2362,7 @@ Partial Public Class Form1
         Me.GroupBox4.PerformLayout()
         CType(Me.ResultGrid, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ItemContextMenu.ResumeLayout(False)
+        Me.PresetContextMenu.ResumeLayout(False)
         Me.SectionGroup01.ResumeLayout(False)
         Me.SectionGroup01.PerformLayout()
         Me.SectionGroup02.ResumeLayout(False)

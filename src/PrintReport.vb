@@ -67,8 +67,6 @@ Public NotInheritable Class PrintReport
         rowIndex = 0
         pageNumber = 0
         firstPage = True
-        textFormat = New StringFormat With {.Trimming = StringTrimming.EllipsisCharacter}
-        headerFormat = New StringFormat With {.Alignment = StringAlignment.Center}
         PrintDoc.DocumentName = titleText
         PrintDoc.Print()
     End Sub
@@ -91,19 +89,22 @@ Public NotInheritable Class PrintReport
             y += normalFont.GetHeight(g) * 2
             firstPage = False
         End If
-        Dim cellWidth As Single = pageWidth / Math.Max(1, columnCount)
+        ' Each column is as wide as the widest column name, so the page holds them side by side.
+        Dim cellWidth As Single = 0
+        For i = 0 To columnCount - 1
+            cellWidth = Math.Max(cellWidth, g.MeasureString(CStr(columnNames(i)), boldFont).Width + 10)
+        Next
         Dim lineHeight = boldFont.GetHeight(g) + 4
         If printHeader Then
             For i = 0 To columnCount - 1
-                g.DrawString(CStr(columnNames(i)), boldFont, Brushes.Black, New RectangleF(bounds.Left + i * cellWidth, y, cellWidth, lineHeight), headerFormat)
+                g.DrawString(CStr(columnNames(i)), boldFont, Brushes.Black, bounds.Left + i * cellWidth, y)
             Next
             y += lineHeight
-            g.DrawLine(Pens.Black, bounds.Left, y, bounds.Right, y)
         End If
         While rowIndex < rowCount AndAlso y + lineHeight <= bounds.Bottom
             Dim values = CType(rowValues(rowIndex), String())
             For i = 0 To columnCount - 1
-                g.DrawString(values(i), normalFont, Brushes.Black, New RectangleF(bounds.Left + i * cellWidth, y, cellWidth, lineHeight), textFormat)
+                g.DrawString(values(i), normalFont, Brushes.Black, bounds.Left + i * cellWidth, y)
             Next
             y += lineHeight
             rowIndex += 1S

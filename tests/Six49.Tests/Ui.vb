@@ -4,7 +4,7 @@ Imports System.Reflection
 ''' Starts Form1 as the program does, and answers the dialogs that a job opens: a modal dialog
 ''' blocks the test's thread in its own message loop, where a timer on that thread still ticks.
 ''' </summary>
-Friend Class Ui
+Public Class Ui
     Implements IDisposable
 
     ' What each dialog showed, as "title: text", in the order they opened.

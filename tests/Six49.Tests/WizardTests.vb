@@ -1,71 +1,8 @@
 ''' <summary>
-''' The scan wizard on TabPage2, step by step, through the real buttons and boxes. The
-''' combinations all add up to 111 but F, whose numbers add up to 21.
+''' The scan wizard on TabPage2, step by step.
 ''' </summary>
 Public Class WizardTests
-    Implements IDisposable
-
-    Private Const A = "2 8 14 20 28 39"      ' inside every band
-    Private Const B = "1 6 12 18 36 38"      ' inside every band, first number 1
-    Private Const C = "2 4 15 25 30 35"      ' second number below its band
-    Private Const D = "2 6 12 25 26 40"      ' 25 and 26 are consecutive
-    Private Const E = "2 8 14 20 29 38"      ' shares four numbers with A
-    Private Const F = "5 10 15 22 27 32"     ' holds 5
-    Private Const G = "1 2 3 4 5 6"          ' adds up to 21
-
-    Private ReadOnly _form As Six49.Form1
-    Private ReadOnly _dialogs As Ui
-
-    Public Sub New()
-        File.WriteAllLines(Ui.Folder & "-1175632830",
-            {A, B, C, D, E, F, G}.Select(Function(line) line.Replace(" ", "-1175632796")))
-        File.WriteAllLines(Path.Combine(Ui.Folder, "NUMBER.TXT"), {"1,6,12,18,36,38", "3,9,17,26,33,44"})
-        _dialogs = Ui.Start(_form)
-        _form.DropDown1Item1.PerformClick()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        _form.Close()
-        _dialogs.Dispose()
-    End Sub
-
-    Private Function Rows(ByVal table As String) As String()
-        Return Ui.Table(_form, table).Rows.Cast(Of DataRow)().Select(Function(r) String.Join(" ", r.ItemArray)).ToArray()
-    End Function
-
-    Private Sub SumStep(ByVal total As String)
-        _form.OptionCheck17.Checked = True
-        _form.ActionButton03.PerformClick()
-        _form.RichTextBox1.Text = total
-        _form.Button1.PerformClick()
-    End Sub
-
-    ' Sum 111, ball 5 (box CheckBox15) excluded, then the first number.
-    Private Sub FirstNumberStep(ByVal first As String)
-        SumStep("111")
-        _form.ActionButton05.PerformClick()
-        _form.CheckBox15.Checked = True
-        _form.ActionButton02.PerformClick()
-        _form.ActionButton13.PerformClick()
-        _form.RichTextBox2.Text = first
-        _form.ActionButton01.PerformClick()
-    End Sub
-
-    ' Every first number, the bands, then no consecutive numbers.
-    Private Sub ConsecutiveStep()
-        FirstNumberStep("0")
-        _form.ActionButton08.PerformClick()
-        _form.OptionCheck20.Checked = True
-        _form.ActionButton10.PerformClick()
-        _form.OptionCheck22.Checked = True
-    End Sub
-
-    ' Then the first overlap option.
-    Private Sub OverlapStep()
-        ConsecutiveStep()
-        _form.ActionButton11.PerformClick()
-        _form.EnableCheckBox.Checked = True
-    End Sub
+    Inherits WizardWalk
 
     <Fact>
     Public Sub TheModeBoxOpensTheSumStep()
@@ -189,12 +126,9 @@ Public Class WizardTests
     ' Past winners from NUMBER.TXT are dropped, and the rest is shown in the results grid.
     <Fact>
     Public Sub PastWinnersAreDroppedAndTheResultsShown()
-        OverlapStep()
-        _form.ActionButton15.PerformClick()
+        ShowResults()
         Assert.Equal({A}, Rows("_table11"))
         Assert.True(_form.DropDown1Item2.Enabled AndAlso _form.DropDown1Item3.Enabled)
-        _form.ActionButton14.PerformClick()
-        Application.DoEvents()
         Assert.Equal(1, _form.ResultGrid.Rows.Count)
         Assert.Equal("28", _form.ResultGrid.Rows(0).Cells("-1175622299").FormattedValue)
         Assert.Equal("-11756210261", _form.ResultGrid.Rows(0).HeaderCell.Value)
