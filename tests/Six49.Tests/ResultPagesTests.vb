@@ -15,7 +15,6 @@ Public Class ResultPagesTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        _form.Close()
         _dialogs.Dispose()
     End Sub
 

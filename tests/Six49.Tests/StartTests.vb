@@ -15,7 +15,6 @@ Public Class StartTests
             Assert.True(form.GroupBox1.Enabled)
             Assert.False(form.GroupBox2.Enabled OrElse form.GroupBox4.Enabled OrElse form.SectionGroup03.Enabled OrElse form.ActionButton14.Enabled)
             Assert.Empty(dialogs.Seen)
-            form.Close()
         End Using
     End Sub
 

@@ -26,7 +26,6 @@ Public Class StatisticsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        _form.Close()
         _dialogs.Dispose()
     End Sub
 

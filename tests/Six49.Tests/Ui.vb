@@ -11,6 +11,7 @@ Public Class Ui
     Public ReadOnly Seen As New List(Of String)
     Private ReadOnly _replies As New Queue(Of Action(Of Form))
     Private WithEvents _timer As New Timer With {.Interval = 20}
+    Private _form As Form
 
     Public Shared ReadOnly Property Folder As String
         Get
@@ -18,10 +19,11 @@ Public Class Ui
         End Get
     End Property
 
-    ''' <summary>Creates and shows Form1, as the program's start does, with the given replies queued.</summary>
+    ''' <summary>Creates and shows Form1, as the program's start does, with the given replies queued; disposing closes it.</summary>
     Public Shared Function Start(ByRef form As Six49.Form1, ByVal ParamArray replies As Action(Of Form)()) As Ui
         Dim started As New Ui(replies)
         form = New Six49.Form1()
+        started._form = form
         form.Show()
         Application.DoEvents()
         Return started
@@ -74,6 +76,7 @@ Public Class Ui
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        _form?.Close()
         _timer.Dispose()
     End Sub
 End Class

@@ -25,7 +25,6 @@ Public MustInherit Class WizardWalk
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        _form.Close()
         _dialogs.Dispose()
     End Sub
 
