@@ -43,16 +43,13 @@ Public NotInheritable Class PrintReport
     ''' many pages as the rows need.
     ''' </summary>
     Public Shared Sub Print(ByVal grid As DataGridView)
-        gridView = grid
         titleText = grid.FindForm().Text
         dateText = Date.Now.ToString("dd MMMM yyyy")
         columnCount = CShort(grid.Columns.Count)
         columnNames.Clear()
-        columnWidths.Clear()
         rowValues.Clear()
         For Each column As DataGridViewColumn In grid.Columns
             columnNames.Add(column.HeaderText)
-            columnWidths.Add(column.Width)
         Next
         For Each row As DataGridViewRow In grid.Rows
             If Not row.IsNewRow Then
@@ -78,8 +75,6 @@ Public NotInheritable Class PrintReport
     Private Shared Sub PrintDoc_PrintPage(ByVal sender As Object, ByVal e As PrintPageEventArgs) Handles PrintDoc.PrintPage
         Dim g = e.Graphics
         Dim bounds = e.MarginBounds
-        pageWidth = CShort(bounds.Width)
-        pageHeight = CShort(bounds.Height)
         pageNumber += 1S
         Dim y As Single = bounds.Top
         If firstPage Then
