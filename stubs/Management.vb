@@ -5,21 +5,13 @@ Imports System.IO
 
 Namespace System.Management
 
+    ' The machine has one of each device the key asks for, so the class asked for picks nothing.
     Public Class SelectQuery
-        Public ReadOnly Property ClassName As String
-
         Public Sub New(ByVal className As String)
-            Me.ClassName = className
         End Sub
     End Class
 
     Public Class ManagementObject
-        Private ReadOnly _className As String
-
-        Friend Sub New(ByVal className As String)
-            _className = className
-        End Sub
-
         Default Public ReadOnly Property Item(ByVal propertyName As String) As Object
             Get
                 Select Case propertyName
@@ -63,15 +55,11 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectSearcher
-        Private ReadOnly _query As SelectQuery
-
         Public Sub New(ByVal query As SelectQuery)
-            _query = query
         End Sub
 
-        ' This machine has one of each device the key asks for.
         Public Function [Get]() As ManagementObjectCollection
-            Return New ManagementObjectCollection From {New ManagementObject(_query.ClassName)}
+            Return New ManagementObjectCollection From {New ManagementObject()}
         End Function
     End Class
 End Namespace

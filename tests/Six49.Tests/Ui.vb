@@ -30,9 +30,7 @@ Public Class Ui
     End Function
 
     Public Sub New(ByVal ParamArray replies As Action(Of Form)())
-        For Each reply In replies
-            _replies.Enqueue(reply)
-        Next
+        Expect(replies)
         _timer.Start()
     End Sub
 
