@@ -42,6 +42,9 @@ Namespace System.Windows.Forms.DataVisualization.Charting
     Public Class DataPointCollection
         Inherits Collection(Of DataPoint)
 
+        ' The chart whose series holds these points, redrawn after each bind.
+        Friend Owner As Control
+
         ' Adds a point for each item of the source, X and Y read from the named fields (in any case).
         Public Sub DataBind(ByVal dataSource As Collections.IEnumerable, ByVal xField As String, ByVal yFields As String, ByVal otherFields As String)
             Clear()
@@ -51,6 +54,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     .XValue = Convert.ToDouble(properties.Find(xField, True).GetValue(record)),
                     .YValues = {Convert.ToDouble(properties.Find(yFields, True).GetValue(record))}})
             Next
+            Owner?.Invalidate()
         End Sub
     End Class
 
@@ -71,11 +75,12 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property Palette As ChartColorPalette
         Public ReadOnly Property ChartAreas As New Collection(Of ChartArea)
         Public ReadOnly Property Legends As New Collection(Of Legend)
-        Public ReadOnly Property Series As New Collection(Of Series)
+        Public ReadOnly Property Series As New ObservableCollection(Of Series)
 
         Public Sub New()
             DoubleBuffered = True
             BackColor = Color.White
+            AddHandler Series.CollectionChanged, Sub(sender, e) e.NewItems?.Cast(Of Series)().ToList().ForEach(Sub(s) s.Points.Owner = Me)
         End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
