@@ -51,16 +51,16 @@ Public Class Ui
         _timer.Start()
     End Sub
 
-    ''' <summary>A reply that presses the dialog's button with this text.</summary>
-    Public Shared Function Press(ByVal caption As String) As Action(Of Form)
-        Return Sub(dialog) Controls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
+    ''' <summary>A reply that presses the dialog's first button with one of these texts.</summary>
+    Public Shared Function Press(ByVal ParamArray captions As String()) As Action(Of Form)
+        Return Sub(dialog) Controls(dialog).OfType(Of Button)().First(Function(b) captions.Contains(b.Text.Replace("&", ""))).PerformClick()
     End Function
 
     ''' <summary>A reply that types this path into a file dialog and presses its Open or Save button.</summary>
     Public Shared Function Choose(ByVal path As String) As Action(Of Form)
         Return Sub(dialog)
                    Controls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = path
-                   Controls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open" OrElse b.Text.Replace("&", "") = "Save").PerformClick()
+                   Press("Open", "Save")(dialog)
                End Sub
     End Function
 
