@@ -14,56 +14,58 @@ Partial Public Class Form1
         Try
             ' Integer divided by Integer with "/" gives a Double, and storing it in an Integer
             ' field rounds it. Half values round to the even neighbour: 300 / 37 = 8.1 becomes 8,
-            ' 100 / 8 = 12.5 becomes 12, 300 / 40 = 7.5 becomes 8.
-            _expectedGap1 = _firstFileDrawCount / _drawCount1
-            _expectedGap2 = _firstFileDrawCount / _drawCount2
-            _expectedGap3 = _firstFileDrawCount / _drawCount3
-            _expectedGap4 = _firstFileDrawCount / _drawCount4
-            _expectedGap5 = _firstFileDrawCount / _drawCount5
-            _expectedGap6 = _firstFileDrawCount / _drawCount6
-            _expectedGap7 = _firstFileDrawCount / _drawCount7
-            _expectedGap8 = _firstFileDrawCount / _drawCount8
-            _expectedGap9 = _firstFileDrawCount / _drawCount9
-            _expectedGap10 = _firstFileDrawCount / _drawCount10
-            _expectedGap11 = _firstFileDrawCount / _drawCount11
-            _expectedGap12 = _firstFileDrawCount / _drawCount12
-            _expectedGap13 = _firstFileDrawCount / _drawCount13
-            _expectedGap14 = _firstFileDrawCount / _drawCount14
-            _expectedGap15 = _firstFileDrawCount / _drawCount15
-            _expectedGap16 = _firstFileDrawCount / _drawCount16
-            _expectedGap17 = _firstFileDrawCount / _drawCount17
-            _expectedGap18 = _firstFileDrawCount / _drawCount18
-            _expectedGap19 = _firstFileDrawCount / _drawCount19
-            _expectedGap20 = _firstFileDrawCount / _drawCount20
-            _expectedGap21 = _firstFileDrawCount / _drawCount21
-            _expectedGap22 = _firstFileDrawCount / _drawCount22
-            _expectedGap23 = _firstFileDrawCount / _drawCount23
-            _expectedGap24 = _firstFileDrawCount / _drawCount24
-            _expectedGap25 = _firstFileDrawCount / _drawCount25
-            _expectedGap26 = _firstFileDrawCount / _drawCount26
-            _expectedGap27 = _firstFileDrawCount / _drawCount27
-            _expectedGap28 = _firstFileDrawCount / _drawCount28
-            _expectedGap29 = _firstFileDrawCount / _drawCount29
-            _expectedGap30 = _firstFileDrawCount / _drawCount30
-            _expectedGap31 = _firstFileDrawCount / _drawCount31
-            _expectedGap32 = _firstFileDrawCount / _drawCount32
-            _expectedGap33 = _firstFileDrawCount / _drawCount33
-            _expectedGap34 = _firstFileDrawCount / _drawCount34
-            _expectedGap35 = _firstFileDrawCount / _drawCount35
-            _expectedGap36 = _firstFileDrawCount / _drawCount36
-            _expectedGap37 = _firstFileDrawCount / _drawCount37
-            _expectedGap38 = _firstFileDrawCount / _drawCount38
-            _expectedGap39 = _firstFileDrawCount / _drawCount39
-            _expectedGap40 = _firstFileDrawCount / _drawCount40
-            _expectedGap41 = _firstFileDrawCount / _drawCount41
-            _expectedGap42 = _firstFileDrawCount / _drawCount42
-            _expectedGap43 = _firstFileDrawCount / _drawCount43
-            _expectedGap44 = _firstFileDrawCount / _drawCount44
-            _expectedGap45 = _firstFileDrawCount / _drawCount45
-            _expectedGap46 = _firstFileDrawCount / _drawCount46
-            _expectedGap47 = _firstFileDrawCount / _drawCount47
-            _expectedGap48 = _firstFileDrawCount / _drawCount48
-            _expectedGap49 = _firstFileDrawCount / _drawCount49
+            ' 100 / 8 = 12.5 becomes 12, 300 / 40 = 7.5 becomes 8. A ball never drawn gives
+            ' Infinity, which Math.Min caps at the draw count; with no draws at all the NaN
+            ' result throws.
+            _expectedGap1 = Math.Min(_firstFileDrawCount / _drawCount1, _firstFileDrawCount)
+            _expectedGap2 = Math.Min(_firstFileDrawCount / _drawCount2, _firstFileDrawCount)
+            _expectedGap3 = Math.Min(_firstFileDrawCount / _drawCount3, _firstFileDrawCount)
+            _expectedGap4 = Math.Min(_firstFileDrawCount / _drawCount4, _firstFileDrawCount)
+            _expectedGap5 = Math.Min(_firstFileDrawCount / _drawCount5, _firstFileDrawCount)
+            _expectedGap6 = Math.Min(_firstFileDrawCount / _drawCount6, _firstFileDrawCount)
+            _expectedGap7 = Math.Min(_firstFileDrawCount / _drawCount7, _firstFileDrawCount)
+            _expectedGap8 = Math.Min(_firstFileDrawCount / _drawCount8, _firstFileDrawCount)
+            _expectedGap9 = Math.Min(_firstFileDrawCount / _drawCount9, _firstFileDrawCount)
+            _expectedGap10 = Math.Min(_firstFileDrawCount / _drawCount10, _firstFileDrawCount)
+            _expectedGap11 = Math.Min(_firstFileDrawCount / _drawCount11, _firstFileDrawCount)
+            _expectedGap12 = Math.Min(_firstFileDrawCount / _drawCount12, _firstFileDrawCount)
+            _expectedGap13 = Math.Min(_firstFileDrawCount / _drawCount13, _firstFileDrawCount)
+            _expectedGap14 = Math.Min(_firstFileDrawCount / _drawCount14, _firstFileDrawCount)
+            _expectedGap15 = Math.Min(_firstFileDrawCount / _drawCount15, _firstFileDrawCount)
+            _expectedGap16 = Math.Min(_firstFileDrawCount / _drawCount16, _firstFileDrawCount)
+            _expectedGap17 = Math.Min(_firstFileDrawCount / _drawCount17, _firstFileDrawCount)
+            _expectedGap18 = Math.Min(_firstFileDrawCount / _drawCount18, _firstFileDrawCount)
+            _expectedGap19 = Math.Min(_firstFileDrawCount / _drawCount19, _firstFileDrawCount)
+            _expectedGap20 = Math.Min(_firstFileDrawCount / _drawCount20, _firstFileDrawCount)
+            _expectedGap21 = Math.Min(_firstFileDrawCount / _drawCount21, _firstFileDrawCount)
+            _expectedGap22 = Math.Min(_firstFileDrawCount / _drawCount22, _firstFileDrawCount)
+            _expectedGap23 = Math.Min(_firstFileDrawCount / _drawCount23, _firstFileDrawCount)
+            _expectedGap24 = Math.Min(_firstFileDrawCount / _drawCount24, _firstFileDrawCount)
+            _expectedGap25 = Math.Min(_firstFileDrawCount / _drawCount25, _firstFileDrawCount)
+            _expectedGap26 = Math.Min(_firstFileDrawCount / _drawCount26, _firstFileDrawCount)
+            _expectedGap27 = Math.Min(_firstFileDrawCount / _drawCount27, _firstFileDrawCount)
+            _expectedGap28 = Math.Min(_firstFileDrawCount / _drawCount28, _firstFileDrawCount)
+            _expectedGap29 = Math.Min(_firstFileDrawCount / _drawCount29, _firstFileDrawCount)
+            _expectedGap30 = Math.Min(_firstFileDrawCount / _drawCount30, _firstFileDrawCount)
+            _expectedGap31 = Math.Min(_firstFileDrawCount / _drawCount31, _firstFileDrawCount)
+            _expectedGap32 = Math.Min(_firstFileDrawCount / _drawCount32, _firstFileDrawCount)
+            _expectedGap33 = Math.Min(_firstFileDrawCount / _drawCount33, _firstFileDrawCount)
+            _expectedGap34 = Math.Min(_firstFileDrawCount / _drawCount34, _firstFileDrawCount)
+            _expectedGap35 = Math.Min(_firstFileDrawCount / _drawCount35, _firstFileDrawCount)
+            _expectedGap36 = Math.Min(_firstFileDrawCount / _drawCount36, _firstFileDrawCount)
+            _expectedGap37 = Math.Min(_firstFileDrawCount / _drawCount37, _firstFileDrawCount)
+            _expectedGap38 = Math.Min(_firstFileDrawCount / _drawCount38, _firstFileDrawCount)
+            _expectedGap39 = Math.Min(_firstFileDrawCount / _drawCount39, _firstFileDrawCount)
+            _expectedGap40 = Math.Min(_firstFileDrawCount / _drawCount40, _firstFileDrawCount)
+            _expectedGap41 = Math.Min(_firstFileDrawCount / _drawCount41, _firstFileDrawCount)
+            _expectedGap42 = Math.Min(_firstFileDrawCount / _drawCount42, _firstFileDrawCount)
+            _expectedGap43 = Math.Min(_firstFileDrawCount / _drawCount43, _firstFileDrawCount)
+            _expectedGap44 = Math.Min(_firstFileDrawCount / _drawCount44, _firstFileDrawCount)
+            _expectedGap45 = Math.Min(_firstFileDrawCount / _drawCount45, _firstFileDrawCount)
+            _expectedGap46 = Math.Min(_firstFileDrawCount / _drawCount46, _firstFileDrawCount)
+            _expectedGap47 = Math.Min(_firstFileDrawCount / _drawCount47, _firstFileDrawCount)
+            _expectedGap48 = Math.Min(_firstFileDrawCount / _drawCount48, _firstFileDrawCount)
+            _expectedGap49 = Math.Min(_firstFileDrawCount / _drawCount49, _firstFileDrawCount)
 
             ' NewRow returns a row that is not yet attached to the table. It only becomes part of
             ' the table at Rows.Add. The same field is reused for every ball, which is why each
@@ -430,9 +432,9 @@ Partial Public Class Form1
             _firstLineTable.AcceptChanges()
             _secondLineTable.AcceptChanges()
         Catch ex As Exception
-            ' The same message is shown whatever the exception was, and the exception itself is
-            ' not reported. Rows added before the failure remain in the tables.
-            MessageBox.Show("System might be busy. Please try again.", Me.Text + " Error in calcprobabilities", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' The same message is shown whatever the exception was, followed by the exception's
+            ' own text. Rows added before the failure remain in the tables.
+            MessageBox.Show("System might be busy. Please try again." & vbNewLine & ex.Message, Me.Text + " Error in calcprobabilities", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 

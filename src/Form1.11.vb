@@ -8,58 +8,59 @@ Partial Public Class Form1
     Private Sub BuildFrequencyTables()
         Try
             ' The / operator gives a Double, and storing it in an Integer rounds to nearest with
-            ' ties to even. For example, 600 draws and 70 hits gives 8.571, stored as 9. If a
-            ' tally is 0, the result is Infinity, or NaN when the draw count is also 0. The
-            ' conversion then throws, and the catch below is reached before any row is added.
-            _number1Interval = _secondFileDrawCount / _hitTally1
-            _number2Interval = _secondFileDrawCount / _hitTally2
-            _number3Interval = _secondFileDrawCount / _hitTally3
-            _number4Interval = _secondFileDrawCount / _hitTally4
-            _number5Interval = _secondFileDrawCount / _hitTally5
-            _number6Interval = _secondFileDrawCount / _hitTally6
-            _number7Interval = _secondFileDrawCount / _hitTally7
-            _number8Interval = _secondFileDrawCount / _hitTally8
-            _number9Interval = _secondFileDrawCount / _hitTally9
-            _number10Interval = _secondFileDrawCount / _hitTally10
-            _number11Interval = _secondFileDrawCount / _hitTally11
-            _number12Interval = _secondFileDrawCount / _hitTally12
-            _number13Interval = _secondFileDrawCount / _hitTally13
-            _number14Interval = _secondFileDrawCount / _hitTally14
-            _number15Interval = _secondFileDrawCount / _hitTally15
-            _number16Interval = _secondFileDrawCount / _hitTally16
-            _number17Interval = _secondFileDrawCount / _hitTally17
-            _number18Interval = _secondFileDrawCount / _hitTally18
-            _number19Interval = _secondFileDrawCount / _hitTally19
-            _number20Interval = _secondFileDrawCount / _hitTally20
-            _number21Interval = _secondFileDrawCount / _hitTally21
-            _number22Interval = _secondFileDrawCount / _hitTally22
-            _number23Interval = _secondFileDrawCount / _hitTally23
-            _number24Interval = _secondFileDrawCount / _hitTally24
-            _number25Interval = _secondFileDrawCount / _hitTally25
-            _number26Interval = _secondFileDrawCount / _hitTally26
-            _number27Interval = _secondFileDrawCount / _hitTally27
-            _number28Interval = _secondFileDrawCount / _hitTally28
-            _number29Interval = _secondFileDrawCount / _hitTally29
-            _number30Interval = _secondFileDrawCount / _hitTally30
-            _number31Interval = _secondFileDrawCount / _hitTally31
-            _number32Interval = _secondFileDrawCount / _hitTally32
-            _number33Interval = _secondFileDrawCount / _hitTally33
-            _number34Interval = _secondFileDrawCount / _hitTally34
-            _number35Interval = _secondFileDrawCount / _hitTally35
-            _number36Interval = _secondFileDrawCount / _hitTally36
-            _number37Interval = _secondFileDrawCount / _hitTally37
-            _number38Interval = _secondFileDrawCount / _hitTally38
-            _number39Interval = _secondFileDrawCount / _hitTally39
-            _number40Interval = _secondFileDrawCount / _hitTally40
-            _number41Interval = _secondFileDrawCount / _hitTally41
-            _number42Interval = _secondFileDrawCount / _hitTally42
-            _number43Interval = _secondFileDrawCount / _hitTally43
-            _number44Interval = _secondFileDrawCount / _hitTally44
-            _number45Interval = _secondFileDrawCount / _hitTally45
-            _number46Interval = _secondFileDrawCount / _hitTally46
-            _number47Interval = _secondFileDrawCount / _hitTally47
-            _number48Interval = _secondFileDrawCount / _hitTally48
-            _number49Interval = _secondFileDrawCount / _hitTally49
+            ' ties to even. For example, 600 draws and 70 hits gives 8.571, stored as 9. A tally
+            ' of 0 gives Infinity, which Math.Min caps at the draw count: the number came up in
+            ' none of the draws. With a draw count of 0 the result is NaN, the conversion throws,
+            ' and the catch below is reached before any row is added.
+            _number1Interval = Math.Min(_secondFileDrawCount / _hitTally1, _secondFileDrawCount)
+            _number2Interval = Math.Min(_secondFileDrawCount / _hitTally2, _secondFileDrawCount)
+            _number3Interval = Math.Min(_secondFileDrawCount / _hitTally3, _secondFileDrawCount)
+            _number4Interval = Math.Min(_secondFileDrawCount / _hitTally4, _secondFileDrawCount)
+            _number5Interval = Math.Min(_secondFileDrawCount / _hitTally5, _secondFileDrawCount)
+            _number6Interval = Math.Min(_secondFileDrawCount / _hitTally6, _secondFileDrawCount)
+            _number7Interval = Math.Min(_secondFileDrawCount / _hitTally7, _secondFileDrawCount)
+            _number8Interval = Math.Min(_secondFileDrawCount / _hitTally8, _secondFileDrawCount)
+            _number9Interval = Math.Min(_secondFileDrawCount / _hitTally9, _secondFileDrawCount)
+            _number10Interval = Math.Min(_secondFileDrawCount / _hitTally10, _secondFileDrawCount)
+            _number11Interval = Math.Min(_secondFileDrawCount / _hitTally11, _secondFileDrawCount)
+            _number12Interval = Math.Min(_secondFileDrawCount / _hitTally12, _secondFileDrawCount)
+            _number13Interval = Math.Min(_secondFileDrawCount / _hitTally13, _secondFileDrawCount)
+            _number14Interval = Math.Min(_secondFileDrawCount / _hitTally14, _secondFileDrawCount)
+            _number15Interval = Math.Min(_secondFileDrawCount / _hitTally15, _secondFileDrawCount)
+            _number16Interval = Math.Min(_secondFileDrawCount / _hitTally16, _secondFileDrawCount)
+            _number17Interval = Math.Min(_secondFileDrawCount / _hitTally17, _secondFileDrawCount)
+            _number18Interval = Math.Min(_secondFileDrawCount / _hitTally18, _secondFileDrawCount)
+            _number19Interval = Math.Min(_secondFileDrawCount / _hitTally19, _secondFileDrawCount)
+            _number20Interval = Math.Min(_secondFileDrawCount / _hitTally20, _secondFileDrawCount)
+            _number21Interval = Math.Min(_secondFileDrawCount / _hitTally21, _secondFileDrawCount)
+            _number22Interval = Math.Min(_secondFileDrawCount / _hitTally22, _secondFileDrawCount)
+            _number23Interval = Math.Min(_secondFileDrawCount / _hitTally23, _secondFileDrawCount)
+            _number24Interval = Math.Min(_secondFileDrawCount / _hitTally24, _secondFileDrawCount)
+            _number25Interval = Math.Min(_secondFileDrawCount / _hitTally25, _secondFileDrawCount)
+            _number26Interval = Math.Min(_secondFileDrawCount / _hitTally26, _secondFileDrawCount)
+            _number27Interval = Math.Min(_secondFileDrawCount / _hitTally27, _secondFileDrawCount)
+            _number28Interval = Math.Min(_secondFileDrawCount / _hitTally28, _secondFileDrawCount)
+            _number29Interval = Math.Min(_secondFileDrawCount / _hitTally29, _secondFileDrawCount)
+            _number30Interval = Math.Min(_secondFileDrawCount / _hitTally30, _secondFileDrawCount)
+            _number31Interval = Math.Min(_secondFileDrawCount / _hitTally31, _secondFileDrawCount)
+            _number32Interval = Math.Min(_secondFileDrawCount / _hitTally32, _secondFileDrawCount)
+            _number33Interval = Math.Min(_secondFileDrawCount / _hitTally33, _secondFileDrawCount)
+            _number34Interval = Math.Min(_secondFileDrawCount / _hitTally34, _secondFileDrawCount)
+            _number35Interval = Math.Min(_secondFileDrawCount / _hitTally35, _secondFileDrawCount)
+            _number36Interval = Math.Min(_secondFileDrawCount / _hitTally36, _secondFileDrawCount)
+            _number37Interval = Math.Min(_secondFileDrawCount / _hitTally37, _secondFileDrawCount)
+            _number38Interval = Math.Min(_secondFileDrawCount / _hitTally38, _secondFileDrawCount)
+            _number39Interval = Math.Min(_secondFileDrawCount / _hitTally39, _secondFileDrawCount)
+            _number40Interval = Math.Min(_secondFileDrawCount / _hitTally40, _secondFileDrawCount)
+            _number41Interval = Math.Min(_secondFileDrawCount / _hitTally41, _secondFileDrawCount)
+            _number42Interval = Math.Min(_secondFileDrawCount / _hitTally42, _secondFileDrawCount)
+            _number43Interval = Math.Min(_secondFileDrawCount / _hitTally43, _secondFileDrawCount)
+            _number44Interval = Math.Min(_secondFileDrawCount / _hitTally44, _secondFileDrawCount)
+            _number45Interval = Math.Min(_secondFileDrawCount / _hitTally45, _secondFileDrawCount)
+            _number46Interval = Math.Min(_secondFileDrawCount / _hitTally46, _secondFileDrawCount)
+            _number47Interval = Math.Min(_secondFileDrawCount / _hitTally47, _secondFileDrawCount)
+            _number48Interval = Math.Min(_secondFileDrawCount / _hitTally48, _secondFileDrawCount)
+            _number49Interval = Math.Min(_secondFileDrawCount / _hitTally49, _secondFileDrawCount)
             ' Percentage keeps the full Double. For example, 70 hits in 600 draws gives
             ' 11.666...%. Average holds the rounded interval computed above.
             _firstColumnRow = _firstColumnTable.NewRow
@@ -314,8 +315,8 @@ Partial Public Class Form1
             _secondColumnTable.AcceptChanges()
         Catch ex As Exception
             ' Any failure in this method lands here. Rows added before the failure stay in the
-            ' tables. The exception text is not shown.
-            MessageBox.Show("AverageNumbers Subroutine had problems with the following error: ", Me.Text & ": Error Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ' tables. The exception text follows the message.
+            MessageBox.Show("AverageNumbers Subroutine had problems with the following error: " & ex.Message, Me.Text & ": Error Message", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>

@@ -33,28 +33,28 @@ Partial Public Class Form1
         Dim by As String = String.Empty 'holds each line of text
         Try
             ' False means any existing frequency.txt is overwritten rather than appended to.
-            Dim oline As New StreamWriter(Application.StartupPath & "\frequency.txt", False)
-            For TR = 0 To DataGridView3.Rows.Count - 1
-                For TC = 0 To DataGridView3.Columns.Count - 1
-                    If Not TypeOf (DataGridView3.CurrentRow.Cells(TC).Value) Is DBNull Then
-                        sa = DataGridView3.Item(TC, TR).Value
-                    Else
-                        ' A DBNull cell is written as an empty field, which keeps the comma count
-                        ' the same on every line.
-                        sa = String.Empty
-                    End If
-                    ' The last column gets no trailing comma. Example: cells 5, 12 and 33 give the
-                    ' line "5,12,33".
-                    If TC = DataGridView3.Columns.Count - 1 Then
-                        by = by & sa
-                    Else
-                        by = by & sa & ","
-                    End If
+            Using oline As New StreamWriter(Application.StartupPath & "\frequency.txt", False)
+                For TR = 0 To DataGridView3.Rows.Count - 1
+                    For TC = 0 To DataGridView3.Columns.Count - 1
+                        If Not TypeOf (DataGridView3.Rows(TR).Cells(TC).Value) Is DBNull Then
+                            sa = DataGridView3.Item(TC, TR).Value
+                        Else
+                            ' A DBNull cell is written as an empty field, which keeps the comma count
+                            ' the same on every line.
+                            sa = String.Empty
+                        End If
+                        ' The last column gets no trailing comma. Example: cells 5, 12 and 33 give the
+                        ' line "5,12,33".
+                        If TC = DataGridView3.Columns.Count - 1 Then
+                            by = by & sa
+                        Else
+                            by = by & sa & ","
+                        End If
+                    Next
+                    oline.WriteLine(by)
+                    by = String.Empty
                 Next
-                oline.WriteLine(by)
-                by = String.Empty
-            Next
-            oline.Close()
+            End Using
             MessageBox.Show(StringResolver.Lookup(-1175626463), Me.Text & " - " & "Export DataGridView", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
             Dim RowDesign As Color = Color.Blue
@@ -109,7 +109,7 @@ Partial Public Class Form1
     ''' example, row index 0 shows "#1".
     ''' </summary>
     Private Sub FormatFirstGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView3.CellFormatting
-        DataGridView3.Rows(as1.RowIndex).HeaderCell.Value = "#" & (as1.RowIndex + 1).ToString
+        If as1.RowIndex >= 0 Then DataGridView3.Rows(as1.RowIndex).HeaderCell.Value = "#" & (as1.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>
@@ -139,25 +139,27 @@ Partial Public Class Form1
             userFile.InitialDirectory = Application.StartupPath
             If userFile.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 ' OpenFile creates the file, or truncates an existing one, at the chosen path.
-                Dim oline As New StreamWriter(userFile.OpenFile()) 'save the file
-                For TR = 0 To ResultGrid.Rows.Count - 1
-                    For TC = 0 To ResultGrid.Columns.Count - 1
-                        If Not TypeOf (ResultGrid.CurrentRow.Cells(TC).Value) Is DBNull Then
-                            sa = ResultGrid.Item(TC, TR).Value
-                        Else
-                            sa = String.Empty
-                        End If
-                        If TC = ResultGrid.Columns.Count - 1 Then
-                            by = by & sa
-                        Else
-                            by = by & sa & ","
-                        End If
+                Using oline As New StreamWriter(userFile.OpenFile()) 'save the file
+                    For TR = 0 To ResultGrid.Rows.Count - 1
+                        For TC = 0 To ResultGrid.Columns.Count - 1
+                            If Not TypeOf (ResultGrid.Rows(TR).Cells(TC).Value) Is DBNull Then
+                                sa = ResultGrid.Item(TC, TR).Value
+                            Else
+                                sa = String.Empty
+                            End If
+                            If TC = ResultGrid.Columns.Count - 1 Then
+                                by = by & sa
+                            Else
+                                by = by & sa & ","
+                            End If
+                        Next
+                        'now save the line to the file and clear the buffer line
+                        oline.WriteLine(by)
+                        by = String.Empty
                     Next
-                    'now save the line to the file and clear the buffer line
-                    oline.WriteLine(by)
-                    by = String.Empty
-                Next
-                oline.Close() 'close the file
+                End Using 'close the file
+            Else
+                Exit Sub
             End If
             MessageBox.Show(StringResolver.Lookup(-1175627199), Me.Text & " - " & "Export DataGridView", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Catch ex As Exception
@@ -185,24 +187,24 @@ Partial Public Class Form1
             Dim sa As String 'holds cell value
             Dim by As String = String.Empty 'holds each line of text
             ' The single-argument StreamWriter constructor overwrites an existing frequency.txt.
-            Dim oline As New StreamWriter(Application.StartupPath & "\frequency.txt")
-            For TR = 0 To ResultGrid.Rows.Count - 1
-                For TC = 0 To ResultGrid.Columns.Count - 1
-                    If Not TypeOf (ResultGrid.CurrentRow.Cells(TC).Value) Is DBNull Then
-                        sa = ResultGrid.Item(TC, TR).Value
-                    Else
-                        sa = String.Empty
-                    End If
-                    If TC = ResultGrid.Columns.Count - 1 Then
-                        by = by & sa
-                    Else
-                        by = by & sa & ","
-                    End If
+            Using oline As New StreamWriter(Application.StartupPath & "\frequency.txt")
+                For TR = 0 To ResultGrid.Rows.Count - 1
+                    For TC = 0 To ResultGrid.Columns.Count - 1
+                        If Not TypeOf (ResultGrid.Rows(TR).Cells(TC).Value) Is DBNull Then
+                            sa = ResultGrid.Item(TC, TR).Value
+                        Else
+                            sa = String.Empty
+                        End If
+                        If TC = ResultGrid.Columns.Count - 1 Then
+                            by = by & sa
+                        Else
+                            by = by & sa & ","
+                        End If
+                    Next
+                    oline.WriteLine(by)
+                    by = String.Empty
                 Next
-                oline.WriteLine(by)
-                by = String.Empty
-            Next
-            oline.Close()
+            End Using
             Dim myFile As New FileInfo(Application.StartupPath & "\frequency.txt")
             If myFile.Exists Then
                 myFile.CopyTo(Application.StartupPath & "\myTEMPFile.txt", True)
@@ -312,7 +314,7 @@ Partial Public Class Form1
     ''' Same numbering as the first grid, but with no "#" prefix.
     ''' </summary>
     Private Sub FormatSecondGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView4.CellFormatting
-        DataGridView4.Rows(as1.RowIndex).HeaderCell.Value = (as1.RowIndex + 1).ToString
+        If as1.RowIndex >= 0 Then DataGridView4.Rows(as1.RowIndex).HeaderCell.Value = (as1.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>

@@ -124,7 +124,7 @@ Partial Public Class Form1
     ''' cheap. Numbering is 1-based: row index 4 shows the looked-up prefix followed by 5.
     ''' </summary>
     Private Sub SetRowHeaderNumber(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles ResultGrid.CellFormatting
-        Me.ResultGrid.Rows(e.RowIndex).HeaderCell.Value = (StringResolver.Lookup(-1175621026) & (e.RowIndex + 1).ToString)
+        If e.RowIndex >= 0 Then Me.ResultGrid.Rows(e.RowIndex).HeaderCell.Value = (StringResolver.Lookup(-1175621026) & (e.RowIndex + 1).ToString)
     End Sub
 
     ''' <summary>

@@ -77,6 +77,16 @@ Public Class ResultPagesTests
         Assert.Equal(Date.Now.ToString("dd MMMM yyyy"), _form.PageLabel16.Text)
     End Sub
 
+    ' A cell emptied in the grid holds DBNull, and is written as an empty field whichever row is current.
+    <Fact>
+    Public Sub UpdateWritesAnEmptiedCellAsAnEmptyField()
+        ShowNumbers()
+        _form.DataGridView3.Rows(2).Cells(2).Value = DBNull.Value
+        _form.PageButton1.PerformClick()
+        Assert.Equal("3,7,,22,35,48", File.ReadAllLines(Path.Combine(Ui.Folder, "myTEMPFile.txt"))(2))
+        Assert.EndsWith("Export DataGridView: -1175626463", Assert.Single(_dialogs.Seen))
+    End Sub
+
     ' Picks 1 to 6 with bonus 7 against draws that match 0, 2, 2+bonus, 3, 4+bonus, 5 and 6.
     Private Sub LoadDraws()
         _form.DropDown1Item4.PerformClick()

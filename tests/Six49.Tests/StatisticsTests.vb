@@ -60,6 +60,17 @@ Public Class StatisticsTests
         Assert.Empty(_dialogs.Seen)
     End Sub
 
+    ' A number that neither file holds gets no share and, for its gap, the file's whole count of draws.
+    <Fact>
+    Public Sub ANumberNeverDrawnHasAllTheDrawsAsItsGap()
+        WriteSequence("6_Days_Shingle_50.seq")
+        WriteSequence("12_Days_Shingle_50.seq", "1,2,3,4,5,6")
+        _form.DropDown2Item2.PerformClick()
+        Assert.Equal("49 0 8", Row("_secondLineTable", 23))
+        Assert.Equal("49 0 9", Row("_secondColumnTable", 23))
+        Assert.Empty(_dialogs.Seen)
+    End Sub
+
     ' Fewer than 50 winning lines are shown but not written back; the grid's own count is
     ' that of the lines.
     <Fact>
