@@ -347,6 +347,8 @@ Partial Public Class Form1
                     PageLabel15.Text = Otem.ToString
                 End If
                 ' The label shows the write date of numbers.txt, with the time of day dropped.
+                ' Refresh rereads it, as the Exists check above read it before the copy.
+                newFile_fi1.Refresh()
                 PageLabel16.Text = newFile_fi1.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
             Else
                 Exit Sub

@@ -293,6 +293,7 @@ Partial Public Class Form1
                 ' partial result after this message.
                 MessageBox.Show("Error occured during creation !", Text + " Error ", MessageBoxButtons.OK, MessageBoxIcon.Error)
             End Try
+            reader.Close()
             ' This marks the new rows as Unchanged, so code that later inspects row state sees
             ' them as original data rather than pending additions.
             ResultTable.AcceptChanges()
@@ -519,6 +520,7 @@ Partial Public Class Form1
                     FilteredTable.Rows.Add(FilteredRow)
                 End If
             End While
+            reader.Close()
             FilteredTable.AcceptChanges()
             ' As in OnGenerateClick, the branches differ only in the singular or plural caption.
             If FilteredCount = 1 Then

@@ -9,6 +9,7 @@ Partial Public Class Form1
     Private Sub OnFirstSourceToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck22.CheckedChanged
         If OptionCheck22.CheckState = CheckState.Checked Then
             OptionCheck21.Enabled = False
+            _insertedCountA = 0
             ' OptionCheck20 selects FilteredTable and OptionCheck19 selects SecondFilteredTable.
             ' OptionCheck20 wins if both are checked.
             If OptionCheck20.CheckState = CheckState.Checked Then
@@ -113,6 +114,7 @@ Partial Public Class Form1
     Private Sub OnSecondSourceToggled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCheck21.CheckedChanged
         If OptionCheck21.CheckState = CheckState.Checked Then
             OptionCheck22.Enabled = False
+            _insertedCountB = 0
             If OptionCheck20.CheckState = CheckState.Checked Then
                 _otherCheckedTable.Clear()
                 Dim firstSourceReader = FilteredTable.CreateDataReader()
@@ -405,9 +407,11 @@ Partial Public Class Form1
         If EnableCheckBox.CheckState = CheckState.Checked Then
             OptionCheck23.Enabled = False
             OptionCheck24.Enabled = False
-            ' The threshold is reset first, so a value from another option cannot carry over. If
-            ' neither source option is checked, no build runs here.
+            ' The threshold and the kept count are reset first, so a value from another option or
+            ' an earlier build cannot carry over. If neither source option is checked, no build
+            ' runs here and the caption shows 0.
             _matchThreshold = 0
+            _resultCount2 = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
                 ' The threshold is tighter for large sets so that more rows are dropped. Under
                 ' 8000 rows a candidate may share up to 2 numbers with each kept row; from 8000
@@ -452,6 +456,7 @@ Partial Public Class Form1
             EnableCheckBox.Enabled = False
             OptionCheck24.Enabled = False
             _matchThreshold = 0
+            _resultCount2 = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
                 If _checkedTable.Rows.Count < 8000 Then
                     _matchThreshold = 3
@@ -494,6 +499,7 @@ Partial Public Class Form1
             EnableCheckBox.Enabled = False
             OptionCheck23.Enabled = False
             _matchThreshold = 0
+            _resultCount2 = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
                 If _checkedTable.Rows.Count < 8000 Then
                     _matchThreshold = 4

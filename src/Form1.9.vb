@@ -348,6 +348,7 @@ Partial Public Class Form1
         _secondLineTable.Clear()
         _firstColumnTable.Clear()
         _secondColumnTable.Clear()
+        _table13.Clear()
 
         ' All 49 draw counts and hit tallies are zeroed before the reload calls at the end of this
         ' routine, so anything those calls add starts from zero.
@@ -562,8 +563,7 @@ Partial Public Class Form1
                             LUM_5 = catch_r.GetValue(4)
                             LUM_6 = catch_r.GetValue(5)
 
-                            ' Rows are appended to whatever _table13 already holds, because the
-                            ' table is not cleared here.
+                            ' Rows are appended to _table13, which OnResetClick has emptied.
                             ROW_WIN = _table13.NewRow
 
 
