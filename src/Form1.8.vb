@@ -17,7 +17,6 @@ Partial Public Class Form1
                 ' same rows twice.
                 _checkedTable.Clear()
                 Dim firstSourceReader = FilteredTable.CreateDataReader()
-                _insertedCountA = 0
                 While firstSourceReader.Read()
                     _consecutiveMatches = 0
                     ' The first six columns must hold the six numbers in order. CInt throws on a
@@ -55,7 +54,6 @@ Partial Public Class Form1
             ElseIf OptionCheck19.CheckState = CheckState.Checked Then
                 _checkedTable.Clear()
                 Dim secondSourceReader = SecondFilteredTable.CreateDataReader()
-                _insertedCountA = 0
                 While secondSourceReader.Read()
                     _consecutiveMatches = 0
                     _ticketNumber1 = CInt(secondSourceReader.GetValue(0))
@@ -118,7 +116,6 @@ Partial Public Class Form1
             If OptionCheck20.CheckState = CheckState.Checked Then
                 _otherCheckedTable.Clear()
                 Dim firstSourceReader = FilteredTable.CreateDataReader()
-                _insertedCountB = 0
                 While firstSourceReader.Read()
                     _ticketNumber1 = CInt(firstSourceReader.GetValue(0))
                     _ticketNumber2 = CInt(firstSourceReader.GetValue(1))
@@ -143,7 +140,6 @@ Partial Public Class Form1
             ElseIf OptionCheck19.CheckState = CheckState.Checked Then
                 _otherCheckedTable.Clear()
                 Dim secondSourceReader = SecondFilteredTable.CreateDataReader()
-                _insertedCountB = 0
                 While secondSourceReader.Read()
                     _ticketNumber1 = CInt(secondSourceReader.GetValue(0))
                     _ticketNumber2 = CInt(secondSourceReader.GetValue(1))
