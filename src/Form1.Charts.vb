@@ -325,16 +325,16 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub LoadFirstFile()
         'FileIO to get data from the the sequence files for Shingle Patterns
-        Dim System49 As New System.IO.FileInfo(Application.StartupPath & "\6_Days_Shingle_50.seq")
+        Dim seqFile As New System.IO.FileInfo(Application.StartupPath & "\6_Days_Shingle_50.seq")
         ' When the file is absent, nothing is read and the draw count keeps its previous value.
         ' BuildResultRows still runs after this block either way.
-        If System49.Exists Then
+        If seqFile.Exists Then
             ' Only the draw count is reset here. Nothing in this method clears the other per-file
             ' values.
             _firstFileDrawCount = 0
             ' ToString gives the path the FileInfo was built from, so the parser opens the same
             ' file that was checked.
-            Using Six49_ As New FileIO.TextFieldParser(System49.ToString)
+            Using Six49_ As New FileIO.TextFieldParser(seqFile.ToString)
                 With Six49_
                     .SetDelimiters(New String() {","})
                     ' Spaces around values are trimmed, so a field such as " 7" still converts to
@@ -377,12 +377,12 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub LoadSecondFile()
         'FileIO to get data from the the sequence files for Shingle Patterns
-        Dim System49 As New System.IO.FileInfo(Application.StartupPath & "\12_Days_Shingle_50.seq")
-        If System49.Exists Then
+        Dim seqFile As New System.IO.FileInfo(Application.StartupPath & "\12_Days_Shingle_50.seq")
+        If seqFile.Exists Then
             ' Reset only when the file exists. With no file and no earlier load, the count stays
             ' 0, and BuildFrequencyTables then hits the zero-division case.
             _secondFileDrawCount = 0
-            Using Six49_ As New FileIO.TextFieldParser(System49.ToString)
+            Using Six49_ As New FileIO.TextFieldParser(seqFile.ToString)
                 With Six49_
                     .SetDelimiters(New String() {","})
                     .TrimWhiteSpace = True
@@ -421,12 +421,12 @@ Partial Public Class Form1
     ''' already have a ChartArea at index 0 and series at indexes 0 and 1, or the indexers throw.
     ''' </summary>
     Private Sub ConfigureCharts()
-        Dim Chart_Area_ As DataVisualization.Charting.ChartArea
-        Dim Chart_Series_ As DataVisualization.Charting.Series
+        Dim chartArea As DataVisualization.Charting.ChartArea
+        Dim chartSeries As DataVisualization.Charting.Series
 
         'Setup the Chart Area
-        Chart_Area_ = Chart1.ChartAreas(0)
-        With Chart_Area_
+        chartArea = Chart1.ChartAreas(0)
+        With chartArea
             .AxisX.Minimum = 0
             ' X runs in steps of 1: 0 to 26 here for numbers 1 to 25, 25 to 50 on the second chart
             ' for numbers 26 to 49.
@@ -439,9 +439,9 @@ Partial Public Class Form1
             .AxisX.Title = "Frequency"
             .AxisY.Title = "Average"
         End With
-        Chart_Area_ = Nothing
-        Chart_Area_ = Chart2.ChartAreas(0)
-        With Chart_Area_
+        chartArea = Nothing
+        chartArea = Chart2.ChartAreas(0)
+        With chartArea
             .AxisX.Minimum = 25
             .AxisX.Maximum = 50
             .AxisX.Interval = 1
@@ -452,44 +452,44 @@ Partial Public Class Form1
             .AxisY.Title = "Average"
         End With
 
-        Chart_Area_ = Nothing
+        chartArea = Nothing
 
         'Setup The Series
-        Chart_Series_ = Chart1.Series(0)
-        With Chart_Series_
+        chartSeries = Chart1.Series(0)
+        With chartSeries
             .Name = "Average"
             ' Binds through DefaultView, with X from the no column and Y from the percentage column.
             .Points.DataBind(_firstLineTable.DefaultView, "no", "Percentage", Nothing)
             .ChartType = DataVisualization.Charting.SeriesChartType.Line
             .BorderWidth = 2
         End With
-        Chart_Series_ = Nothing
-        Chart_Series_ = Chart1.Series(1)
-        With Chart_Series_
+        chartSeries = Nothing
+        chartSeries = Chart1.Series(1)
+        With chartSeries
             .Name = "Percentage"
             ' Column series of the first chart, bound to the table holding numbers 1 to 25.
             .Points.DataBind(_firstColumnTable.DefaultView, "Numbers", "Percentage", Nothing)
             .ChartType = DataVisualization.Charting.SeriesChartType.Column
             .BorderWidth = 2
         End With
-        Chart_Series_ = Nothing
-        Chart_Series_ = Chart2.Series(0)
-        With Chart_Series_
+        chartSeries = Nothing
+        chartSeries = Chart2.Series(0)
+        With chartSeries
             .Name = "Average"
             .Points.DataBind(_secondLineTable.DefaultView, "no", "Percentage", Nothing)
             .ChartType = DataVisualization.Charting.SeriesChartType.Line
             .BorderWidth = 2
         End With
-        Chart_Series_ = Nothing
-        Chart_Series_ = Chart2.Series(1)
-        With Chart_Series_
+        chartSeries = Nothing
+        chartSeries = Chart2.Series(1)
+        With chartSeries
             .Name = "Percentage"
             ' Column series of the second chart, bound to the table holding numbers 26 to 49.
             .Points.DataBind(_secondColumnTable.DefaultView, "Numbers", "Percentage", Nothing)
             .ChartType = DataVisualization.Charting.SeriesChartType.Column
             .BorderWidth = 2
         End With
-        Chart_Series_ = Nothing
+        chartSeries = Nothing
     End Sub
 
     Private Sub SelectMainTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown2Item1.Click

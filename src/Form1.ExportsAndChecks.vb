@@ -22,49 +22,49 @@ Partial Public Class Form1
     ''' Writes DataGridView3 to frequency.txt, copies it to myTEMPFile.txt and deletes
     ''' frequency.txt, so only the copy remains. An empty grid returns with no message.
     ''' </summary>
-    Private Sub ExportGridToFileAndCopy(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles PageButton1.Click
+    Private Sub ExportGridToFileAndCopy(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PageButton1.Click
         If DataGridView3.Rows.Count < 1 Then
             Exit Sub
         End If
-        Dim TC, TR As Integer
-        TC = 0
-        TR = 0
-        Dim sa As String 'holds cell value
-        Dim by As String = String.Empty 'holds each line of text
+        Dim columnIndex, rowIndex As Integer
+        columnIndex = 0
+        rowIndex = 0
+        Dim cellText As String 'holds cell value
+        Dim lineText As String = String.Empty 'holds each line of text
         Try
             ' False means any existing frequency.txt is overwritten rather than appended to.
-            Using oline As New StreamWriter(Application.StartupPath & "\frequency.txt", False)
-                For TR = 0 To DataGridView3.Rows.Count - 1
-                    For TC = 0 To DataGridView3.Columns.Count - 1
-                        If Not TypeOf (DataGridView3.Rows(TR).Cells(TC).Value) Is DBNull Then
-                            sa = DataGridView3.Item(TC, TR).Value
+            Using writer As New StreamWriter(Application.StartupPath & "\frequency.txt", False)
+                For rowIndex = 0 To DataGridView3.Rows.Count - 1
+                    For columnIndex = 0 To DataGridView3.Columns.Count - 1
+                        If Not TypeOf (DataGridView3.Rows(rowIndex).Cells(columnIndex).Value) Is DBNull Then
+                            cellText = DataGridView3.Item(columnIndex, rowIndex).Value
                         Else
                             ' A DBNull cell is written as an empty field, which keeps the comma count
                             ' the same on every line.
-                            sa = String.Empty
+                            cellText = String.Empty
                         End If
                         ' The last column gets no trailing comma. Example: cells 5, 12 and 33 give the
                         ' line "5,12,33".
-                        If TC = DataGridView3.Columns.Count - 1 Then
-                            by = by & sa
+                        If columnIndex = DataGridView3.Columns.Count - 1 Then
+                            lineText = lineText & cellText
                         Else
-                            by = by & sa & ","
+                            lineText = lineText & cellText & ","
                         End If
                     Next
-                    oline.WriteLine(by)
-                    by = String.Empty
+                    writer.WriteLine(lineText)
+                    lineText = String.Empty
                 Next
             End Using
             MessageBox.Show(StringResolver.Lookup(-1175626463), Me.Text & " - " & "Export DataGridView", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
-            Dim RowDesign As Color = Color.Blue
+            Dim numberColor As Color = Color.Blue
             With DataGridView3
-                .Columns("Sort_Number").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("1st_Number").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("2nd_Number").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("3rd_Number").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("4th_Number").DefaultCellStyle.ForeColor = RowDesign
-                .Columns("5th_Number").DefaultCellStyle.ForeColor = RowDesign
+                .Columns("Sort_Number").DefaultCellStyle.ForeColor = numberColor
+                .Columns("1st_Number").DefaultCellStyle.ForeColor = numberColor
+                .Columns("2nd_Number").DefaultCellStyle.ForeColor = numberColor
+                .Columns("3rd_Number").DefaultCellStyle.ForeColor = numberColor
+                .Columns("4th_Number").DefaultCellStyle.ForeColor = numberColor
+                .Columns("5th_Number").DefaultCellStyle.ForeColor = numberColor
                 .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
                 ' Sorting is turned off so the on-screen row order stays the order in which rows
                 ' were added.
@@ -108,25 +108,25 @@ Partial Public Class Form1
     ''' Runs on cell formatting, so the header text is set as rows are drawn, numbered from 1. For
     ''' example, row index 0 shows "#1".
     ''' </summary>
-    Private Sub FormatFirstGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView3.CellFormatting
-        If as1.RowIndex >= 0 Then DataGridView3.Rows(as1.RowIndex).HeaderCell.Value = "#" & (as1.RowIndex + 1).ToString
+    Private Sub FormatFirstGridRowHeader(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView3.CellFormatting
+        If e.RowIndex >= 0 Then DataGridView3.Rows(e.RowIndex).HeaderCell.Value = "#" & (e.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>
     ''' Exports ResultGrid in the same comma-separated format to a path chosen by the user.
     ''' </summary>
-    Private Sub ExportGridWithSaveDialog(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles DropDown1Item2.Click
+    Private Sub ExportGridWithSaveDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item2.Click
         If ResultGrid.Rows.Count < 1 Then
             MessageBox.Show("There is no data to save. Please load data to save!", Me.Text & " - " & "No data", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
 
         Try
-            Dim TC, TR As Integer
-            TC = 0
-            TR = 0
-            Dim sa As String 'holds cell value
-            Dim by As String = String.Empty 'holds each line of text
+            Dim columnIndex, rowIndex As Integer
+            columnIndex = 0
+            rowIndex = 0
+            Dim cellText As String 'holds cell value
+            Dim lineText As String = String.Empty 'holds each line of text
 
             Dim userFile As New SaveFileDialog
             userFile.Title = "Save the DataGridView data"
@@ -139,23 +139,23 @@ Partial Public Class Form1
             userFile.InitialDirectory = Application.StartupPath
             If userFile.ShowDialog = System.Windows.Forms.DialogResult.OK Then
                 ' OpenFile creates the file, or truncates an existing one, at the chosen path.
-                Using oline As New StreamWriter(userFile.OpenFile()) 'save the file
-                    For TR = 0 To ResultGrid.Rows.Count - 1
-                        For TC = 0 To ResultGrid.Columns.Count - 1
-                            If Not TypeOf (ResultGrid.Rows(TR).Cells(TC).Value) Is DBNull Then
-                                sa = ResultGrid.Item(TC, TR).Value
+                Using writer As New StreamWriter(userFile.OpenFile()) 'save the file
+                    For rowIndex = 0 To ResultGrid.Rows.Count - 1
+                        For columnIndex = 0 To ResultGrid.Columns.Count - 1
+                            If Not TypeOf (ResultGrid.Rows(rowIndex).Cells(columnIndex).Value) Is DBNull Then
+                                cellText = ResultGrid.Item(columnIndex, rowIndex).Value
                             Else
-                                sa = String.Empty
+                                cellText = String.Empty
                             End If
-                            If TC = ResultGrid.Columns.Count - 1 Then
-                                by = by & sa
+                            If columnIndex = ResultGrid.Columns.Count - 1 Then
+                                lineText = lineText & cellText
                             Else
-                                by = by & sa & ","
+                                lineText = lineText & cellText & ","
                             End If
                         Next
                         'now save the line to the file and clear the buffer line
-                        oline.WriteLine(by)
-                        by = String.Empty
+                        writer.WriteLine(lineText)
+                        lineText = String.Empty
                     Next
                 End Using 'close the file
             Else
@@ -167,7 +167,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ConfigureGridSettings(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles DropDown1Item3.Click
+    Private Sub ConfigureGridSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item3.Click
         PrintReport.Print(ResultGrid)
     End Sub
 
@@ -175,34 +175,34 @@ Partial Public Class Form1
     ''' Same line format as the export above, but from ResultGrid. Here frequency.txt is kept next
     ''' to its myTEMPFile.txt copy.
     ''' </summary>
-    Private Sub ExportGridToFile(ByVal e As Object, ByVal as1 As System.EventArgs) Handles DropDown1Item5.Click
+    Private Sub ExportGridToFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles DropDown1Item5.Click
         If ResultGrid.Rows.Count < 1 Then
             MessageBox.Show("There is no data to copy. Please load data to copy!", Me.Text & " - " & "No data", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
         Try
-            Dim TC, TR As Integer
-            TC = 0
-            TR = 0
-            Dim sa As String 'holds cell value
-            Dim by As String = String.Empty 'holds each line of text
+            Dim columnIndex, rowIndex As Integer
+            columnIndex = 0
+            rowIndex = 0
+            Dim cellText As String 'holds cell value
+            Dim lineText As String = String.Empty 'holds each line of text
             ' The single-argument StreamWriter constructor overwrites an existing frequency.txt.
-            Using oline As New StreamWriter(Application.StartupPath & "\frequency.txt")
-                For TR = 0 To ResultGrid.Rows.Count - 1
-                    For TC = 0 To ResultGrid.Columns.Count - 1
-                        If Not TypeOf (ResultGrid.Rows(TR).Cells(TC).Value) Is DBNull Then
-                            sa = ResultGrid.Item(TC, TR).Value
+            Using writer As New StreamWriter(Application.StartupPath & "\frequency.txt")
+                For rowIndex = 0 To ResultGrid.Rows.Count - 1
+                    For columnIndex = 0 To ResultGrid.Columns.Count - 1
+                        If Not TypeOf (ResultGrid.Rows(rowIndex).Cells(columnIndex).Value) Is DBNull Then
+                            cellText = ResultGrid.Item(columnIndex, rowIndex).Value
                         Else
-                            sa = String.Empty
+                            cellText = String.Empty
                         End If
-                        If TC = ResultGrid.Columns.Count - 1 Then
-                            by = by & sa
+                        If columnIndex = ResultGrid.Columns.Count - 1 Then
+                            lineText = lineText & cellText
                         Else
-                            by = by & sa & ","
+                            lineText = lineText & cellText & ","
                         End If
                     Next
-                    oline.WriteLine(by)
-                    by = String.Empty
+                    writer.WriteLine(lineText)
+                    lineText = String.Empty
                 Next
             End Using
             Dim myFile As New FileInfo(Application.StartupPath & "\frequency.txt")
@@ -215,16 +215,16 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ShowSelectedTab(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles DropDown1Item4.Click
+    Private Sub ShowSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item4.Click
         MainTabControl.SelectedTab = TabPage5
     End Sub
 
-    Private Sub LoadDrawsFromCsv(ByVal sender As System.Object, ByVal as1 As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+    Private Sub LoadDrawsFromCsv(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' The table is cleared before the dialog opens, so cancelling the dialog still leaves no
         ' draws loaded.
         _dataTable2.Clear()
-        Dim LogFile As New OpenFileDialog
-        With LogFile
+        Dim openDialog As New OpenFileDialog
+        With openDialog
             .Title = "Choose Daily Frequency File"
             .InitialDirectory = Application.StartupPath
             .Filter = "text file (*.txt)|*.txt|All Files (*.*)|*.*"
@@ -232,41 +232,41 @@ Partial Public Class Form1
             .FilterIndex = 2
             .RestoreDirectory = True
         End With
-        If LogFile.ShowDialog = Windows.Forms.DialogResult.OK Then
+        If openDialog.ShowDialog = Windows.Forms.DialogResult.OK Then
             Try
-                Dim fi As New FileInfo(LogFile.FileName)
-                If fi.Exists Then
+                Dim drawsFile As New FileInfo(openDialog.FileName)
+                If drawsFile.Exists Then
                     ' Shows the date the chosen file was last written, not the date it was
                     ' imported.
-                    InfoLabel1.Text = fi.LastWriteTime.Date.ToString("dd MMMM yyyy")
-                    Using OrException As New FileIO.TextFieldParser(fi.ToString)
-                        With OrException
+                    InfoLabel1.Text = drawsFile.LastWriteTime.Date.ToString("dd MMMM yyyy")
+                    Using parser As New FileIO.TextFieldParser(drawsFile.ToString)
+                        With parser
                             .SetDelimiters(New [String]() {","})
                             ' Trimming lets fields such as " 12" convert to Integer.
                             .TrimWhiteSpace = True
-                            Dim TR As Integer = 0
-                            While Not OrException.EndOfData
+                            Dim lineCount As Integer = 0
+                            While Not parser.EndOfData
                                 Try
-                                    TR = TR + 1
+                                    lineCount = lineCount + 1
                                     ' Only the first six fields of a line are read, and extra
                                     ' fields are ignored. A line with fewer than six fields, or a
                                     ' field that does not convert, throws inside the inner Try.
                                     ' That line is skipped with a message, and reading goes on
                                     ' with the next line.
-                                    Dim ka As String() = OrException.ReadFields()
-                                    Dim iN1 As Integer = CType(ka.GetValue(0), Integer)
-                                    Dim iN2 As Integer = CType(ka.GetValue(1), Integer)
-                                    Dim iN3 As Integer = CType(ka.GetValue(2), Integer)
-                                    Dim iN4 As Integer = CType(ka.GetValue(3), Integer)
-                                    Dim iN5 As Integer = CType(ka.GetValue(4), Integer)
-                                    Dim iN6 As Integer = CType(ka.GetValue(5), Integer)
+                                    Dim fields As String() = parser.ReadFields()
+                                    Dim num1 As Integer = fields.GetValue(0)
+                                    Dim num2 As Integer = fields.GetValue(1)
+                                    Dim num3 As Integer = fields.GetValue(2)
+                                    Dim num4 As Integer = fields.GetValue(3)
+                                    Dim num5 As Integer = fields.GetValue(4)
+                                    Dim num6 As Integer = fields.GetValue(5)
                                     _newRow = _dataTable2.NewRow()
-                                    _newRow("Num1") = iN1
-                                    _newRow("Num2") = iN2
-                                    _newRow("Num3") = iN3
-                                    _newRow("Num4") = iN4
-                                    _newRow("Num5") = iN5
-                                    _newRow("Num6") = iN6
+                                    _newRow("Num1") = num1
+                                    _newRow("Num2") = num2
+                                    _newRow("Num3") = num3
+                                    _newRow("Num4") = num4
+                                    _newRow("Num5") = num5
+                                    _newRow("Num6") = num6
                                     _dataTable2.Rows.Add(_newRow)
                                 Catch ex As Exception
                                     MessageBox.Show("Non Compatible file. Load a Text File source!", Me.Text & " - " & "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -279,13 +279,13 @@ Partial Public Class Form1
                     _dataTable2.AcceptChanges()
                     Me.DataGridView4.DataSource = _dataTable2
                     With DataGridView4
-                        Dim RowDesign As Color = Color.Blue
-                        .Columns("Num1").DefaultCellStyle.ForeColor = RowDesign
-                        .Columns("Num2").DefaultCellStyle.ForeColor = RowDesign
-                        .Columns("Num3").DefaultCellStyle.ForeColor = RowDesign
-                        .Columns("Num4").DefaultCellStyle.ForeColor = RowDesign
-                        .Columns("Num5").DefaultCellStyle.ForeColor = RowDesign
-                        .Columns("Num6").DefaultCellStyle.ForeColor = RowDesign
+                        Dim numberColor As Color = Color.Blue
+                        .Columns("Num1").DefaultCellStyle.ForeColor = numberColor
+                        .Columns("Num2").DefaultCellStyle.ForeColor = numberColor
+                        .Columns("Num3").DefaultCellStyle.ForeColor = numberColor
+                        .Columns("Num4").DefaultCellStyle.ForeColor = numberColor
+                        .Columns("Num5").DefaultCellStyle.ForeColor = numberColor
+                        .Columns("Num6").DefaultCellStyle.ForeColor = numberColor
                         .AlternatingRowsDefaultCellStyle.BackColor = Color.Yellow
                         .Columns("Num1").SortMode = DataGridViewColumnSortMode.NotSortable
                         .Columns("Num2").SortMode = DataGridViewColumnSortMode.NotSortable
@@ -313,15 +313,15 @@ Partial Public Class Form1
     ''' <summary>
     ''' Same numbering as the first grid, but with no "#" prefix.
     ''' </summary>
-    Private Sub FormatSecondGridRowHeader(ByVal e As Object, ByVal as1 As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView4.CellFormatting
-        If as1.RowIndex >= 0 Then DataGridView4.Rows(as1.RowIndex).HeaderCell.Value = (as1.RowIndex + 1).ToString
+    Private Sub FormatSecondGridRowHeader(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView4.CellFormatting
+        If e.RowIndex >= 0 Then DataGridView4.Rows(e.RowIndex).HeaderCell.Value = (e.RowIndex + 1).ToString
     End Sub
 
     ''' <summary>
     ''' Counts, for each loaded draw, how many of its six numbers are among the player's six picks,
     ''' then tallies draws by that count. Draws with zero or one match are not tallied.
     ''' </summary>
-    Private Sub CountMatchesAgainstDraws(ByVal e As System.Object, ByVal as1 As System.EventArgs) Handles SubmitButton.Click
+    Private Sub CountMatchesAgainstDraws(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         Try
             If DataGridView4.Rows.Count < 1 Then
                 MessageBox.Show("No data to read ", Me.Text & StringResolver.Lookup(-1175628075), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -367,19 +367,19 @@ Partial Public Class Form1
             _match5BonusCount = 0
             _match6Count = 0
 
-            Dim datareaderr As DataTableReader
+            Dim drawsReader As DataTableReader
             ' GetValue(0) to GetValue(5) read by position, so the first six columns of _dataTable2
             ' must be the drawn numbers in that order.
-            datareaderr = _dataTable2.CreateDataReader()
-            While datareaderr.Read()
+            drawsReader = _dataTable2.CreateDataReader()
+            While drawsReader.Read()
                 _bonusHit = 0
                 _matchCount = 0
-                _drawn1 = datareaderr.GetValue(0)
-                _drawn2 = datareaderr.GetValue(1)
-                _drawn3 = datareaderr.GetValue(2)
-                _drawn4 = datareaderr.GetValue(3)
-                _drawn5 = datareaderr.GetValue(4)
-                _drawn6 = datareaderr.GetValue(5)
+                _drawn1 = drawsReader.GetValue(0)
+                _drawn2 = drawsReader.GetValue(1)
+                _drawn3 = drawsReader.GetValue(2)
+                _drawn4 = drawsReader.GetValue(3)
+                _drawn5 = drawsReader.GetValue(4)
+                _drawn6 = drawsReader.GetValue(5)
                 ' Each drawn position adds at most one to the count, so one draw can score 0 to 6
                 ' whatever order the picks were typed in.
                 If _drawn1 = _pick1 Or _drawn1 = _pick2 Or _drawn1 = _pick3 Or _drawn1 = _pick4 Or _drawn1 = _pick5 Or _drawn1 = _pick6 Then
@@ -439,7 +439,7 @@ Partial Public Class Form1
                     _match6Count = _match6Count + 1
                 End If
             End While
-            datareaderr.Close()
+            drawsReader.Close()
             InputBox16.Text = _match6Count.ToString
             InputBox15.Text = _match5BonusCount.ToString
             InputBox14.Text = _match5Count.ToString

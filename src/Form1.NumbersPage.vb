@@ -8,57 +8,57 @@ Partial Public Class Form1
     ''' from the application folder once, styles the grid, and shows the line count and the file's
     ''' date.
     ''' </summary>
-    Private Sub LoadDataFile(ByVal e As Object, ByVal [as] As System.EventArgs) Handles PageButton4.Click
+    Private Sub LoadDataFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageButton4.Click
         'Added in order to avoid 'duplicating' numbers
         If _dataTable.Rows.Count > 0 Then
         Else
             ' The path is fixed to the startup folder, so the working directory does not matter.
-            Dim fCSV_fi As New FileInfo(Application.StartupPath & "\numbers.txt")
-            If fCSV_fi.Exists = False Then
+            Dim numbersFile As New FileInfo(Application.StartupPath & "\numbers.txt")
+            If numbersFile.Exists = False Then
                 ' With no file, nothing is loaded and the labels keep their previous text.
                 MessageBox.Show("No 'txt' file found to import. (Please check your 'extra software' folder for a 'numbers.txt' file)", Text & " Load Issue!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Else
-                Dim Otem As Integer = 0
+                Dim lineCount As Integer = 0
                 ' The Using closes the parser and its file handle before the grid is touched, so
                 ' the file can later be overwritten by the import.
-                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fCSV_fi.ToString)
+                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(numbersFile.ToString)
                     MyReader.SetDelimiters(New String() {","})
                     ' Spaces around values are removed, so "1, 2" reads the same as "1,2".
                     MyReader.TrimWhiteSpace = True
-                    Otem = 0
-                    Dim New_FileCurrentLine As String()
-                    Dim Temp As Integer = 0
-                    Dim Temp31 As Integer = 0
-                    Dim Temp2 As Integer = 0
-                    Dim Temp32 As Integer = 0
-                    Dim Temp3 As Integer = 0
-                    Dim Temp33 As Integer = 0
+                    lineCount = 0
+                    Dim fields As String()
+                    Dim sortNumber As Integer = 0
+                    Dim thirdNumber As Integer = 0
+                    Dim firstNumber As Integer = 0
+                    Dim fourthNumber As Integer = 0
+                    Dim secondNumber As Integer = 0
+                    Dim fifthNumber As Integer = 0
                     While Not MyReader.EndOfData
                         ' The count goes up before the Try, so lines rejected by the Catch are
                         ' still counted. PageLabel15 shows lines read, not rows loaded.
-                        Otem += 1
+                        lineCount += 1
                         'Added in order to avoid 'duplicating' numbers
                         Try
-                            New_FileCurrentLine = MyReader.ReadFields()
+                            fields = MyReader.ReadFields()
                             ' GetValue returns Object, and assigning it to an Integer converts the
                             ' text. A non-numeric field, or a line with fewer than six fields,
                             ' throws. The row is then skipped, and fields after the sixth are
                             ' ignored.
-                            Temp = New_FileCurrentLine.GetValue(0)
-                            Temp2 = New_FileCurrentLine.GetValue(1)
-                            Temp3 = New_FileCurrentLine.GetValue(2)
-                            Temp31 = New_FileCurrentLine.GetValue(3)
-                            Temp32 = New_FileCurrentLine.GetValue(4)
-                            Temp33 = New_FileCurrentLine.GetValue(5)
+                            sortNumber = fields.GetValue(0)
+                            firstNumber = fields.GetValue(1)
+                            secondNumber = fields.GetValue(2)
+                            thirdNumber = fields.GetValue(3)
+                            fourthNumber = fields.GetValue(4)
+                            fifthNumber = fields.GetValue(5)
                             _currentRow = _dataTable.NewRow
                             ' Field order in the file maps straight to column order: the first
                             ' field goes to Sort_Number, then 1st_Number to 5th_Number.
-                            _currentRow.Item("Sort_Number") = Temp
-                            _currentRow.Item("1st_Number") = Temp2
-                            _currentRow.Item("2nd_Number") = Temp3
-                            _currentRow.Item("3rd_Number") = Temp31
-                            _currentRow.Item("4th_Number") = Temp32
-                            _currentRow.Item("5th_Number") = Temp33
+                            _currentRow.Item("Sort_Number") = sortNumber
+                            _currentRow.Item("1st_Number") = firstNumber
+                            _currentRow.Item("2nd_Number") = secondNumber
+                            _currentRow.Item("3rd_Number") = thirdNumber
+                            _currentRow.Item("4th_Number") = fourthNumber
+                            _currentRow.Item("5th_Number") = fifthNumber
                             _dataTable.Rows.Add(_currentRow)
                         Catch ex As Exception
                             ' The Catch is inside the loop, so each bad line shows its own dialog
@@ -100,14 +100,14 @@ Partial Public Class Form1
                     .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                 End With
                 ' Zero is shown as "000" rather than "0".
-                If Otem = 0 Then
+                If lineCount = 0 Then
                     PageLabel15.Text = "000"
                 Else
-                    PageLabel15.Text = Otem.ToString
+                    PageLabel15.Text = lineCount.ToString
                 End If
                 ' The format gives the weekday name, the month name, a two-digit day and a
                 ' four-digit year, using the current culture's names.
-                PageLabel16.Text = fCSV_fi.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
+                PageLabel16.Text = numbersFile.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
             End If
         End If 'GOES WITH THE IF STATEMENT FOR LIMITING THE NUMBERS LOADED
     End Sub
@@ -115,11 +115,11 @@ Partial Public Class Form1
     ''' This adds a zero-filled row at the top of the grid for new entry. If the table is empty and
     ''' numbers.txt exists, the file is loaded first. PageLabel15 and PageLabel16 are not updated here.
     ''' </summary>
-    Private Sub RefreshData(ByVal e As Object, ByVal [as] As System.EventArgs) Handles PageButton3.Click
-        Dim fCSV_fi As New FileInfo(Application.StartupPath & "\numbers.txt")
+    Private Sub RefreshData(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageButton3.Click
+        Dim numbersFile As New FileInfo(Application.StartupPath & "\numbers.txt")
         ' Every branch below puts a zero-filled row at index 0, so the table always has at least
         ' one row when DataGridView3.Rows(0) is selected at the end.
-        If _dataTable.Rows.Count < 1 And fCSV_fi.Exists = False Then
+        If _dataTable.Rows.Count < 1 And numbersFile.Exists = False Then
             _currentRow = _dataTable.NewRow
             _currentRow.Item("Sort_Number") = 0
             _currentRow.Item("1st_Number") = 0
@@ -153,37 +153,37 @@ Partial Public Class Form1
                 .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                 .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
             End With
-        ElseIf _dataTable.Rows.Count < 1 And fCSV_fi.Exists Then
-            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(fCSV_fi.ToString)
+        ElseIf _dataTable.Rows.Count < 1 And numbersFile.Exists Then
+            Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(numbersFile.ToString)
                 MyReader.SetDelimiters(New String() {","})
                 MyReader.TrimWhiteSpace = True
                 ' This count is kept but never shown.
-                Dim Otem As Integer = 0
-                Dim New_FileCurrentLine As String()
-                Dim Temp As Integer = 0
-                Dim Temp31 As Integer = 0
-                Dim Temp2 As Integer = 0
-                Dim Temp32 As Integer = 0
-                Dim Temp3 As Integer = 0
-                Dim Temp33 As Integer = 0
+                Dim lineCount As Integer = 0
+                Dim fields As String()
+                Dim sortNumber As Integer = 0
+                Dim thirdNumber As Integer = 0
+                Dim firstNumber As Integer = 0
+                Dim fourthNumber As Integer = 0
+                Dim secondNumber As Integer = 0
+                Dim fifthNumber As Integer = 0
                 While Not MyReader.EndOfData
-                    Otem += 1
+                    lineCount += 1
                     'Added in order to avoid 'duplicating' numbers
                     Try
-                        New_FileCurrentLine = MyReader.ReadFields()
-                        Temp = New_FileCurrentLine.GetValue(0)
-                        Temp2 = New_FileCurrentLine.GetValue(1)
-                        Temp3 = New_FileCurrentLine.GetValue(2)
-                        Temp31 = New_FileCurrentLine.GetValue(3)
-                        Temp32 = New_FileCurrentLine.GetValue(4)
-                        Temp33 = New_FileCurrentLine.GetValue(5)
+                        fields = MyReader.ReadFields()
+                        sortNumber = fields.GetValue(0)
+                        firstNumber = fields.GetValue(1)
+                        secondNumber = fields.GetValue(2)
+                        thirdNumber = fields.GetValue(3)
+                        fourthNumber = fields.GetValue(4)
+                        fifthNumber = fields.GetValue(5)
                         _currentRow = _dataTable.NewRow
-                        _currentRow.Item("Sort_Number") = Temp
-                        _currentRow.Item("1st_Number") = Temp2
-                        _currentRow.Item("2nd_Number") = Temp3
-                        _currentRow.Item("3rd_Number") = Temp31
-                        _currentRow.Item("4th_Number") = Temp32
-                        _currentRow.Item("5th_Number") = Temp33
+                        _currentRow.Item("Sort_Number") = sortNumber
+                        _currentRow.Item("1st_Number") = firstNumber
+                        _currentRow.Item("2nd_Number") = secondNumber
+                        _currentRow.Item("3rd_Number") = thirdNumber
+                        _currentRow.Item("4th_Number") = fourthNumber
+                        _currentRow.Item("5th_Number") = fifthNumber
                         _dataTable.Rows.Add(_currentRow)
                     Catch ex As Exception
                         ' As with the initial load, one dialog per bad line, and the remaining
@@ -249,25 +249,25 @@ Partial Public Class Form1
     ''' This replaces numbers.txt in the application folder with a file the user picks, then reloads
     ''' the grid from it. When a file already exists, the user must confirm first.
     ''' </summary>
-    Private Sub ImportDataFile(ByVal e As Object, ByVal [as] As System.EventArgs) Handles PageButton2.Click
-        Dim newFile_fi1 As New FileInfo(Application.StartupPath & "\numbers.txt")
-        If newFile_fi1.Exists Then
+    Private Sub ImportDataFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageButton2.Click
+        Dim numbersFile As New FileInfo(Application.StartupPath & "\numbers.txt")
+        If numbersFile.Exists Then
             ' Answering No leaves both the file and the table untouched.
             If MessageBox.Show("Seems that a recent numbers file is already saved. Are you sure you want to start a new one?", Text, MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
-                Dim OpenFileDialogX As New OpenFileDialog() With {.Title = "Locate the existing ""numbers.txt"" to overwrite the current numbers",
+                Dim openDialog As New OpenFileDialog() With {.Title = "Locate the existing ""numbers.txt"" to overwrite the current numbers",
                          .InitialDirectory = "C:\",
                          .Filter = "(comma delimited) (*.txt)|*.txt",
                          .AutoUpgradeEnabled = True,
                          .FilterIndex = 2,
                          .RestoreDirectory = True}
                 ' Cancelling the dialog exits before the table is cleared.
-                If OpenFileDialogX.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                If openDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                     Try
-                        Dim newFileFromUser_fi As New FileInfo(OpenFileDialogX.FileName)
+                        Dim chosenFile As New FileInfo(openDialog.FileName)
                         ' The copy overwrites numbers.txt; with True an existing file does not
                         ' make it fail.
-                        If newFileFromUser_fi.Exists Then
-                            newFileFromUser_fi.CopyTo(Application.StartupPath & "\numbers.txt", True)
+                        If chosenFile.Exists Then
+                            chosenFile.CopyTo(Application.StartupPath & "\numbers.txt", True)
                         End If
                     Catch ex As Exception
                         MessageBox.Show("FAILED TO LOCATE THE NUMBERS OR FIGURE OUT THAT THE 'numbers.txt' file wasn't already in your 'extra software' folder. Well make the user browse to it.", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -278,41 +278,41 @@ Partial Public Class Form1
                 'So here I need to delete the existing items and update the grid in case there used to be more numbers or less numbers
                 _dataTable.Clear()
                 ' The count starts again from zero for the file being reloaded.
-                Dim Otem As Integer = 0
+                Dim lineCount As Integer = 0
                 ' This reads the copy in the startup folder, not the picked file. If the copy
                 ' failed or was skipped, the previous numbers.txt is reloaded into the cleared
                 ' table.
-                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(newFile_fi1.ToString)
+                Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(numbersFile.ToString)
                     MyReader.SetDelimiters(New String() {","})
                     MyReader.TrimWhiteSpace = True
-                    Otem = 0
-                    Dim New_FileCurrentLine As String()
-                    Dim Temp As Integer = 0
-                    Dim Temp31 As Integer = 0
-                    Dim Temp2 As Integer = 0
-                    Dim Temp32 As Integer = 0
-                    Dim Temp3 As Integer = 0
-                    Dim Temp33 As Integer = 0
+                    lineCount = 0
+                    Dim fields As String()
+                    Dim sortNumber As Integer = 0
+                    Dim thirdNumber As Integer = 0
+                    Dim firstNumber As Integer = 0
+                    Dim fourthNumber As Integer = 0
+                    Dim secondNumber As Integer = 0
+                    Dim fifthNumber As Integer = 0
                     While Not MyReader.EndOfData
                         Try
-                            New_FileCurrentLine = MyReader.ReadFields()
-                            Temp = New_FileCurrentLine.GetValue(0)
-                            Temp2 = New_FileCurrentLine.GetValue(1)
-                            Temp3 = New_FileCurrentLine.GetValue(2)
-                            Temp31 = New_FileCurrentLine.GetValue(3)
-                            Temp32 = New_FileCurrentLine.GetValue(4)
-                            Temp33 = New_FileCurrentLine.GetValue(5)
+                            fields = MyReader.ReadFields()
+                            sortNumber = fields.GetValue(0)
+                            firstNumber = fields.GetValue(1)
+                            secondNumber = fields.GetValue(2)
+                            thirdNumber = fields.GetValue(3)
+                            fourthNumber = fields.GetValue(4)
+                            fifthNumber = fields.GetValue(5)
                             _currentRow = _dataTable.NewRow
-                            _currentRow.Item("Sort_Number") = Temp
-                            _currentRow.Item("1st_Number") = Temp2
-                            _currentRow.Item("2nd_Number") = Temp3
-                            _currentRow.Item("3rd_Number") = Temp31
-                            _currentRow.Item("4th_Number") = Temp32
-                            _currentRow.Item("5th_Number") = Temp33
+                            _currentRow.Item("Sort_Number") = sortNumber
+                            _currentRow.Item("1st_Number") = firstNumber
+                            _currentRow.Item("2nd_Number") = secondNumber
+                            _currentRow.Item("3rd_Number") = thirdNumber
+                            _currentRow.Item("4th_Number") = fourthNumber
+                            _currentRow.Item("5th_Number") = fifthNumber
                             _dataTable.Rows.Add(_currentRow)
                             ' Here the count goes up only after the row is added, so PageLabel15 shows
                             ' rows actually loaded.
-                            Otem += 1
+                            lineCount += 1
                         Catch ex As Exception
                             MessageBox.Show("IN ORDER TO LOAD  THE NUMBERS, A STATISTICALLY RELEVANT SET OF LOGIC IN ORDER COMPUTE THEM." & vbNewLine & "We need to recalculate the relevancy of the numbers that are being played so that we can continue generating winning combinations!", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
                         End Try
@@ -341,69 +341,69 @@ Partial Public Class Form1
                     .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                     .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                 End With
-                If Otem = 0 Then
+                If lineCount = 0 Then
                     Me.PageLabel15.Text = "000"
                 Else
-                    PageLabel15.Text = Otem.ToString
+                    PageLabel15.Text = lineCount.ToString
                 End If
                 ' The label shows the write date of numbers.txt, with the time of day dropped.
                 ' Refresh rereads it, as the Exists check above read it before the copy.
-                newFile_fi1.Refresh()
-                PageLabel16.Text = newFile_fi1.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
+                numbersFile.Refresh()
+                PageLabel16.Text = numbersFile.LastWriteTime.Date.ToString("dddd, MMMM dd, " & "yyyy")
             Else
                 Exit Sub
             End If
-        ElseIf Not newFile_fi1.Exists Then
+        ElseIf Not numbersFile.Exists Then
             ' With no numbers.txt present, there is nothing to overwrite, so no confirmation is
             ' asked.
-            Dim OpenFileDialogX As New OpenFileDialog() With {.Title = "Locate the existing ""numbers.txt"" to overwrite the current numbers",
+            Dim openDialog As New OpenFileDialog() With {.Title = "Locate the existing ""numbers.txt"" to overwrite the current numbers",
                          .InitialDirectory = "C:\",
                          .Filter = "(comma delimited) (*.txt)|*.txt",
                          .AutoUpgradeEnabled = True,
                          .FilterIndex = 2,
                          .RestoreDirectory = True}
             ' Cancelling here leaves the empty table and the grid as they were.
-            If OpenFileDialogX.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            If openDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
                 Try
-                    Dim newFileFromUser_fi As New FileInfo(OpenFileDialogX.FileName)
-                    If newFileFromUser_fi.Exists Then
-                        newFileFromUser_fi.CopyTo(Application.StartupPath & "\numbers.txt", True)
+                    Dim chosenFile As New FileInfo(openDialog.FileName)
+                    If chosenFile.Exists Then
+                        chosenFile.CopyTo(Application.StartupPath & "\numbers.txt", True)
                     End If
                     'So here I need to delete the existing items and update the grid in case there used to be more numbers or less numbers
                     _dataTable.Clear()
-                    Dim Otem As Integer = 0
+                    Dim lineCount As Integer = 0
                     ' This reads numbers.txt in the startup folder, not the picked file. If no
                     ' copy was made, opening it throws, and the outer Catch shows its message
                     ' after the table has already been cleared.
-                    Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(newFile_fi1.ToString)
+                    Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(numbersFile.ToString)
                         MyReader.SetDelimiters(New String() {","})
                         MyReader.TrimWhiteSpace = True
-                        Otem = 0
-                        Dim New_FileCurrentLine As String()
-                        Dim Temp As Integer = 0
-                        Dim Temp31 As Integer = 0
-                        Dim Temp2 As Integer = 0
-                        Dim Temp32 As Integer = 0
-                        Dim Temp3 As Integer = 0
-                        Dim Temp33 As Integer = 0
+                        lineCount = 0
+                        Dim fields As String()
+                        Dim sortNumber As Integer = 0
+                        Dim thirdNumber As Integer = 0
+                        Dim firstNumber As Integer = 0
+                        Dim fourthNumber As Integer = 0
+                        Dim secondNumber As Integer = 0
+                        Dim fifthNumber As Integer = 0
                         While Not MyReader.EndOfData
                             Try
-                                New_FileCurrentLine = MyReader.ReadFields()
-                                Temp = New_FileCurrentLine.GetValue(0)
-                                Temp2 = New_FileCurrentLine.GetValue(1)
-                                Temp3 = New_FileCurrentLine.GetValue(2)
-                                Temp31 = New_FileCurrentLine.GetValue(3)
-                                Temp32 = New_FileCurrentLine.GetValue(4)
-                                Temp33 = New_FileCurrentLine.GetValue(5)
+                                fields = MyReader.ReadFields()
+                                sortNumber = fields.GetValue(0)
+                                firstNumber = fields.GetValue(1)
+                                secondNumber = fields.GetValue(2)
+                                thirdNumber = fields.GetValue(3)
+                                fourthNumber = fields.GetValue(4)
+                                fifthNumber = fields.GetValue(5)
                                 _currentRow = _dataTable.NewRow
-                                _currentRow.Item("Sort_Number") = Temp
-                                _currentRow.Item("1st_Number") = Temp2
-                                _currentRow.Item("2nd_Number") = Temp3
-                                _currentRow.Item("3rd_Number") = Temp31
-                                _currentRow.Item("4th_Number") = Temp32
-                                _currentRow.Item("5th_Number") = Temp33
+                                _currentRow.Item("Sort_Number") = sortNumber
+                                _currentRow.Item("1st_Number") = firstNumber
+                                _currentRow.Item("2nd_Number") = secondNumber
+                                _currentRow.Item("3rd_Number") = thirdNumber
+                                _currentRow.Item("4th_Number") = fourthNumber
+                                _currentRow.Item("5th_Number") = fifthNumber
                                 _dataTable.Rows.Add(_currentRow)
-                                Otem += 1
+                                lineCount += 1
                             Catch ex As Exception
                                 MessageBox.Show("IN ORDER TO LOAD  THE NUMBERS, A STATISTICALLY RELEVANT SET OF LOGIC IN ORDER COMPUTE THEM." & vbNewLine & "We need to recalculate the relevancy of the numbers that are being played so that we can continue generating winning combinations!", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             End Try
@@ -432,10 +432,10 @@ Partial Public Class Form1
                         .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                         .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                     End With
-                    If Otem = 0 Then
+                    If lineCount = 0 Then
                         Me.PageLabel15.Text = "000"
                     Else
-                        PageLabel15.Text = Otem.ToString
+                        PageLabel15.Text = lineCount.ToString
                     End If
                     ' This branch shows today's date rather than the file's write time.
                     PageLabel16.Text = Date.Today.ToString("dddd, MMMM dd, " & "yyyy")

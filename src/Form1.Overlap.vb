@@ -232,10 +232,10 @@ Partial Public Class Form1
                     _compareNumber4 = CInt(matchReader.GetValue(3))
                     _compareNumber5 = CInt(matchReader.GetValue(4))
                     _compareNumber6 = CInt(matchReader.GetValue(5))
-                    ' When _extraMatchLimit is greater than zero, the candidate's first number is
+                    ' When _wantedFirstNumber is greater than zero, the candidate's first number is
                     ' not counted, so the overlap ranges 0 to 5 instead of 0 to 6. The comparison
                     ' is late-bound because the field is declared As Object.
-                    If _extraMatchLimit > 0 Then
+                    If _wantedFirstNumber > 0 Then
                         If (_rowNumber2 = _compareNumber1 Or _rowNumber2 = _compareNumber2 Or _rowNumber2 = _compareNumber3 Or _rowNumber2 = _compareNumber4 Or _rowNumber2 = _compareNumber5 Or _rowNumber2 = _compareNumber6) Then
                             _matchedNumberCount += 1
                         End If
@@ -337,7 +337,7 @@ Partial Public Class Form1
                     _compareNumber4 = CInt(matchReader.GetValue(3))
                     _compareNumber5 = CInt(matchReader.GetValue(4))
                     _compareNumber6 = CInt(matchReader.GetValue(5))
-                    If _extraMatchLimit > 0 Then
+                    If _wantedFirstNumber > 0 Then
                         If (_rowNumber2 = _compareNumber1 Or _rowNumber2 = _compareNumber2 Or _rowNumber2 = _compareNumber3 Or _rowNumber2 = _compareNumber4 Or _rowNumber2 = _compareNumber5 Or _rowNumber2 = _compareNumber6) Then
                             _matchedNumberCount += 1
                         End If

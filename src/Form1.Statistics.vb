@@ -17,12 +17,12 @@ Partial Public Class Form1
 
         Dim dataReader As System.Data.DataTableReader
         Dim value_1, value_2, value_3, value_4, value_5, value_6 As Integer
-        Dim f As New FileInfo(Application.StartupPath & cTEXTFILE)
+        Dim winnersFile As New FileInfo(Application.StartupPath & cTEXTFILE)
         Dim tableReader As System.Data.DataTableReader
-        Dim catch_r As String()
+        Dim fields As String()
         Dim catchReader As System.Data.DataTableReader
 
-        If f.Exists = False Then
+        If winnersFile.Exists = False Then
             MessageBox.Show(cINSTALLATIONERROR,
                             Me.Text & cERROR,
                             MessageBoxButtons.OK,
@@ -57,10 +57,10 @@ Partial Public Class Form1
 
             _table11.AcceptChanges()
         Else
-            If f.Exists Then
+            If winnersFile.Exists Then
 
 
-                Using csv As New TextFieldParser(f.ToString)
+                Using csv As New TextFieldParser(winnersFile.ToString)
                     csv.SetDelimiters(cCOMMA)
                     csv.TrimWhiteSpace = True
 
@@ -69,17 +69,17 @@ Partial Public Class Form1
 
 
                         Try
-                            catch_r = csv.ReadFields
+                            fields = csv.ReadFields
 
                             ' Each field is converted to Integer on assignment. A line with fewer
                             ' than six fields or a non-numeric field throws here and goes to the
                             ' Catch below.
-                            value_1 = catch_r.GetValue(0)
-                            value_2 = catch_r.GetValue(1)
-                            value_3 = catch_r.GetValue(2)
-                            value_4 = catch_r.GetValue(3)
-                            value_5 = catch_r.GetValue(4)
-                            value_6 = catch_r.GetValue(5)
+                            value_1 = fields.GetValue(0)
+                            value_2 = fields.GetValue(1)
+                            value_3 = fields.GetValue(2)
+                            value_4 = fields.GetValue(3)
+                            value_5 = fields.GetValue(4)
+                            value_6 = fields.GetValue(5)
 
                             ROW_STATS_WIN = _table10.NewRow
 
@@ -524,22 +524,22 @@ Partial Public Class Form1
 
         Dim LUM_1, LUM_2, LUM_3, LUM_4, LUM_5, LUM_6 As Integer
         Dim rowCount As Integer
-        Dim f As New FileInfo(Application.StartupPath & cTEXTFILE)
-        Dim catch_r As String()
+        Dim winnersFile As New FileInfo(Application.StartupPath & cTEXTFILE)
+        Dim fields As String()
         Dim i As Integer
         Dim j As Integer
-        Dim row_selected_3 As String
-        Dim WRITE As StreamWriter
+        Dim lineText As String
+        Dim writer As StreamWriter
 
-        If f.Exists = False Then
+        If winnersFile.Exists = False Then
             MessageBox.Show(cINSTALLATIONERROR1,
                             Me.Text & cERROR1,
                             MessageBoxButtons.OK,
                             MessageBoxIcon.Error)
         Else
 
-            If f.Exists Then
-                Using csv As New TextFieldParser(f.ToString)
+            If winnersFile.Exists Then
+                Using csv As New TextFieldParser(winnersFile.ToString)
                     csv.SetDelimiters(cCOMMA)
                     csv.TrimWhiteSpace = True
                     rowCount = 0
@@ -554,14 +554,14 @@ Partial Public Class Form1
                         Try
                             ' A line that cannot be read shows the message and is skipped. The
                             ' remaining lines are still loaded.
-                            catch_r = csv.ReadFields
+                            fields = csv.ReadFields
 
-                            LUM_1 = catch_r.GetValue(0)
-                            LUM_2 = catch_r.GetValue(1)
-                            LUM_3 = catch_r.GetValue(2)
-                            LUM_4 = catch_r.GetValue(3)
-                            LUM_5 = catch_r.GetValue(4)
-                            LUM_6 = catch_r.GetValue(5)
+                            LUM_1 = fields.GetValue(0)
+                            LUM_2 = fields.GetValue(1)
+                            LUM_3 = fields.GetValue(2)
+                            LUM_4 = fields.GetValue(3)
+                            LUM_5 = fields.GetValue(4)
+                            LUM_6 = fields.GetValue(5)
 
                             ' Rows are appended to _table13, which OnResetClick has emptied.
                             ROW_WIN = _table13.NewRow
@@ -603,39 +603,39 @@ Partial Public Class Form1
             Else
                 i = 0
                 j = 0
-                row_selected_3 = String.Empty
+                lineText = String.Empty
                 Try
-                    WRITE = New StreamWriter(Application.StartupPath & cTEXTFILE_1, False)
+                    writer = New StreamWriter(Application.StartupPath & cTEXTFILE_1, False)
                     j = 0
                     ' Exactly 50 rows are written, numbered 0 to 49, whatever the grid holds
                     ' beyond them.
                     While j <= 49
                         For i = 0 To DataGridView2.Columns.Count - 1
-                            Dim sum As String
+                            Dim cellText As String
                             ' An empty cell becomes an empty field, so the line keeps the same
                             ' number of commas as the other lines.
                             If Not TypeOf DataGridView2.Item(i, j).Value Is DBNull Then
 
-                                sum = CStr(DataGridView2.Item(i, j).Value)
+                                cellText = CStr(DataGridView2.Item(i, j).Value)
 
                             Else
-                                sum = String.Empty
+                                cellText = String.Empty
                             End If
                             ' The comma is added only between fields, never after the last one. A
                             ' row of 3, 12, 19, 27, 33, 41 becomes "3,12,19,27,33,41".
                             If i = (DataGridView2.Columns.Count - 1) Then
-                                row_selected_3 += sum
+                                lineText += cellText
                             Else
-                                row_selected_3 = row_selected_3 + sum + cCOMMA
+                                lineText = lineText + cellText + cCOMMA
                             End If
                         Next
 
-                        WRITE.WriteLine(row_selected_3)
+                        writer.WriteLine(lineText)
 
-                        row_selected_3 = String.Empty
+                        lineText = String.Empty
                         j = j + 1
                     End While
-                    WRITE.Close()
+                    writer.Close()
                 Catch ex As Exception
                     MessageBox.Show(cNUMBERPROBLEM,
                            Me.Text & cERROR1,
@@ -646,13 +646,13 @@ Partial Public Class Form1
                     FileClose(1)
                 End Try
 
-                Dim w As FileInfo = New FileInfo(Application.StartupPath & cTEXTFILE_1)
+                Dim workCopy As FileInfo = New FileInfo(Application.StartupPath & cTEXTFILE_1)
 
-                If w.Exists Then
+                If workCopy.Exists Then
                     ' The finished file is copied over NUMBER.TXT, replacing it, and then the
                     ' working file is deleted.
-                    w.CopyTo(Application.StartupPath & "\NUMBER.TXT", True)
-                    w.Delete()
+                    workCopy.CopyTo(Application.StartupPath & cTEXTFILE, True)
+                    workCopy.Delete()
                 End If
             End If
         End If

@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' _filterMode keeps its last value. An Indeterminate box matches neither branch and changes
     ''' nothing.
     ''' </summary>
-    Private Sub ToggleModeInput(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck17.CheckedChanged
+    Private Sub ToggleModeInput(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck17.CheckedChanged
         If OptionCheck17.CheckState = CheckState.Checked Then
             _filterMode = 1
             Label1.Text = StringResolver.Lookup(-1175631905)
@@ -28,7 +28,7 @@ Partial Public Class Form1
     ''' total must lie between 21 and 279 and have the parity the mode demands. Each rejection shows
     ''' a message, puts a default back in the box and exits before the table is touched.
     ''' </summary>
-    Private Sub LoadDrawFile(ByVal S As Object, ByVal E As EventArgs) Handles Button1.Click
+    Private Sub LoadDrawFile(ByVal sender As Object, ByVal e As EventArgs) Handles Button1.Click
 
         ' The text is compared with integers by late binding, so non-numeric text throws and is
         ' handled by the Catch like an out-of-range value.
@@ -86,34 +86,34 @@ Partial Public Class Form1
 
         ' The suffix is joined straight onto the startup folder with no separator added.
         ' FileInfo.ToString returns the path exactly as built.
-        Dim odiFF As New FileInfo(Application.StartupPath & _fileSuffix)
-        _filePath = odiFF.ToString
+        Dim combinationFile As New FileInfo(Application.StartupPath & _fileSuffix)
+        _filePath = combinationFile.ToString
         ' The total is captured once, so every line is compared with the same value.
-        _numericSettingB = RichTextBox1.Text
+        _targetSum = RichTextBox1.Text
 
-        Using odtt As New FileIO.TextFieldParser(_filePath)
-            odtt.SetDelimiters(StringResolver.Lookup(-1175632796))
+        Using parser As New FileIO.TextFieldParser(_filePath)
+            parser.SetDelimiters(StringResolver.Lookup(-1175632796))
             ' Trimming lets fields padded with spaces still convert with CInt.
-            odtt.TrimWhiteSpace = True
+            parser.TrimWhiteSpace = True
 
-            While Not odtt.EndOfData
+            While Not parser.EndOfData
                 ' A line with fewer than six fields, or a non-numeric field, is reported and
                 ' skipped, and reading goes on. A file with many bad lines shows one message box
                 ' per line. Fields after the sixth are ignored.
                 Try
 
-                    Dim odcJN As String() = odtt.ReadFields()
-                    _firstNumber = CInt(odcJN.GetValue(0))
-                    _secondNumber = CInt(odcJN.GetValue(1))
-                    _thirdNumber = CInt(odcJN.GetValue(2))
-                    _fourthNumber = CInt(odcJN.GetValue(3))
-                    _fifthNumber = CInt(odcJN.GetValue(4))
-                    _sixthNumber = CInt(odcJN.GetValue(5))
+                    Dim fields As String() = parser.ReadFields()
+                    _firstNumber = CInt(fields.GetValue(0))
+                    _secondNumber = CInt(fields.GetValue(1))
+                    _thirdNumber = CInt(fields.GetValue(2))
+                    _fourthNumber = CInt(fields.GetValue(3))
+                    _fifthNumber = CInt(fields.GetValue(4))
+                    _sixthNumber = CInt(fields.GetValue(5))
 
                     _numberSum = _firstNumber + _secondNumber + _thirdNumber + _fourthNumber + _fifthNumber + _sixthNumber
                     ' The comparison is late-bound: the integer sum is matched against the typed
                     ' text converted to a number.
-                    If _numberSum = _numericSettingB Then
+                    If _numberSum = _targetSum Then
                         _matchCount2 = _matchCount2 + 1
 
                         ' These column names must match SourceTable's columns. FilterHistory
@@ -165,9 +165,9 @@ Partial Public Class Form1
     ''' Copies rows of ResultTable into HistoryTable. A value of 0 copies every row; 1 to 19 copies
     ''' only rows whose first number equals that value. Values that match a picked ball are refused.
     ''' </summary>
-    Private Sub FilterHistory(ByVal S As Object, ByVal E As EventArgs) Handles ActionButton01.Click
-        Dim z As DataTableReader
-        Dim SuS As DataTableReader
+    Private Sub FilterHistory(ByVal sender As Object, ByVal e As EventArgs) Handles ActionButton01.Click
+        Dim allRowsReader As DataTableReader
+        Dim matchingRowsReader As DataTableReader
 
         ' Non-numeric text fails the late-bound comparison and is treated like an out-of-range
         ' value, so the box is reset to 0.
@@ -183,7 +183,7 @@ Partial Public Class Form1
             Exit Sub
         End Try
 
-        _extraMatchLimit = RichTextBox2.Text
+        _wantedFirstNumber = RichTextBox2.Text
         ActionButton01.Enabled = False
 
 
@@ -191,21 +191,21 @@ Partial Public Class Form1
         ' empties the previous results.
         HistoryTable.Clear()
 
-        If _extraMatchLimit = 0 Then
+        If _wantedFirstNumber = 0 Then
 
             ' Columns are read by position, so the first six columns of ResultTable must be the
             ' six numbers in order. CInt on a null or non-numeric cell throws, and this method
             ' does not catch it.
-            z = ResultTable.CreateDataReader
+            allRowsReader = ResultTable.CreateDataReader
             _resultCount = 0
 
-            While z.Read
-                _firstValue = CInt(z.GetValue(0))
-                _secondValue = CInt(z.GetValue(1))
-                _thirdValue = CInt(z.GetValue(2))
-                _fourthValue = CInt(z.GetValue(3))
-                _fifthValue = CInt(z.GetValue(4))
-                _sixthValue = CInt(z.GetValue(5))
+            While allRowsReader.Read
+                _firstValue = CInt(allRowsReader.GetValue(0))
+                _secondValue = CInt(allRowsReader.GetValue(1))
+                _thirdValue = CInt(allRowsReader.GetValue(2))
+                _fourthValue = CInt(allRowsReader.GetValue(3))
+                _fifthValue = CInt(allRowsReader.GetValue(4))
+                _sixthValue = CInt(allRowsReader.GetValue(5))
                 _resultCount = _resultCount + 1
 
                 _resultRow = HistoryTable.NewRow
@@ -227,7 +227,7 @@ Partial Public Class Form1
             ' is 1 to 19, so a 0 never matches and only picked balls are refused. For example,
             ' with ball 7 ticked, typing 7 is rejected. Only Number1 to Number19 need testing
             ' because input above 19 is already refused.
-            If _extraMatchLimit = Number1 Or _extraMatchLimit = Number2 Or _extraMatchLimit = Number3 Or _extraMatchLimit = Number4 Or _extraMatchLimit = Number5 Or _extraMatchLimit = Number6 Or _extraMatchLimit = Number7 Or _extraMatchLimit = Number8 Or _extraMatchLimit = Number9 Or _extraMatchLimit = Number10 Or _extraMatchLimit = Number11 Or _extraMatchLimit = Number12 Or _extraMatchLimit = Number13 Or _extraMatchLimit = Number14 Or _extraMatchLimit = Number15 Or _extraMatchLimit = Number16 Or _extraMatchLimit = Number17 Or _extraMatchLimit = Number18 Or _extraMatchLimit = Number19 Then
+            If _wantedFirstNumber = Number1 Or _wantedFirstNumber = Number2 Or _wantedFirstNumber = Number3 Or _wantedFirstNumber = Number4 Or _wantedFirstNumber = Number5 Or _wantedFirstNumber = Number6 Or _wantedFirstNumber = Number7 Or _wantedFirstNumber = Number8 Or _wantedFirstNumber = Number9 Or _wantedFirstNumber = Number10 Or _wantedFirstNumber = Number11 Or _wantedFirstNumber = Number12 Or _wantedFirstNumber = Number13 Or _wantedFirstNumber = Number14 Or _wantedFirstNumber = Number15 Or _wantedFirstNumber = Number16 Or _wantedFirstNumber = Number17 Or _wantedFirstNumber = Number18 Or _wantedFirstNumber = Number19 Then
                 MessageBox.Show(StringResolver.Lookup(-1175632559), Me.Text + StringResolver.Lookup(-1175632584), MessageBoxButtons.OK, MessageBoxIcon.Information)
                 ' The box is emptied and the button re-enabled so another value can be tried. The
                 ' input box itself was never disabled on this path.
@@ -236,21 +236,21 @@ Partial Public Class Form1
                 Exit Sub
             End If
 
-            SuS = ResultTable.CreateDataReader
+            matchingRowsReader = ResultTable.CreateDataReader
 
             _resultCount = 0
 
-            While SuS.Read
-                _firstValue = CInt(SuS.GetValue(0))
-                _secondValue = CInt(SuS.GetValue(1))
-                _thirdValue = CInt(SuS.GetValue(2))
-                _fourthValue = CInt(SuS.GetValue(3))
-                _fifthValue = CInt(SuS.GetValue(4))
-                _sixthValue = CInt(SuS.GetValue(5))
+            While matchingRowsReader.Read
+                _firstValue = CInt(matchingRowsReader.GetValue(0))
+                _secondValue = CInt(matchingRowsReader.GetValue(1))
+                _thirdValue = CInt(matchingRowsReader.GetValue(2))
+                _fourthValue = CInt(matchingRowsReader.GetValue(3))
+                _fifthValue = CInt(matchingRowsReader.GetValue(4))
+                _sixthValue = CInt(matchingRowsReader.GetValue(5))
 
                 ' Only the first number is matched. A row holding the value in positions two to
                 ' six is not selected.
-                If _firstValue = _extraMatchLimit Then
+                If _firstValue = _wantedFirstNumber Then
                     _resultCount = _resultCount + 1
 
                     _resultRow = HistoryTable.NewRow
@@ -298,133 +298,133 @@ Partial Public Class Form1
     ''' not follow ball order: ball 1 reads CheckBox19, ball 2 reads CheckBox18, and so on
     ''' down to CheckBox1 for ball 19.
     ''' </summary>
-    Private Sub SetPickedNumber1(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox19.CheckedChanged
+    Private Sub SetPickedNumber1(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox19.CheckedChanged
         If CheckBox19.CheckState = CheckState.Checked Then
             Number1 = 1
         ElseIf CheckBox19.CheckState = CheckState.Unchecked Then
             Number1 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber2(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox18.CheckedChanged
+    Private Sub SetPickedNumber2(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox18.CheckedChanged
         If CheckBox18.CheckState = CheckState.Checked Then
             Number2 = 2
         ElseIf CheckBox18.CheckState = CheckState.Unchecked Then
             Number2 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber3(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox17.CheckedChanged
+    Private Sub SetPickedNumber3(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox17.CheckedChanged
         If CheckBox17.CheckState = CheckState.Checked Then
             Number3 = 3
         ElseIf CheckBox17.CheckState = CheckState.Unchecked Then
             Number3 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber4(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox16.CheckedChanged
+    Private Sub SetPickedNumber4(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox16.CheckedChanged
         If CheckBox16.CheckState = CheckState.Checked Then
             Number4 = 4
         ElseIf CheckBox16.CheckState = CheckState.Unchecked Then
             Number4 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber5(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox15.CheckedChanged
+    Private Sub SetPickedNumber5(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox15.CheckedChanged
         If CheckBox15.CheckState = CheckState.Checked Then
             Number5 = 5
         ElseIf CheckBox15.CheckState = CheckState.Unchecked Then
             Number5 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber6(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox14.CheckedChanged
+    Private Sub SetPickedNumber6(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox14.CheckedChanged
         If CheckBox14.CheckState = CheckState.Checked Then
             Number6 = 6
         ElseIf CheckBox14.CheckState = CheckState.Unchecked Then
             Number6 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber7(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox13.CheckedChanged
+    Private Sub SetPickedNumber7(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox13.CheckedChanged
         If CheckBox13.CheckState = CheckState.Checked Then
             Number7 = 7
         ElseIf CheckBox13.CheckState = CheckState.Unchecked Then
             Number7 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber8(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox12.CheckedChanged
+    Private Sub SetPickedNumber8(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox12.CheckedChanged
         If CheckBox12.CheckState = CheckState.Checked Then
             Number8 = 8
         ElseIf CheckBox12.CheckState = CheckState.Unchecked Then
             Number8 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber9(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox11.CheckedChanged
+    Private Sub SetPickedNumber9(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox11.CheckedChanged
         If CheckBox11.CheckState = CheckState.Checked Then
             Number9 = 9
         ElseIf CheckBox11.CheckState = CheckState.Unchecked Then
             Number9 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber10(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox10.CheckedChanged
+    Private Sub SetPickedNumber10(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox10.CheckedChanged
         If CheckBox10.CheckState = CheckState.Checked Then
             Number10 = 10
         ElseIf CheckBox10.CheckState = CheckState.Unchecked Then
             Number10 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber11(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox9.CheckedChanged
+    Private Sub SetPickedNumber11(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox9.CheckedChanged
         If CheckBox9.CheckState = CheckState.Checked Then
             Number11 = 11
         ElseIf CheckBox9.CheckState = CheckState.Unchecked Then
             Number11 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber12(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox8.CheckedChanged
+    Private Sub SetPickedNumber12(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox8.CheckedChanged
         If CheckBox8.CheckState = CheckState.Checked Then
             Number12 = 12
         ElseIf CheckBox8.CheckState = CheckState.Unchecked Then
             Number12 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber13(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox7.CheckedChanged
+    Private Sub SetPickedNumber13(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox7.CheckedChanged
         If CheckBox7.CheckState = CheckState.Checked Then
             Number13 = 13
         ElseIf CheckBox7.CheckState = CheckState.Unchecked Then
             Number13 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber14(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox6.CheckedChanged
+    Private Sub SetPickedNumber14(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox6.CheckedChanged
         If CheckBox6.CheckState = CheckState.Checked Then
             Number14 = 14
         ElseIf CheckBox6.CheckState = CheckState.Unchecked Then
             Number14 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber15(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox5.CheckedChanged
+    Private Sub SetPickedNumber15(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox5.CheckedChanged
         If CheckBox5.CheckState = CheckState.Checked Then
             Number15 = 15
         ElseIf CheckBox5.CheckState = CheckState.Unchecked Then
             Number15 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber16(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox4.CheckedChanged
+    Private Sub SetPickedNumber16(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox4.CheckedChanged
         If CheckBox4.CheckState = CheckState.Checked Then
             Number16 = 16
         ElseIf CheckBox4.CheckState = CheckState.Unchecked Then
             Number16 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber17(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox3.CheckedChanged
+    Private Sub SetPickedNumber17(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.CheckState = CheckState.Checked Then
             Number17 = 17
         ElseIf CheckBox3.CheckState = CheckState.Unchecked Then
             Number17 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber18(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox2.CheckedChanged
+    Private Sub SetPickedNumber18(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.CheckState = CheckState.Checked Then
             Number18 = 18
         ElseIf CheckBox2.CheckState = CheckState.Unchecked Then
             Number18 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber19(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox1.CheckedChanged
+    Private Sub SetPickedNumber19(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox1.CheckedChanged
         If CheckBox1.CheckState = CheckState.Checked Then
             Number19 = 19
         ElseIf CheckBox1.CheckState = CheckState.Unchecked Then
@@ -435,70 +435,70 @@ Partial Public Class Form1
     ''' From ball 20 the box numbering runs down again: CheckBox29 for ball 20 through
     ''' CheckBox20 for ball 29.
     ''' </summary>
-    Private Sub SetPickedNumber20(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox29.CheckedChanged
+    Private Sub SetPickedNumber20(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox29.CheckedChanged
         If CheckBox29.CheckState = CheckState.Checked Then
             Number20 = 20
         ElseIf CheckBox29.CheckState = CheckState.Unchecked Then
             Number20 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber21(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox28.CheckedChanged
+    Private Sub SetPickedNumber21(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox28.CheckedChanged
         If CheckBox28.CheckState = CheckState.Checked Then
             Number21 = 21
         ElseIf CheckBox28.CheckState = CheckState.Unchecked Then
             Number21 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber22(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox27.CheckedChanged
+    Private Sub SetPickedNumber22(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox27.CheckedChanged
         If CheckBox27.CheckState = CheckState.Checked Then
             Number22 = 22
         ElseIf CheckBox27.CheckState = CheckState.Unchecked Then
             Number22 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber23(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox26.CheckedChanged
+    Private Sub SetPickedNumber23(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox26.CheckedChanged
         If CheckBox26.CheckState = CheckState.Checked Then
             Number23 = 23
         ElseIf CheckBox26.CheckState = CheckState.Unchecked Then
             Number23 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber24(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox25.CheckedChanged
+    Private Sub SetPickedNumber24(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox25.CheckedChanged
         If CheckBox25.CheckState = CheckState.Checked Then
             Number24 = 24
         ElseIf CheckBox25.CheckState = CheckState.Unchecked Then
             Number24 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber25(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox24.CheckedChanged
+    Private Sub SetPickedNumber25(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox24.CheckedChanged
         If CheckBox24.CheckState = CheckState.Checked Then
             Number25 = 25
         ElseIf CheckBox24.CheckState = CheckState.Unchecked Then
             Number25 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber26(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox23.CheckedChanged
+    Private Sub SetPickedNumber26(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox23.CheckedChanged
         If CheckBox23.CheckState = CheckState.Checked Then
             Number26 = 26
         ElseIf CheckBox23.CheckState = CheckState.Unchecked Then
             Number26 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber27(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox22.CheckedChanged
+    Private Sub SetPickedNumber27(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox22.CheckedChanged
         If CheckBox22.CheckState = CheckState.Checked Then
             Number27 = 27
         ElseIf CheckBox22.CheckState = CheckState.Unchecked Then
             Number27 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber28(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox21.CheckedChanged
+    Private Sub SetPickedNumber28(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox21.CheckedChanged
         If CheckBox21.CheckState = CheckState.Checked Then
             Number28 = 28
         ElseIf CheckBox21.CheckState = CheckState.Unchecked Then
             Number28 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber29(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox20.CheckedChanged
+    Private Sub SetPickedNumber29(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox20.CheckedChanged
         If CheckBox20.CheckState = CheckState.Checked Then
             Number29 = 29
         ElseIf CheckBox20.CheckState = CheckState.Unchecked Then
@@ -510,105 +510,105 @@ Partial Public Class Form1
     ''' read CheckBox39 down to CheckBox31 (odd numbers only). Balls 40 to 44 read
     ''' OptionCheck10 down to OptionCheck02 (even numbers only).
     ''' </summary>
-    Private Sub SetPickedNumber30(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck11.CheckedChanged
+    Private Sub SetPickedNumber30(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck11.CheckedChanged
         If OptionCheck11.CheckState = CheckState.Checked Then
             Number30 = 30
         ElseIf OptionCheck11.CheckState = CheckState.Unchecked Then
             Number30 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber31(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck09.CheckedChanged
+    Private Sub SetPickedNumber31(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck09.CheckedChanged
         If OptionCheck09.CheckState = CheckState.Checked Then
             Number31 = 31
         ElseIf OptionCheck09.CheckState = CheckState.Unchecked Then
             Number31 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber32(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck07.CheckedChanged
+    Private Sub SetPickedNumber32(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck07.CheckedChanged
         If OptionCheck07.CheckState = CheckState.Checked Then
             Number32 = 32
         ElseIf OptionCheck07.CheckState = CheckState.Unchecked Then
             Number32 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber33(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck05.CheckedChanged
+    Private Sub SetPickedNumber33(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck05.CheckedChanged
         If OptionCheck05.CheckState = CheckState.Checked Then
             Number33 = 33
         ElseIf OptionCheck05.CheckState = CheckState.Unchecked Then
             Number33 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber34(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck03.CheckedChanged
+    Private Sub SetPickedNumber34(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck03.CheckedChanged
         If OptionCheck03.CheckState = CheckState.Checked Then
             Number34 = 34
         ElseIf OptionCheck03.CheckState = CheckState.Unchecked Then
             Number34 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber35(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox39.CheckedChanged
+    Private Sub SetPickedNumber35(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox39.CheckedChanged
         If CheckBox39.CheckState = CheckState.Checked Then
             Number35 = 35
         ElseIf CheckBox39.CheckState = CheckState.Unchecked Then
             Number35 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber36(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox37.CheckedChanged
+    Private Sub SetPickedNumber36(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox37.CheckedChanged
         If CheckBox37.CheckState = CheckState.Checked Then
             Number36 = 36
         ElseIf CheckBox37.CheckState = CheckState.Unchecked Then
             Number36 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber37(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox35.CheckedChanged
+    Private Sub SetPickedNumber37(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox35.CheckedChanged
         If CheckBox35.CheckState = CheckState.Checked Then
             Number37 = 37
         ElseIf CheckBox35.CheckState = CheckState.Unchecked Then
             Number37 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber38(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox33.CheckedChanged
+    Private Sub SetPickedNumber38(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox33.CheckedChanged
         If CheckBox33.CheckState = CheckState.Checked Then
             Number38 = 38
         ElseIf CheckBox33.CheckState = CheckState.Unchecked Then
             Number38 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber39(ByVal e As Object, ByVal ea As EventArgs) Handles CheckBox31.CheckedChanged
+    Private Sub SetPickedNumber39(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox31.CheckedChanged
         If CheckBox31.CheckState = CheckState.Checked Then
             Number39 = 39
         ElseIf CheckBox31.CheckState = CheckState.Unchecked Then
             Number39 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber40(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck10.CheckedChanged
+    Private Sub SetPickedNumber40(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck10.CheckedChanged
         If OptionCheck10.CheckState = CheckState.Checked Then
             Number40 = 40
         ElseIf OptionCheck10.CheckState = CheckState.Unchecked Then
             Number40 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber41(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck08.CheckedChanged
+    Private Sub SetPickedNumber41(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck08.CheckedChanged
         If OptionCheck08.CheckState = CheckState.Checked Then
             Number41 = 41
         ElseIf OptionCheck08.CheckState = CheckState.Unchecked Then
             Number41 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber42(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck06.CheckedChanged
+    Private Sub SetPickedNumber42(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck06.CheckedChanged
         If OptionCheck06.CheckState = CheckState.Checked Then
             Number42 = 42
         ElseIf OptionCheck06.CheckState = CheckState.Unchecked Then
             Number42 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber43(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck04.CheckedChanged
+    Private Sub SetPickedNumber43(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck04.CheckedChanged
         If OptionCheck04.CheckState = CheckState.Checked Then
             Number43 = 43
         ElseIf OptionCheck04.CheckState = CheckState.Unchecked Then
             Number43 = 0
         End If
     End Sub
-    Private Sub SetPickedNumber44(ByVal e As Object, ByVal ea As EventArgs) Handles OptionCheck02.CheckedChanged
+    Private Sub SetPickedNumber44(ByVal sender As Object, ByVal e As EventArgs) Handles OptionCheck02.CheckedChanged
         If OptionCheck02.CheckState = CheckState.Checked Then
             Number44 = 44
         ElseIf OptionCheck02.CheckState = CheckState.Unchecked Then

@@ -139,8 +139,8 @@ Partial Public Class Form1
     ''' them are late-bound and need Option Strict Off.
     ''' </summary>
     Private _filterMode As Object = 3
-    Private _numericSettingB As Object = 149
-    Private _extraMatchLimit As Object = 0
+    Private _targetSum As Object = 149
+    Private _wantedFirstNumber As Object = 0
 
     ''' <summary>
     ''' This name has the same character codes as _table01's name, so these two tables cannot be
