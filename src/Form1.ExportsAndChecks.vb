@@ -167,7 +167,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ConfigureGridSettings(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item3.Click
+    Private Sub PrintResultGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item3.Click
         PrintReport.Print(ResultGrid)
     End Sub
 
@@ -222,7 +222,7 @@ Partial Public Class Form1
     Private Sub LoadDrawsFromCsv(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         ' The table is cleared before the dialog opens, so cancelling the dialog still leaves no
         ' draws loaded.
-        _dataTable2.Clear()
+        _drawsTable.Clear()
         Dim openDialog As New OpenFileDialog
         With openDialog
             .Title = "Choose Daily Frequency File"
@@ -260,14 +260,14 @@ Partial Public Class Form1
                                     Dim num4 As Integer = fields.GetValue(3)
                                     Dim num5 As Integer = fields.GetValue(4)
                                     Dim num6 As Integer = fields.GetValue(5)
-                                    _newRow = _dataTable2.NewRow()
+                                    _newRow = _drawsTable.NewRow()
                                     _newRow("Num1") = num1
                                     _newRow("Num2") = num2
                                     _newRow("Num3") = num3
                                     _newRow("Num4") = num4
                                     _newRow("Num5") = num5
                                     _newRow("Num6") = num6
-                                    _dataTable2.Rows.Add(_newRow)
+                                    _drawsTable.Rows.Add(_newRow)
                                 Catch ex As Exception
                                     MessageBox.Show("Non Compatible file. Load a Text File source!", Me.Text & " - " & "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                                 End Try
@@ -276,8 +276,8 @@ Partial Public Class Form1
                     End Using
                     ' Marks every loaded row as unchanged, so the grid starts with no pending
                     ' edits.
-                    _dataTable2.AcceptChanges()
-                    Me.DataGridView4.DataSource = _dataTable2
+                    _drawsTable.AcceptChanges()
+                    Me.DataGridView4.DataSource = _drawsTable
                     With DataGridView4
                         Dim numberColor As Color = Color.Blue
                         .Columns("Num1").DefaultCellStyle.ForeColor = numberColor
@@ -368,9 +368,9 @@ Partial Public Class Form1
             _match6Count = 0
 
             Dim drawsReader As DataTableReader
-            ' GetValue(0) to GetValue(5) read by position, so the first six columns of _dataTable2
+            ' GetValue(0) to GetValue(5) read by position, so the first six columns of _drawsTable
             ' must be the drawn numbers in that order.
-            drawsReader = _dataTable2.CreateDataReader()
+            drawsReader = _drawsTable.CreateDataReader()
             While drawsReader.Read()
                 _bonusHit = 0
                 _matchCount = 0

@@ -79,12 +79,12 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Binds _table11 before touching any column, because the columns come from the bound table.
+    ''' Binds _finalResultTable before touching any column, because the columns come from the bound table.
     ''' Each column is fetched by name. If a name matches no column, Columns(name) returns Nothing
     ''' and the property set throws NullReferenceException.
     ''' </summary>
     Private Sub ConfigureResultsGrid()
-        Me.ResultGrid.DataSource = Me._table11
+        Me.ResultGrid.DataSource = Me._finalResultTable
         With Me.ResultGrid
             ' The same six column keys are used in all three blocks below, so a renamed or added
             ' column has to change in every block.

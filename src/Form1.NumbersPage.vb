@@ -10,7 +10,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub LoadDataFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles PageButton4.Click
         'Added in order to avoid 'duplicating' numbers
-        If _dataTable.Rows.Count > 0 Then
+        If _numbersTable.Rows.Count > 0 Then
         Else
             ' The path is fixed to the startup folder, so the working directory does not matter.
             Dim numbersFile As New FileInfo(Application.StartupPath & "\numbers.txt")
@@ -50,7 +50,7 @@ Partial Public Class Form1
                             thirdNumber = fields.GetValue(3)
                             fourthNumber = fields.GetValue(4)
                             fifthNumber = fields.GetValue(5)
-                            _currentRow = _dataTable.NewRow
+                            _currentRow = _numbersTable.NewRow
                             ' Field order in the file maps straight to column order: the first
                             ' field goes to Sort_Number, then 1st_Number to 5th_Number.
                             _currentRow.Item("Sort_Number") = sortNumber
@@ -59,7 +59,7 @@ Partial Public Class Form1
                             _currentRow.Item("3rd_Number") = thirdNumber
                             _currentRow.Item("4th_Number") = fourthNumber
                             _currentRow.Item("5th_Number") = fifthNumber
-                            _dataTable.Rows.Add(_currentRow)
+                            _numbersTable.Rows.Add(_currentRow)
                         Catch ex As Exception
                             ' The Catch is inside the loop, so each bad line shows its own dialog
                             ' and reading goes on with the next line.
@@ -70,10 +70,10 @@ Partial Public Class Form1
 
                 ' This marks the loaded rows as unchanged, so right after loading the table
                 ' reports no pending edits.
-                _dataTable.AcceptChanges()
+                _numbersTable.AcceptChanges()
                 ' The styling must follow the DataSource assignment, since the named columns are
                 ' looked up in the grid and come from the bound table.
-                Me.DataGridView3.DataSource = _dataTable
+                Me.DataGridView3.DataSource = _numbersTable
                 With DataGridView3
                     .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                     .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -119,8 +119,8 @@ Partial Public Class Form1
         Dim numbersFile As New FileInfo(Application.StartupPath & "\numbers.txt")
         ' Every branch below puts a zero-filled row at index 0, so the table always has at least
         ' one row when DataGridView3.Rows(0) is selected at the end.
-        If _dataTable.Rows.Count < 1 And numbersFile.Exists = False Then
-            _currentRow = _dataTable.NewRow
+        If _numbersTable.Rows.Count < 1 And numbersFile.Exists = False Then
+            _currentRow = _numbersTable.NewRow
             _currentRow.Item("Sort_Number") = 0
             _currentRow.Item("1st_Number") = 0
             _currentRow.Item("2nd_Number") = 0
@@ -128,10 +128,10 @@ Partial Public Class Form1
             _currentRow.Item("4th_Number") = 0
             _currentRow.Item("5th_Number") = 0
             ' InsertAt 0 puts the blank row first, which is the row selected at the end.
-            _dataTable.Rows.InsertAt(_currentRow, 0)
+            _numbersTable.Rows.InsertAt(_currentRow, 0)
             ' Accepting at once makes the blank row count as unchanged, not as a pending insert.
-            _dataTable.AcceptChanges()
-            Me.DataGridView3.DataSource = _dataTable
+            _numbersTable.AcceptChanges()
+            Me.DataGridView3.DataSource = _numbersTable
             With DataGridView3
                 .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                 .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -153,7 +153,7 @@ Partial Public Class Form1
                 .Columns.Item("4th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
                 .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
             End With
-        ElseIf _dataTable.Rows.Count < 1 And numbersFile.Exists Then
+        ElseIf _numbersTable.Rows.Count < 1 And numbersFile.Exists Then
             Using MyReader As New Microsoft.VisualBasic.FileIO.TextFieldParser(numbersFile.ToString)
                 MyReader.SetDelimiters(New String() {","})
                 MyReader.TrimWhiteSpace = True
@@ -177,14 +177,14 @@ Partial Public Class Form1
                         thirdNumber = fields.GetValue(3)
                         fourthNumber = fields.GetValue(4)
                         fifthNumber = fields.GetValue(5)
-                        _currentRow = _dataTable.NewRow
+                        _currentRow = _numbersTable.NewRow
                         _currentRow.Item("Sort_Number") = sortNumber
                         _currentRow.Item("1st_Number") = firstNumber
                         _currentRow.Item("2nd_Number") = secondNumber
                         _currentRow.Item("3rd_Number") = thirdNumber
                         _currentRow.Item("4th_Number") = fourthNumber
                         _currentRow.Item("5th_Number") = fifthNumber
-                        _dataTable.Rows.Add(_currentRow)
+                        _numbersTable.Rows.Add(_currentRow)
                     Catch ex As Exception
                         ' As with the initial load, one dialog per bad line, and the remaining
                         ' lines still load.
@@ -193,8 +193,8 @@ Partial Public Class Form1
                 End While
             End Using
             'END CODE SECTOR FOR ADDING NUMBERS USING BACKUP AFTER EMPTYING CURRENT ONES
-            _dataTable.AcceptChanges()
-            Me.DataGridView3.DataSource = _dataTable
+            _numbersTable.AcceptChanges()
+            Me.DataGridView3.DataSource = _numbersTable
             With DataGridView3
                 .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                 .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -217,27 +217,27 @@ Partial Public Class Form1
                 .Columns.Item("5th_Number").AutoSizeMode = System.Windows.Forms.DataGridViewAutoSizeColumnMode.Fill
             End With
             'END KEEPING TO ONLY ADD NUMBERS WHEN THE TABLE ROW IS 0
-            _currentRow = _dataTable.NewRow
+            _currentRow = _numbersTable.NewRow
             _currentRow.Item("Sort_Number") = 0
             _currentRow.Item("1st_Number") = 0
             _currentRow.Item("2nd_Number") = 0
             _currentRow.Item("3rd_Number") = 0
             _currentRow.Item("4th_Number") = 0
             _currentRow.Item("5th_Number") = 0
-            _dataTable.Rows.InsertAt(_currentRow, 0)
-            _dataTable.AcceptChanges()
-            Me.DataGridView3.DataSource = _dataTable
-        ElseIf _dataTable.Rows.Count > 0 Then
-            _currentRow = _dataTable.NewRow
+            _numbersTable.Rows.InsertAt(_currentRow, 0)
+            _numbersTable.AcceptChanges()
+            Me.DataGridView3.DataSource = _numbersTable
+        ElseIf _numbersTable.Rows.Count > 0 Then
+            _currentRow = _numbersTable.NewRow
             _currentRow.Item("Sort_Number") = 0
             _currentRow.Item("1st_Number") = 0
             _currentRow.Item("2nd_Number") = 0
             _currentRow.Item("3rd_Number") = 0
             _currentRow.Item("4th_Number") = 0
             _currentRow.Item("5th_Number") = 0
-            _dataTable.Rows.InsertAt(_currentRow, 0)
-            _dataTable.AcceptChanges()
-            Me.DataGridView3.DataSource = _dataTable
+            _numbersTable.Rows.InsertAt(_currentRow, 0)
+            _numbersTable.AcceptChanges()
+            Me.DataGridView3.DataSource = _numbersTable
         End If
         'BEGIN ADDING 'EMPTY SORT NUMBER TO GRID'
         Me.DataGridView3.Rows(0).Selected = True
@@ -276,7 +276,7 @@ Partial Public Class Form1
                     Exit Sub
                 End If
                 'So here I need to delete the existing items and update the grid in case there used to be more numbers or less numbers
-                _dataTable.Clear()
+                _numbersTable.Clear()
                 ' The count starts again from zero for the file being reloaded.
                 Dim lineCount As Integer = 0
                 ' This reads the copy in the startup folder, not the picked file. If the copy
@@ -302,14 +302,14 @@ Partial Public Class Form1
                             thirdNumber = fields.GetValue(3)
                             fourthNumber = fields.GetValue(4)
                             fifthNumber = fields.GetValue(5)
-                            _currentRow = _dataTable.NewRow
+                            _currentRow = _numbersTable.NewRow
                             _currentRow.Item("Sort_Number") = sortNumber
                             _currentRow.Item("1st_Number") = firstNumber
                             _currentRow.Item("2nd_Number") = secondNumber
                             _currentRow.Item("3rd_Number") = thirdNumber
                             _currentRow.Item("4th_Number") = fourthNumber
                             _currentRow.Item("5th_Number") = fifthNumber
-                            _dataTable.Rows.Add(_currentRow)
+                            _numbersTable.Rows.Add(_currentRow)
                             ' Here the count goes up only after the row is added, so PageLabel15 shows
                             ' rows actually loaded.
                             lineCount += 1
@@ -318,8 +318,8 @@ Partial Public Class Form1
                         End Try
                     End While
                 End Using
-                _dataTable.AcceptChanges()
-                Me.DataGridView3.DataSource = _dataTable
+                _numbersTable.AcceptChanges()
+                Me.DataGridView3.DataSource = _numbersTable
                 With DataGridView3
                     .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                     .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue
@@ -370,7 +370,7 @@ Partial Public Class Form1
                         chosenFile.CopyTo(Application.StartupPath & "\numbers.txt", True)
                     End If
                     'So here I need to delete the existing items and update the grid in case there used to be more numbers or less numbers
-                    _dataTable.Clear()
+                    _numbersTable.Clear()
                     Dim lineCount As Integer = 0
                     ' This reads numbers.txt in the startup folder, not the picked file. If no
                     ' copy was made, opening it throws, and the outer Catch shows its message
@@ -395,22 +395,22 @@ Partial Public Class Form1
                                 thirdNumber = fields.GetValue(3)
                                 fourthNumber = fields.GetValue(4)
                                 fifthNumber = fields.GetValue(5)
-                                _currentRow = _dataTable.NewRow
+                                _currentRow = _numbersTable.NewRow
                                 _currentRow.Item("Sort_Number") = sortNumber
                                 _currentRow.Item("1st_Number") = firstNumber
                                 _currentRow.Item("2nd_Number") = secondNumber
                                 _currentRow.Item("3rd_Number") = thirdNumber
                                 _currentRow.Item("4th_Number") = fourthNumber
                                 _currentRow.Item("5th_Number") = fifthNumber
-                                _dataTable.Rows.Add(_currentRow)
+                                _numbersTable.Rows.Add(_currentRow)
                                 lineCount += 1
                             Catch ex As Exception
                                 MessageBox.Show("IN ORDER TO LOAD  THE NUMBERS, A STATISTICALLY RELEVANT SET OF LOGIC IN ORDER COMPUTE THEM." & vbNewLine & "We need to recalculate the relevancy of the numbers that are being played so that we can continue generating winning combinations!", Text & " Already Existing Numbers Prompt", MessageBoxButtons.OK, MessageBoxIcon.Error)
                             End Try
                         End While
                     End Using
-                    _dataTable.AcceptChanges()
-                    Me.DataGridView3.DataSource = _dataTable
+                    _numbersTable.AcceptChanges()
+                    Me.DataGridView3.DataSource = _numbersTable
                     With DataGridView3
                         .Columns.Item("Sort_Number").DefaultCellStyle.ForeColor = Color.Blue
                         .Columns.Item("1st_Number").DefaultCellStyle.ForeColor = Color.Blue

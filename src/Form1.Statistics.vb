@@ -28,7 +28,7 @@ Partial Public Class Form1
                             MessageBoxButtons.OK,
                             MessageBoxIcon.Error)
             ' With no draw file there is nothing to filter against, so every ticket in _matchTable
-            ' goes straight into _table11.
+            ' goes straight into _finalResultTable.
             tableReader = _matchTable.CreateDataReader
 
 
@@ -42,7 +42,7 @@ Partial Public Class Form1
                 LUM_5 = tableReader.GetValue(4)
                 LUM_6 = tableReader.GetValue(5)
 
-                ROW_STATS = _table11.NewRow
+                ROW_STATS = _finalResultTable.NewRow
 
 
                 ROW_STATS(0) = LUM_1
@@ -51,11 +51,11 @@ Partial Public Class Form1
                 ROW_STATS(3) = LUM_4
                 ROW_STATS(4) = LUM_5
                 ROW_STATS(5) = LUM_6
-                _table11.Rows.Add(ROW_STATS)
+                _finalResultTable.Rows.Add(ROW_STATS)
 
             End While
 
-            _table11.AcceptChanges()
+            _finalResultTable.AcceptChanges()
         Else
             If winnersFile.Exists Then
 
@@ -81,7 +81,7 @@ Partial Public Class Form1
                             value_5 = fields.GetValue(4)
                             value_6 = fields.GetValue(5)
 
-                            ROW_STATS_WIN = _table10.NewRow
+                            ROW_STATS_WIN = _pastWinnersTable.NewRow
 
 
                             ROW_STATS_WIN(0) = value_1
@@ -90,7 +90,7 @@ Partial Public Class Form1
                             ROW_STATS_WIN(3) = value_4
                             ROW_STATS_WIN(4) = value_5
                             ROW_STATS_WIN(5) = value_6
-                            _table10.Rows.Add(ROW_STATS_WIN)
+                            _pastWinnersTable.Rows.Add(ROW_STATS_WIN)
 
                         Catch ex As Exception
                             MessageBox.Show(cCORRUPTWINNERERROR,
@@ -98,7 +98,7 @@ Partial Public Class Form1
                                 MessageBoxButtons.OK,
                                 MessageBoxIcon.Error)
                             ' When a draw line cannot be read, every ticket in _matchTable is
-                            ' copied into _table11 unfiltered. Reading then carries on with the
+                            ' copied into _finalResultTable unfiltered. Reading then carries on with the
                             ' next line.
                             catchReader = _matchTable.CreateDataReader
 
@@ -113,7 +113,7 @@ Partial Public Class Form1
                                 LUM_5 = catchReader.GetValue(4)
                                 LUM_6 = catchReader.GetValue(5)
 
-                                ROW_STATS = _table11.NewRow
+                                ROW_STATS = _finalResultTable.NewRow
 
                                 ROW_STATS(0) = LUM_1
                                 ROW_STATS(1) = LUM_2
@@ -121,18 +121,18 @@ Partial Public Class Form1
                                 ROW_STATS(3) = LUM_4
                                 ROW_STATS(4) = LUM_5
                                 ROW_STATS(5) = LUM_6
-                                _table11.Rows.Add(ROW_STATS)
+                                _finalResultTable.Rows.Add(ROW_STATS)
 
                             End While
 
-                            _table11.AcceptChanges()
+                            _finalResultTable.AcceptChanges()
                         End Try
 
                     End While
                 End Using
                 ' AcceptChanges marks the loaded draws as Unchanged before they are read back for
                 ' the comparison below.
-                _table10.AcceptChanges()
+                _pastWinnersTable.AcceptChanges()
             End If
 
             dataReader = _matchTable.CreateDataReader
@@ -148,13 +148,13 @@ Partial Public Class Form1
                 LUM_5 = dataReader.GetValue(4)
                 LUM_6 = dataReader.GetValue(5)
 
-                ' A new reader over _table10 is opened for every ticket, so the work grows with
+                ' A new reader over _pastWinnersTable is opened for every ticket, so the work grows with
                 ' tickets times draws.
                 Dim readerData As System.Data.DataTableReader
 
                 'This subroutine will sink out any tickets that are in the winning numbers saved table, for 
                 'Statistical purposes.
-                readerData = _table10.CreateDataReader
+                readerData = _pastWinnersTable.CreateDataReader
                 ' The counter is reset for each ticket. Without the reset, one match would exclude
                 ' every ticket that follows.
                 isEqualCounter = 0
@@ -185,7 +185,7 @@ Partial Public Class Form1
                 ' Any single match excludes the ticket, so a ticket listed twice among the draws
                 ' is dropped once, not twice.
                 If isEqualCounter = 0 Then
-                    ROW_STATS = _table11.NewRow
+                    ROW_STATS = _finalResultTable.NewRow
 
                     ROW_STATS(0) = LUM_1
                     ROW_STATS(1) = LUM_2
@@ -193,13 +193,13 @@ Partial Public Class Form1
                     ROW_STATS(3) = LUM_4
                     ROW_STATS(4) = LUM_5
                     ROW_STATS(5) = LUM_6
-                    _table11.Rows.Add(ROW_STATS)
+                    _finalResultTable.Rows.Add(ROW_STATS)
                 End If
 
 
             End While
 
-            _table11.AcceptChanges()
+            _finalResultTable.AcceptChanges()
         End If
     End Sub
 
@@ -339,7 +339,7 @@ Partial Public Class Form1
     '------------------------------------------------------------------------------------
     '- This routine resets the stats tab Front End
     '------------------------------------------------------------------------------------
-    Private Sub OnResetClick(sender As Object, e As EventArgs) Handles DropDown2Item2.Click
+    Private Sub ShowHotColdNumbers(sender As Object, e As EventArgs) Handles DropDown2Item2.Click
 
         Me.MainTabControl.SelectedTab = Me.TabPage4
 
@@ -348,7 +348,7 @@ Partial Public Class Form1
         _secondLineTable.Clear()
         _firstColumnTable.Clear()
         _secondColumnTable.Clear()
-        _table13.Clear()
+        _winningNumbersTable.Clear()
 
         ' All 49 draw counts and hit tallies are zeroed before the reload calls at the end of this
         ' routine, so anything those calls add starts from zero.
@@ -563,8 +563,8 @@ Partial Public Class Form1
                             LUM_5 = fields.GetValue(4)
                             LUM_6 = fields.GetValue(5)
 
-                            ' Rows are appended to _table13, which OnResetClick has emptied.
-                            ROW_WIN = _table13.NewRow
+                            ' Rows are appended to _winningNumbersTable, which ShowHotColdNumbers has emptied.
+                            ROW_WIN = _winningNumbersTable.NewRow
 
 
                             ROW_WIN(0) = LUM_1
@@ -573,7 +573,7 @@ Partial Public Class Form1
                             ROW_WIN(3) = LUM_4
                             ROW_WIN(4) = LUM_5
                             ROW_WIN(5) = LUM_6
-                            _table13.Rows.Add(ROW_WIN)
+                            _winningNumbersTable.Rows.Add(ROW_WIN)
                             ' rowCount only counts lines that parsed fully, because the increment
                             ' comes after the last conversion.
                             rowCount = rowCount + 1
@@ -588,8 +588,8 @@ Partial Public Class Form1
 
                     End While
                 End Using
-                _table13.AcceptChanges()
-                DataGridView2.DataSource = _table13
+                _winningNumbersTable.AcceptChanges()
+                DataGridView2.DataSource = _winningNumbersTable
 
             End If
 

@@ -4,11 +4,10 @@ Partial Public Class Form1
 
 #Region "Enable/Disable"
     ''' <summary>
-    ''' CheckedChanged fires on the button being unchecked as well as on the one being checked. This
-    ''' body does not test Checked, so it runs on both changes; the same holds for every handler in
-    ''' this region.
+    ''' Goes back from the range step to the first-number step. Each button in this region moves the
+    ''' wizard one step on its click.
     ''' </summary>
-    Private Sub RadioButtonLotto649DAYS_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton07.Click
+    Private Sub BackToFirstNumberStep(sender As Object, e As EventArgs) Handles ActionButton07.Click
         SectionGroup01.Enabled = False
         ActionButton07.Enabled = False
         PageLabel06.ForeColor = Color.Black
@@ -32,7 +31,7 @@ Partial Public Class Form1
     ''' Opens SectionGroup01 and closes GroupBox3 with its button and toggle. Labels 03 and 04 go
     ''' back to black.
     ''' </summary>
-    Private Sub RadioButtonL649DRAW_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton08.Click
+    Private Sub GoToRangeStep(sender As Object, e As EventArgs) Handles ActionButton08.Click
         SectionGroup01.Enabled = True
         GroupBox3.Enabled = False
         ActionButton08.Enabled = False
@@ -44,7 +43,7 @@ Partial Public Class Form1
     ''' Closes SectionGroup02 and opens SectionGroup01 with ActionButton07, marking PageLabel06
     ''' red. Options 19 to 22 and both captions are cleared.
     ''' </summary>
-    Private Sub RadioButtonL649DMONTH_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton09.Click
+    Private Sub BackToRangeStep(sender As Object, e As EventArgs) Handles ActionButton09.Click
         SectionGroup02.Enabled = False
         ActionButton09.Enabled = False
         PageLabel04.ForeColor = Color.Black
@@ -63,7 +62,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens SectionGroup02 and closes SectionGroup01 with both of its buttons.
     ''' </summary>
-    Private Sub RadioButtonLOTTO649MONTHLY_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton10.Click
+    Private Sub GoToConsecutiveStep(sender As Object, e As EventArgs) Handles ActionButton10.Click
         SectionGroup02.Enabled = True
         SectionGroup01.Enabled = False
         ActionButton07.Enabled = False
@@ -74,7 +73,7 @@ Partial Public Class Form1
     ''' <summary>
     ''' Opens SectionGroup03 and closes SectionGroup02 with its toggle and button.
     ''' </summary>
-    Private Sub RadioButtonL649DDAY_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton11.Click
+    Private Sub GoToOverlapStep(sender As Object, e As EventArgs) Handles ActionButton11.Click
         SectionGroup03.Enabled = True
         SectionGroup02.Enabled = False
         ActionButton09.Enabled = False
@@ -86,7 +85,7 @@ Partial Public Class Form1
     ''' Closes GroupBox3 and opens GroupBox4 with ActionButton06, marking PageLabel10
     ''' red. The entry text is cleared before EnableAllChecks runs.
     ''' </summary>
-    Private Sub OptionMode6_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton12.Click
+    Private Sub BackToExclusionStep(sender As Object, e As EventArgs) Handles ActionButton12.Click
         GroupBox3.Enabled = False
         ActionButton08.Enabled = False
         PageLabel07.ForeColor = Color.Black
@@ -101,15 +100,15 @@ Partial Public Class Form1
         ActionButton02.Enabled = True
         EnableAllChecks()
     End Sub
-    Private Sub OptionMode7_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton14.Click
+    Private Sub ShowResultGrid(sender As Object, e As EventArgs) Handles ActionButton14.Click
         ' The controls are disabled before ConfigureResultsGrid runs, so they stay off even if
         ' that call fails.
         ActionButton15.Enabled = False
         ActionButton14.Enabled = False
         ConfigureResultsGrid()
     End Sub
-    Private Sub OptionMode8_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton13.Click
-        ' Reverses OptionMode6: GroupBox3 opens again and GroupBox4 closes with both of its
+    Private Sub GoToFirstNumberStep(sender As Object, e As EventArgs) Handles ActionButton13.Click
+        ' Reverses BackToExclusionStep: GroupBox3 opens again and GroupBox4 closes with both of its
         ' buttons.
         GroupBox3.Enabled = True
         GroupBox4.Enabled = False
@@ -120,7 +119,7 @@ Partial Public Class Form1
         ActionButton01.Enabled = True
         RichTextBox2.Enabled = True
     End Sub
-    Private Sub OptionMode9_CheckedChanged(sender As Object, e As EventArgs) Handles ActionButton15.Click
+    Private Sub DropPastWinners(sender As Object, e As EventArgs) Handles ActionButton15.Click
         ' The controls are switched before LoadRecords runs, so they keep their new state even if
         ' that call fails.
         SectionGroup03.Enabled = False
@@ -317,98 +316,98 @@ Partial Public Class Form1
 
             _table10Column1 = New DataColumn()
             _table10Column1.ColumnName = "No"
-            _table10.Columns.Add(_table10Column1)
+            _pastWinnersTable.Columns.Add(_table10Column1)
             _table10Column2 = New DataColumn()
             _table10Column2.ColumnName = "Ticket No."
-            _table10.Columns.Add(_table10Column2)
+            _pastWinnersTable.Columns.Add(_table10Column2)
             _table10Column3 = New DataColumn()
             _table10Column3.ColumnName = "Name"
-            _table10.Columns.Add(_table10Column3)
+            _pastWinnersTable.Columns.Add(_table10Column3)
             _table10Column4 = New DataColumn()
             _table10Column4.ColumnName = "Phone"
-            _table10.Columns.Add(_table10Column4)
+            _pastWinnersTable.Columns.Add(_table10Column4)
             _table10Column5 = New DataColumn()
             _table10Column5.ColumnName = "Pay1/tix"
-            _table10.Columns.Add(_table10Column5)
+            _pastWinnersTable.Columns.Add(_table10Column5)
             _table10Column6 = New DataColumn()
             _table10Column6.ColumnName = "Timestamp"
-            _table10.Columns.Add(_table10Column6)
+            _pastWinnersTable.Columns.Add(_table10Column6)
 
             _table11Column1 = New DataColumn()
             _table11Column1.ColumnName = StringResolver.Lookup(-1175622921)
-            _table11.Columns.Add(_table11Column1)
+            _finalResultTable.Columns.Add(_table11Column1)
             _table11Column2 = New DataColumn()
             _table11Column2.ColumnName = StringResolver.Lookup(-1175623152)
-            _table11.Columns.Add(_table11Column2)
+            _finalResultTable.Columns.Add(_table11Column2)
             _table11Column3 = New DataColumn()
             _table11Column3.ColumnName = StringResolver.Lookup(-1175622946)
-            _table11.Columns.Add(_table11Column3)
+            _finalResultTable.Columns.Add(_table11Column3)
             _table11Column4 = New DataColumn()
             _table11Column4.ColumnName = StringResolver.Lookup(-1175623028)
-            _table11.Columns.Add(_table11Column4)
+            _finalResultTable.Columns.Add(_table11Column4)
             _table11Column5 = New DataColumn()
             _table11Column5.ColumnName = StringResolver.Lookup(-1175622299)
-            _table11.Columns.Add(_table11Column5)
+            _finalResultTable.Columns.Add(_table11Column5)
             _table11Column6 = New DataColumn()
             _table11Column6.ColumnName = StringResolver.Lookup(-1175622324)
-            _table11.Columns.Add(_table11Column6)
+            _finalResultTable.Columns.Add(_table11Column6)
 
             _table12Column1 = New DataColumn()
             _table12Column1.ColumnName = "Sort_Number"
-            _dataTable.Columns.Add(_table12Column1)
+            _numbersTable.Columns.Add(_table12Column1)
             _table12Column2 = New DataColumn()
             _table12Column2.ColumnName = "1st_Number"
-            _dataTable.Columns.Add(_table12Column2)
+            _numbersTable.Columns.Add(_table12Column2)
             _table12Column3 = New DataColumn()
             _table12Column3.ColumnName = "2nd_Number"
-            _dataTable.Columns.Add(_table12Column3)
+            _numbersTable.Columns.Add(_table12Column3)
             _table12Column4 = New DataColumn()
             _table12Column4.ColumnName = "3rd_Number"
-            _dataTable.Columns.Add(_table12Column4)
+            _numbersTable.Columns.Add(_table12Column4)
             _table12Column5 = New DataColumn()
             _table12Column5.ColumnName = "4th_Number"
-            _dataTable.Columns.Add(_table12Column5)
+            _numbersTable.Columns.Add(_table12Column5)
             _table12Column6 = New DataColumn()
             _table12Column6.ColumnName = "5th_Number"
-            _dataTable.Columns.Add(_table12Column6)
+            _numbersTable.Columns.Add(_table12Column6)
 
             _table13Column1 = New DataColumn()
             _table13Column1.ColumnName = "No"
-            _table13.Columns.Add(_table13Column1)
+            _winningNumbersTable.Columns.Add(_table13Column1)
             _table13Column2 = New DataColumn()
             _table13Column2.ColumnName = "Ticket No."
-            _table13.Columns.Add(_table13Column2)
+            _winningNumbersTable.Columns.Add(_table13Column2)
             _table13Column3 = New DataColumn()
             _table13Column3.ColumnName = "Name"
-            _table13.Columns.Add(_table13Column3)
+            _winningNumbersTable.Columns.Add(_table13Column3)
             _table13Column4 = New DataColumn()
             _table13Column4.ColumnName = "Phone"
-            _table13.Columns.Add(_table13Column4)
+            _winningNumbersTable.Columns.Add(_table13Column4)
             _table13Column5 = New DataColumn()
             _table13Column5.ColumnName = "Pay1/tix"
-            _table13.Columns.Add(_table13Column5)
+            _winningNumbersTable.Columns.Add(_table13Column5)
             _table13Column6 = New DataColumn()
             _table13Column6.ColumnName = "Timestamp"
-            _table13.Columns.Add(_table13Column6)
+            _winningNumbersTable.Columns.Add(_table13Column6)
 
             _table14Column1 = New DataColumn()
             _table14Column1.ColumnName = "Num1"
-            _dataTable2.Columns.Add(_table14Column1)
+            _drawsTable.Columns.Add(_table14Column1)
             _table14Column2 = New DataColumn()
             _table14Column2.ColumnName = "Num2"
-            _dataTable2.Columns.Add(_table14Column2)
+            _drawsTable.Columns.Add(_table14Column2)
             _table14Column3 = New DataColumn()
             _table14Column3.ColumnName = "Num3"
-            _dataTable2.Columns.Add(_table14Column3)
+            _drawsTable.Columns.Add(_table14Column3)
             _table14Column4 = New DataColumn()
             _table14Column4.ColumnName = "Num4"
-            _dataTable2.Columns.Add(_table14Column4)
+            _drawsTable.Columns.Add(_table14Column4)
             _table14Column5 = New DataColumn()
             _table14Column5.ColumnName = "Num5"
-            _dataTable2.Columns.Add(_table14Column5)
+            _drawsTable.Columns.Add(_table14Column5)
             _table14Column6 = New DataColumn()
             _table14Column6.ColumnName = "Num6"
-            _dataTable2.Columns.Add(_table14Column6)
+            _drawsTable.Columns.Add(_table14Column6)
         Catch ex As Exception
             ' Any failure shows this single message, including a duplicate column name from a
             ' repeated call. Tables filled before the failure keep their columns and later ones
@@ -518,7 +517,7 @@ Partial Public Class Form1
         RichTextBox1.Clear()
         RichTextBox2.Clear()
         ' DataTable.Clear removes rows but keeps columns, so SetDataTable is not run again after a
-        ' reset. Only these ten tables are emptied; _table01, _dataTable, _table13 and _dataTable2
+        ' reset. Only these ten tables are emptied; _table01, _numbersTable, _winningNumbersTable and _drawsTable
         ' keep their rows.
         SourceTable.Clear()
         ResultTable.Clear()
@@ -528,8 +527,8 @@ Partial Public Class Form1
         _checkedTable.Clear()
         _otherCheckedTable.Clear()
         _matchTable.Clear()
-        _table10.Clear()
-        _table11.Clear()
+        _pastWinnersTable.Clear()
+        _finalResultTable.Clear()
         ' The grid is unbound after the tables are emptied, so it shows no rows until something
         ' binds it again.
         ResultGrid.DataSource = Nothing

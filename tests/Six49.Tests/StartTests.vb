@@ -10,7 +10,7 @@ Public Class StartTests
         Using dialogs = Ui.Start(form)
             Assert.True(form.Visible)
             Assert.Equal(25, File.ReadAllText(Path.Combine(Ui.Folder, "ID.TXT")).Length)
-            Assert.Equal(6, Ui.Table(form, "_table11").Columns.Count)
+            Assert.Equal(6, Ui.Table(form, "_finalResultTable").Columns.Count)
             Assert.Equal(3, Ui.Table(form, "_firstLineTable").Columns.Count)
             Assert.True(form.GroupBox1.Enabled)
             Assert.False(form.GroupBox2.Enabled OrElse form.GroupBox4.Enabled OrElse form.SectionGroup03.Enabled OrElse form.ActionButton14.Enabled)

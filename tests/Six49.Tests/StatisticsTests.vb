@@ -41,8 +41,8 @@ Public Class StatisticsTests
     Public Sub HotColdFillsTheTablesAndCharts()
         _form.DropDown2Item2.PerformClick()
         Assert.Same(_form.TabPage4, _form.MainTabControl.SelectedTab)
-        Assert.Equal(55, Ui.Table(_form, "_table13").Rows.Count)
-        Assert.Same(Ui.Table(_form, "_table13"), _form.DataGridView2.DataSource)
+        Assert.Equal(55, Ui.Table(_form, "_winningNumbersTable").Rows.Count)
+        Assert.Same(Ui.Table(_form, "_winningNumbersTable"), _form.DataGridView2.DataSource)
         Assert.Equal(Enumerable.Range(1, 50).Select(Function(i) $"{i Mod 40 + 1},41,42,43,44,45"), File.ReadAllLines(_winners))
         Assert.False(File.Exists(Path.Combine(Ui.Folder, "NUMBER_1.TXT")))
         ' Number, share of the draws, and the rounded gap between its draws.

@@ -127,7 +127,7 @@ Public Class WizardTests
     <Fact>
     Public Sub PastWinnersAreDroppedAndTheResultsShown()
         ShowResults()
-        Assert.Equal({A}, Rows("_table11"))
+        Assert.Equal({A}, Rows("_finalResultTable"))
         Assert.True(_form.DropDown1Item2.Enabled AndAlso _form.DropDown1Item3.Enabled)
         Assert.Equal(1, _form.ResultGrid.Rows.Count)
         Assert.Equal("28", _form.ResultGrid.Rows(0).Cells("-1175622299").FormattedValue)
@@ -141,7 +141,7 @@ Public Class WizardTests
         File.Delete(Path.Combine(Ui.Folder, "NUMBER.TXT"))
         OverlapStep()
         _form.ActionButton15.PerformClick()
-        Assert.Equal({A, B}, Rows("_table11"))
+        Assert.Equal({A, B}, Rows("_finalResultTable"))
         Assert.Single(_dialogs.Seen, Function(s) s.Contains(Six49.cINSTALLATIONERROR))
     End Sub
 
