@@ -150,25 +150,25 @@ Partial Public Class Form1
 
                 ' A new reader over _pastWinnersTable is opened for every ticket, so the work grows with
                 ' tickets times draws.
-                Dim readerData As System.Data.DataTableReader
+                Dim winnersReader As System.Data.DataTableReader
 
                 'This subroutine will sink out any tickets that are in the winning numbers saved table, for 
                 'Statistical purposes.
-                readerData = _pastWinnersTable.CreateDataReader
+                winnersReader = _pastWinnersTable.CreateDataReader
                 ' The counter is reset for each ticket. Without the reset, one match would exclude
                 ' every ticket that follows.
                 isEqualCounter = 0
 
 
-                While readerData.Read
+                While winnersReader.Read
 
 
-                    WIN_1 = readerData.GetValue(0)
-                    WIN_2 = readerData.GetValue(1)
-                    WIN_3 = readerData.GetValue(2)
-                    WIN_4 = readerData.GetValue(3)
-                    WIN_5 = readerData.GetValue(4)
-                    WIN_6 = readerData.GetValue(5)
+                    WIN_1 = winnersReader.GetValue(0)
+                    WIN_2 = winnersReader.GetValue(1)
+                    WIN_3 = winnersReader.GetValue(2)
+                    WIN_4 = winnersReader.GetValue(3)
+                    WIN_5 = winnersReader.GetValue(4)
+                    WIN_6 = winnersReader.GetValue(5)
 
 
                     ' A ticket only counts as already drawn when all six values match in the same
@@ -179,7 +179,7 @@ Partial Public Class Form1
                     End If
 
                 End While
-                readerData.Close()
+                winnersReader.Close()
 
 
                 ' Any single match excludes the ticket, so a ticket listed twice among the draws

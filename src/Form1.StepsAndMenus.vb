@@ -594,15 +594,15 @@ Partial Public Class Form1
     Private Sub WhatsNewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DropDown3Item6.Click
         ' The file is looked up in the program's start folder and its full text is shown in one
         ' message box, with no length limit.
-        Dim DirInfo As New FileInfo(Application.StartupPath + "\changes.txt")
+        Dim changesFile As New FileInfo(Application.StartupPath + "\changes.txt")
         Dim contents As String
-        If Not DirInfo.Exists = True Then
+        If Not changesFile.Exists = True Then
             MessageBox.Show("Sorry, no changes currently available!", Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
         Else
-            If DirInfo.Exists = True Then
+            If changesFile.Exists = True Then
                 ' FileInfo.ToString returns the path given to the constructor. The read has no
                 ' Try, so an I/O error here leaves the handler.
-                contents = File.ReadAllText(DirInfo.ToString)
+                contents = File.ReadAllText(changesFile.ToString)
                 MessageBox.Show("Information on previous updates: " + vbNewLine + contents, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
         End If
