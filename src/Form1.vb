@@ -236,45 +236,11 @@ Partial Public Class Form1
     Friend WithEvents ImportantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     ''' <summary>
-    ''' Form-level Integer fields start at zero when the form is created and keep their values
-    ''' between calls. A count built in them must be reset before it is computed again, or it adds
-    ''' onto the previous total. With overflow checks on, which is the default, going past
-    ''' 2,147,483,647 throws OverflowException instead of wrapping.
-    ''' </summary>
-    Private _workValue1 As Integer
-    Private _workValue2 As Integer
-    Private _workValue3 As Integer
-    Private _workValue4 As Integer
-    Private _workValue5 As Integer
-    Private _workValue6 As Integer
-    Private _workValue7 As Integer
-    Private _workValue8 As Integer
-    Private _workValue9 As Integer
-    Private _workValue10 As Integer
-    Private _workValue11 As Integer
-    Private _workValue12 As Integer
-    Private _workValue13 As Integer
-    Private _workValue14 As Integer
-    Private _workValue15 As Integer
-    Private _workValue16 As Integer
-    Private _workValue17 As Integer
-    Private _workValue18 As Integer
-    Private _workValue19 As Integer
-    Private _workValue20 As Integer
-    Private _workValue21 As Integer
-    Private _workValue22 As Integer
-    Private _workValue23 As Integer
-    Private _workValue24 As Integer
-    Private _workValue25 As Integer
-    Private _workValue26 As Integer
-    Private _workValue27 As Integer
-    ''' <summary>
     ''' A DataRow made by NewRow carries its table's schema and stays Detached until it is added. It
     ''' can be added only to the table that created it, and adding it a second time throws. Writing
     ''' to this field after Rows.Add edits the row already in the table, so each new row needs its
     ''' own NewRow call.
     ''' </summary>
-    Private _table01Row As System.Data.DataRow
     Private _drawRow As System.Data.DataRow
     Private ResultRow As System.Data.DataRow
     Private _resultRow As System.Data.DataRow
@@ -283,11 +249,7 @@ Partial Public Class Form1
     Private _checkedRow As System.Data.DataRow
     Private _otherCheckedRow As System.Data.DataRow
     Private _matchRow As System.Data.DataRow
-    Private _textValue As String
-    Private _table10Row As System.Data.DataRow
-    Private _table11Row As System.Data.DataRow
     Private _currentRow As System.Data.DataRow
-    Private _table13Row As System.Data.DataRow
     Private _newRow As System.Data.DataRow
     ''' <summary>
     ''' Cipher output is raw bytes. Kept as text, it decrypts again only if the step from bytes to
@@ -398,7 +360,6 @@ Partial Public Class Form1
     Private _insertedCountB As Integer
     Private _consecutiveMatches As Integer
     Private _resultCount2 As Integer
-    Private _extraCount As Integer
     Private _rowNumber1 As Integer
     Private _rowNumber2 As Integer
     Private _rowNumber3 As Integer
@@ -411,18 +372,6 @@ Partial Public Class Form1
     Private _compareNumber4 As Integer
     Private _compareNumber5 As Integer
     Private _compareNumber6 As Integer
-    Private _tempValue1 As Integer
-    Private _tempValue2 As Integer
-    Private _tempValue3 As Integer
-    Private _tempValue4 As Integer
-    Private _tempValue5 As Integer
-    Private _tempValue6 As Integer
-    Private _tempValue7 As Integer
-    Private _tempValue8 As Integer
-    Private _tempValue9 As Integer
-    Private _tempValue10 As Integer
-    Private _tempValue11 As Integer
-    Private _tempValue12 As Integer
     Private _matchThreshold As Integer
     Private _matchedNumberCount As Integer
     Private _rowIndex As Integer
@@ -432,7 +381,6 @@ Partial Public Class Form1
     Private _firstColumnRow As System.Data.DataRow
     Private _secondColumnRow As System.Data.DataRow
     Private _firstFileDrawCount As Integer
-    Private _fileDrawCount As Integer
     Private _secondFileDrawCount As Integer
     Private _firstFileNumber1 As Integer
     Private _firstFileNumber2 As Integer
@@ -440,12 +388,6 @@ Partial Public Class Form1
     Private _firstFileNumber4 As Integer
     Private _firstFileNumber5 As Integer
     Private _firstFileNumber6 As Integer
-    Private _secondFileNumber1 As Integer
-    Private _secondFileNumber2 As Integer
-    Private _secondFileNumber3 As Integer
-    Private _secondFileNumber4 As Integer
-    Private _secondFileNumber5 As Integer
-    Private _secondFileNumber6 As Integer
     Private _pickedNumber1 As Integer
     Private _pickedNumber2 As Integer
     Private _pickedNumber3 As Integer
@@ -453,8 +395,8 @@ Partial Public Class Form1
     Private _pickedNumber5 As Integer
     Private _pickedNumber6 As Integer
     ''' <summary>
-    ''' These counters keep their values between calls, like the work values above, so they need
-    ''' resetting to zero before each recount.
+    ''' Form-level fields keep their values between calls, so these counters need resetting to zero
+    ''' before each recount.
     ''' </summary>
     Private _drawCount1 As Integer
     Private _drawCount2 As Integer
