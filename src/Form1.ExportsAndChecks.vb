@@ -1,17 +1,4 @@
-Imports System.Data
-Imports System
 Imports System.IO
-Imports System.Drawing.Drawing2D.Matrix
-Imports System.Math
-Imports System.Drawing
-Imports System.Drawing.Image
-Imports System.Drawing.Graphics
-Imports Microsoft.Win32
-Imports System.Drawing.Printing
-Imports System.Runtime.InteropServices
-Imports System.Windows.Forms.DataVisualization.Charting
-Imports System.Windows.Forms
-
 
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form

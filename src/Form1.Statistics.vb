@@ -4,7 +4,6 @@ Imports System.Management
 Imports System.Runtime.CompilerServices
 Imports System.Text
 Imports Microsoft.VisualBasic.FileIO
-Imports System.Windows.Forms.DataVisualization.Charting
 Partial Public Class Form1
 #Region " STATS "
 
