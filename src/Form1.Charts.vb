@@ -492,7 +492,7 @@ Partial Public Class Form1
         chartSeries = Nothing
     End Sub
 
-    Private Sub SelectMainTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown2Item1.Click
+    Private Sub ShowResultsPage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown2Item1.Click
         MainTabControl.SelectedTab = TabPage3
     End Sub
 

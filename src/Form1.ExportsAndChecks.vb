@@ -202,7 +202,7 @@ Partial Public Class Form1
         End Try
     End Sub
 
-    Private Sub ShowSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item4.Click
+    Private Sub ShowCheckResultsPage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DropDown1Item4.Click
         MainTabControl.SelectedTab = TabPage5
     End Sub
 

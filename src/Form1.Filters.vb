@@ -6,7 +6,7 @@ Partial Public Class Form1
     ''' 32 sets 48 and 30 sets 49. An Indeterminate state matches neither branch and leaves the
     ''' field as it was.
     ''' </summary>
-    Private Sub OnCheck45Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox38.CheckedChanged
+    Private Sub SetPickedNumber45(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox38.CheckedChanged
         If CheckBox38.CheckState = CheckState.Checked Then
             Number45 = 45
         ElseIf CheckBox38.CheckState = CheckState.Unchecked Then
@@ -14,7 +14,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck46Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox36.CheckedChanged
+    Private Sub SetPickedNumber46(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox36.CheckedChanged
         If CheckBox36.CheckState = CheckState.Checked Then
             Number46 = 46
         ElseIf CheckBox36.CheckState = CheckState.Unchecked Then
@@ -22,7 +22,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck47Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox34.CheckedChanged
+    Private Sub SetPickedNumber47(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox34.CheckedChanged
         If CheckBox34.CheckState = CheckState.Checked Then
             Number47 = 47
         ElseIf CheckBox34.CheckState = CheckState.Unchecked Then
@@ -30,7 +30,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck48Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox32.CheckedChanged
+    Private Sub SetPickedNumber48(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox32.CheckedChanged
         If CheckBox32.CheckState = CheckState.Checked Then
             Number48 = 48
         ElseIf CheckBox32.CheckState = CheckState.Unchecked Then
@@ -38,7 +38,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub OnCheck49Changed(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox30.CheckedChanged
+    Private Sub SetPickedNumber49(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox30.CheckedChanged
         If CheckBox30.CheckState = CheckState.Checked Then
             Number49 = 49
         ElseIf CheckBox30.CheckState = CheckState.Unchecked Then
