@@ -187,7 +187,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' Greedy thinning of _checkedTable into _matchTable: each row is kept only if it shares no
-    ''' more than _matchThreshold numbers with every row kept before it. _resultCount2 ends as the
+    ''' more than _matchThreshold numbers with every row kept before it. _keptCount ends as the
     ''' number of rows added in this run.
     ''' </summary>
     Private Sub BuildMatchTableA()
@@ -195,7 +195,7 @@ Partial Public Class Form1
         ' Rows are appended to _matchTable, which is cleared only when a match option is
         ' unchecked. It is expected to be empty here.
         Dim rowReader = _checkedTable.CreateDataReader()
-        _resultCount2 = 0
+        _keptCount = 0
         While rowReader.Read()
             _rowIndex += 1
             _rowNumber1 = CInt(rowReader.GetValue(0))
@@ -206,7 +206,7 @@ Partial Public Class Form1
             _rowNumber6 = CInt(rowReader.GetValue(5))
             ' The first row is always kept, since there is nothing yet to compare it with.
             If _rowIndex = 1 Then
-                _resultCount2 += 1
+                _keptCount += 1
                 _matchRow = _matchTable.NewRow()
                 _matchRow.Item(StringResolver.Lookup(-1175622921)) = _rowNumber1
                 _matchRow.Item(StringResolver.Lookup(-1175623152)) = _rowNumber2
@@ -285,7 +285,7 @@ Partial Public Class Form1
                 ' A candidate is kept only if no kept row blocks it. Each kept row then affects
                 ' every later candidate, so the result depends on the order of the source rows.
                 If _qualifyingRowCount = 0 Then
-                    _resultCount2 += 1
+                    _keptCount += 1
                     _matchRow = _matchTable.NewRow()
                     _matchRow.Item(StringResolver.Lookup(-1175622921)) = _rowNumber1
                     _matchRow.Item(StringResolver.Lookup(-1175623152)) = _rowNumber2
@@ -307,7 +307,7 @@ Partial Public Class Form1
     Private Sub BuildMatchTableB()
         _rowIndex = 0
         Dim rowReader = _otherCheckedTable.CreateDataReader()
-        _resultCount2 = 0
+        _keptCount = 0
         While rowReader.Read()
             _rowIndex += 1
             _rowNumber1 = CInt(rowReader.GetValue(0))
@@ -317,7 +317,7 @@ Partial Public Class Form1
             _rowNumber5 = CInt(rowReader.GetValue(4))
             _rowNumber6 = CInt(rowReader.GetValue(5))
             If _rowIndex = 1 Then
-                _resultCount2 += 1
+                _keptCount += 1
                 _matchRow = _matchTable.NewRow()
                 _matchRow.Item(StringResolver.Lookup(-1175622921)) = _rowNumber1
                 _matchRow.Item(StringResolver.Lookup(-1175623152)) = _rowNumber2
@@ -379,7 +379,7 @@ Partial Public Class Form1
                 End While
                 matchReader.Close()
                 If _qualifyingRowCount = 0 Then
-                    _resultCount2 += 1
+                    _keptCount += 1
                     _matchRow = _matchTable.NewRow()
                     _matchRow.Item(StringResolver.Lookup(-1175622921)) = _rowNumber1
                     _matchRow.Item(StringResolver.Lookup(-1175623152)) = _rowNumber2
@@ -407,7 +407,7 @@ Partial Public Class Form1
             ' an earlier build cannot carry over. If neither source option is checked, no build
             ' runs here and the caption shows 0.
             _matchThreshold = 0
-            _resultCount2 = 0
+            _keptCount = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
                 ' The threshold is tighter for large sets so that more rows are dropped. Under
                 ' 8000 rows a candidate may share up to 2 numbers with each kept row; from 8000
@@ -418,7 +418,7 @@ Partial Public Class Form1
                     _matchThreshold = 1
                 End If
                 ' The source option decides which copy table is thinned; the caption then shows
-                ' the kept count from _resultCount2.
+                ' the kept count from _keptCount.
                 BuildMatchTableA()
             ElseIf OptionCheck21.CheckState = CheckState.Checked Then
                 If _otherCheckedTable.Rows.Count < 8000 Then
@@ -428,11 +428,11 @@ Partial Public Class Form1
                 End If
                 BuildMatchTableB()
             End If
-            If _resultCount2 = 1 Then
-                CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633219)
+            If _keptCount = 1 Then
+                CaptionLabel06.Text = _keptCount.ToString & StringResolver.Lookup(-1175633219)
                 ActionButton15.Enabled = True
             Else
-                CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633189)
+                CaptionLabel06.Text = _keptCount.ToString & StringResolver.Lookup(-1175633189)
                 ActionButton15.Enabled = True
             End If
         ElseIf EnableCheckBox.CheckState = CheckState.Unchecked Then
@@ -452,7 +452,7 @@ Partial Public Class Form1
             EnableCheckBox.Enabled = False
             OptionCheck24.Enabled = False
             _matchThreshold = 0
-            _resultCount2 = 0
+            _keptCount = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
                 If _checkedTable.Rows.Count < 8000 Then
                     _matchThreshold = 3
@@ -468,11 +468,11 @@ Partial Public Class Form1
                 End If
                 BuildMatchTableB()
             End If
-            If _resultCount2 = 1 Then
-                CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633219)
+            If _keptCount = 1 Then
+                CaptionLabel06.Text = _keptCount.ToString & StringResolver.Lookup(-1175633219)
                 ActionButton15.Enabled = True
             Else
-                CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633189)
+                CaptionLabel06.Text = _keptCount.ToString & StringResolver.Lookup(-1175633189)
                 ActionButton15.Enabled = True
             End If
 
@@ -495,7 +495,7 @@ Partial Public Class Form1
             EnableCheckBox.Enabled = False
             OptionCheck23.Enabled = False
             _matchThreshold = 0
-            _resultCount2 = 0
+            _keptCount = 0
             If OptionCheck22.CheckState = CheckState.Checked Then
                 If _checkedTable.Rows.Count < 8000 Then
                     _matchThreshold = 4
@@ -511,11 +511,11 @@ Partial Public Class Form1
                 End If
                 BuildMatchTableB()
             End If
-            If _resultCount2 = 1 Then
-                CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633219)
+            If _keptCount = 1 Then
+                CaptionLabel06.Text = _keptCount.ToString & StringResolver.Lookup(-1175633219)
                 ActionButton15.Enabled = True
             Else
-                CaptionLabel06.Text = _resultCount2.ToString & StringResolver.Lookup(-1175633189)
+                CaptionLabel06.Text = _keptCount.ToString & StringResolver.Lookup(-1175633189)
                 ActionButton15.Enabled = True
             End If
         ElseIf OptionCheck24.CheckState = CheckState.Unchecked Then

@@ -82,7 +82,7 @@ Partial Public Class Form1
             End If
         End If
 
-        _matchCount2 = 0
+        _sumMatchCount = 0
 
         ' The suffix is joined straight onto the startup folder with no separator added.
         ' FileInfo.ToString returns the path exactly as built.
@@ -114,7 +114,7 @@ Partial Public Class Form1
                     ' The comparison is late-bound: the integer sum is matched against the typed
                     ' text converted to a number.
                     If _numberSum = _targetSum Then
-                        _matchCount2 = _matchCount2 + 1
+                        _sumMatchCount = _sumMatchCount + 1
 
                         ' These column names must match SourceTable's columns. FilterHistory
                         ' writes HistoryTable with the same six names.
@@ -142,15 +142,15 @@ Partial Public Class Form1
 
         ' The two branches differ only in the label suffix: one for exactly one match, the other
         ' for any other count, zero included. Both lock the input box.
-        If _matchCount2 = 1 Then
-            Label3.Text = _matchCount2.ToString() & StringResolver.Lookup(-1175632505)
+        If _sumMatchCount = 1 Then
+            Label3.Text = _sumMatchCount.ToString() & StringResolver.Lookup(-1175632505)
             ActionButton04.Enabled = True
             PageLabel12.ForeColor = Color.Red
             ActionButton05.Enabled = True
             PageLabel11.ForeColor = Color.Red
             RichTextBox1.Enabled = False
         Else
-            Label3.Text = _matchCount2.ToString() & StringResolver.Lookup(-1175632474)
+            Label3.Text = _sumMatchCount.ToString() & StringResolver.Lookup(-1175632474)
             ActionButton04.Enabled = True
             PageLabel12.ForeColor = Color.Red
             ActionButton05.Enabled = True

@@ -266,7 +266,7 @@ Partial Public Class Form1
     Private _fourthNumber As Integer
     Private _fifthNumber As Integer
     Private _sixthNumber As Integer
-    Private _matchCount2 As Integer
+    Private _sumMatchCount As Integer
     Private _firstValue As Integer
     Private _secondValue As Integer
     Private _thirdValue As Integer
@@ -359,7 +359,7 @@ Partial Public Class Form1
     Private _insertedCountA As Integer
     Private _insertedCountB As Integer
     Private _consecutiveMatches As Integer
-    Private _resultCount2 As Integer
+    Private _keptCount As Integer
     Private _rowNumber1 As Integer
     Private _rowNumber2 As Integer
     Private _rowNumber3 As Integer
